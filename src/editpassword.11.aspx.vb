@@ -103,7 +103,7 @@ Partial Class passwords_Shared_editpassword
             ' and 7 both read the plain text box. Any other type leaves the value as "".
             Select Case GenericField1FieldType.Text
                 Case 1
-                    genericfield1 = GenericField1.Text
+                    genericfield1 = Me.GenericField1.Text
                 Case 2
                     genericfield1 = GenericField1FreeText.Text
                 Case 3
@@ -119,12 +119,12 @@ Partial Class passwords_Shared_editpassword
                         genericfield1 = GenericField1Date.SelectedDate.Value.ToShortDateString()
                     End If
                 Case 7
-                    genericfield1 = GenericField1.Text
+                    genericfield1 = Me.GenericField1.Text
             End Select
 
             Select Case GenericField2FieldType.Text
                 Case 1
-                    genericfield2 = GenericField2.Text
+                    genericfield2 = Me.GenericField2.Text
                 Case 2
                     genericfield2 = GenericField2FreeText.Text
                 Case 3
@@ -138,12 +138,12 @@ Partial Class passwords_Shared_editpassword
                         genericfield2 = GenericField2Date.SelectedDate.Value.ToShortDateString()
                     End If
                 Case 7
-                    genericfield2 = GenericField2.Text
+                    genericfield2 = Me.GenericField2.Text
             End Select
 
             Select Case GenericField3FieldType.Text
                 Case 1
-                    genericfield3 = GenericField3.Text
+                    genericfield3 = Me.GenericField3.Text
                 Case 2
                     genericfield3 = GenericField3FreeText.Text
                 Case 3
@@ -157,12 +157,12 @@ Partial Class passwords_Shared_editpassword
                         genericfield3 = GenericField3Date.SelectedDate.Value.ToShortDateString()
                     End If
                 Case 7
-                    genericfield3 = GenericField3.Text
+                    genericfield3 = Me.GenericField3.Text
             End Select
 
             Select Case GenericField4FieldType.Text
                 Case 1
-                    genericfield4 = GenericField4.Text
+                    genericfield4 = Me.GenericField4.Text
                 Case 2
                     genericfield4 = GenericField4FreeText.Text
                 Case 3
@@ -176,12 +176,12 @@ Partial Class passwords_Shared_editpassword
                         genericfield4 = GenericField4Date.SelectedDate.Value.ToShortDateString()
                     End If
                 Case 7
-                    genericfield4 = GenericField4.Text
+                    genericfield4 = Me.GenericField4.Text
             End Select
 
             Select Case GenericField5FieldType.Text
                 Case 1
-                    genericfield5 = GenericField5.Text
+                    genericfield5 = Me.GenericField5.Text
                 Case 2
                     genericfield5 = GenericField5FreeText.Text
                 Case 3
@@ -195,12 +195,12 @@ Partial Class passwords_Shared_editpassword
                         genericfield5 = GenericField5Date.SelectedDate.Value.ToShortDateString()
                     End If
                 Case 7
-                    genericfield5 = GenericField5.Text
+                    genericfield5 = Me.GenericField5.Text
             End Select
 
             Select Case GenericField6FieldType.Text
                 Case 1
-                    genericfield6 = GenericField6.Text
+                    genericfield6 = Me.GenericField6.Text
                 Case 2
                     genericfield6 = GenericField6FreeText.Text
                 Case 3
@@ -214,12 +214,12 @@ Partial Class passwords_Shared_editpassword
                         genericfield6 = GenericField6Date.SelectedDate.Value.ToShortDateString()
                     End If
                 Case 7
-                    genericfield6 = GenericField6.Text
+                    genericfield6 = Me.GenericField6.Text
             End Select
 
             Select Case GenericField7FieldType.Text
                 Case 1
-                    genericfield7 = GenericField7.Text
+                    genericfield7 = Me.GenericField7.Text
                 Case 2
                     genericfield7 = GenericField7FreeText.Text
                 Case 3
@@ -233,12 +233,12 @@ Partial Class passwords_Shared_editpassword
                         genericfield7 = GenericField7Date.SelectedDate.Value.ToShortDateString()
                     End If
                 Case 7
-                    genericfield7 = GenericField7.Text
+                    genericfield7 = Me.GenericField7.Text
             End Select
 
             Select Case GenericField8FieldType.Text
                 Case 1
-                    genericfield8 = GenericField8.Text
+                    genericfield8 = Me.GenericField8.Text
                 Case 2
                     genericfield8 = GenericField8FreeText.Text
                 Case 3
@@ -252,12 +252,12 @@ Partial Class passwords_Shared_editpassword
                         genericfield8 = GenericField8Date.SelectedDate.Value.ToShortDateString()
                     End If
                 Case 7
-                    genericfield8 = GenericField8.Text
+                    genericfield8 = Me.GenericField8.Text
             End Select
 
             Select Case GenericField9FieldType.Text
                 Case 1
-                    genericfield9 = GenericField9.Text
+                    genericfield9 = Me.GenericField9.Text
                 Case 2
                     genericfield9 = GenericField9FreeText.Text
                 Case 3
@@ -271,12 +271,12 @@ Partial Class passwords_Shared_editpassword
                         genericfield9 = GenericField9Date.SelectedDate.Value.ToShortDateString()
                     End If
                 Case 7
-                    genericfield9 = GenericField9.Text
+                    genericfield9 = Me.GenericField9.Text
             End Select
 
             Select Case GenericField10FieldType.Text
                 Case 1
-                    genericfield10 = GenericField10.Text
+                    genericfield10 = Me.GenericField10.Text
                 Case 2
                     genericfield10 = GenericField10FreeText.Text
                 Case 3
@@ -290,7 +290,7 @@ Partial Class passwords_Shared_editpassword
                         genericfield10 = GenericField10Date.SelectedDate.Value.ToShortDateString()
                     End If
                 Case 7
-                    genericfield10 = GenericField10.Text
+                    genericfield10 = Me.GenericField10.Text
             End Select
 
 

@@ -9,30 +9,6 @@ Namespace ASP
 Partial Public Class passwords_shared_editpassword_aspx
     Inherits Global.passwords_Shared_editpassword
 
-    Protected WithEvents GenericField6PasswordDiv As HtmlGenericControl
-
-    Protected WithEvents GenericField6SelectDiv As HtmlGenericControl
-
-    Protected WithEvents GenericField6Radio As RadioButtonList
-
-    Protected WithEvents GenericField6RadioDiv As HtmlGenericControl
-
-    Protected WithEvents GenericField6DateDiv As HtmlGenericControl
-
-    Protected WithEvents GenericField6Div As HtmlGenericControl
-
-    Protected WithEvents GenericField7Label As Label
-
-    Protected WithEvents GenericField7_Required As HtmlGenericControl
-
-    Protected WithEvents GenericField7 As TextBox
-
-    Protected WithEvents GenericField7TextDiv As HtmlGenericControl
-
-    Protected WithEvents GenericField7FreeText As TextBox
-
-    Protected WithEvents GenericField7FreeTextDiv As HtmlGenericControl
-
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlGenericField6PasswordDiv() As HtmlGenericControl
         Dim __ctrl As HtmlGenericControl = New HtmlGenericControl("div")

@@ -1,37 +1,9 @@
 Option Strict On
 Option Explicit On
 
-
 Namespace ASP
 Partial Public Class passwords_shared_editpassword_aspx
     Inherits Global.passwords_Shared_editpassword
-
-    '''<summary>
-    '''Image5 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Image5 As Global.System.Web.UI.WebControls.Image
-
-    '''<summary>
-    '''AllowExport control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents AllowExport As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''SecurityTabAdminAlert control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents SecurityTabAdminAlert As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control583() As Global.Telerik.Web.UI.RadComboBoxItem

@@ -8,33 +8,6 @@ Namespace ASP
 Partial Public Class passwords_shared_editpassword_aspx
     Inherits Global.passwords_Shared_editpassword
 
-    '''<summary>
-    '''AddDaysToExpiryDate control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents AddDaysToExpiryDate As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''Div1 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Div1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''ValidatewithPrivAccount control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ValidatewithPrivAccount As Global.System.Web.UI.WebControls.CheckBox
-
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control658(ByVal __ctrl As RadComboBoxItemCollection)
         Dim item659 As RadComboBoxItem = Me.__BuildControl__control659()

@@ -1,7 +1,6 @@
 Option Strict On
 Option Explicit On
 
-
 Namespace ASP
 '''<summary>
 '''passwords_shared_editpassword_aspx class.
@@ -11,51 +10,6 @@ Namespace ASP
 '''</remarks>
 Partial Public Class passwords_shared_editpassword_aspx
     Inherits Global.passwords_Shared_editpassword
-
-    '''<summary>
-    '''ValidationSummary1 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ValidationSummary1 As Global.System.Web.UI.WebControls.ValidationSummary
-
-    '''<summary>
-    '''hiddenPasswordField control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents hiddenPasswordField As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''hidingClass control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents hidingClass As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''SaveButton2 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents SaveButton2 As Global.System.Web.UI.WebControls.Button
-
-    '''<summary>
-    '''AddAuditLink control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents AddAuditLink As Global.System.Web.UI.WebControls.LinkButton
 
     <Global.System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlValidationSummary1() As Global.System.Web.UI.WebControls.ValidationSummary

@@ -73,20 +73,20 @@ Namespace ASP
             End If
         End Function
 
-        Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+        Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters As Object())
             If __PageInspector_SetTraceDataMethod IsNot Nothing Then
                 ' The target is Nothing because the helper methods are invoked as shared methods.
                 __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
             End If
         End Sub
 
-        Private Sub __PageInspector_BeginRenderTracing(ByVal parameters As Object())
+        Private Sub __PageInspector_BeginRenderTracing(ByVal ParamArray parameters As Object())
             If __PageInspector_BeginRenderTracingMethod IsNot Nothing Then
                 __PageInspector_BeginRenderTracingMethod.Invoke(Nothing, parameters)
             End If
         End Sub
 
-        Private Sub __PageInspector_EndRenderTracing(ByVal parameters As Object())
+        Private Sub __PageInspector_EndRenderTracing(ByVal ParamArray parameters As Object())
             If __PageInspector_EndRenderTracingMethod IsNot Nothing Then
                 __PageInspector_EndRenderTracingMethod.Invoke(Nothing, parameters)
             End If
