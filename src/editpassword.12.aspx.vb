@@ -376,7 +376,7 @@ Partial Class passwords_Shared_editpassword
                 theUser.AuthenticationType = CType(AuthenticationType, AuthenticationTypes)
 
                 If UnlockAccountCheckbox.Checked Then
-                    theUser.Properties("LockOutTime").Value = 0 'unlocks the account
+                    theUser.Properties("LockOutTime").Value = "0" 'unlocks the account
                     theUser.CommitChanges()
                 End If
 
@@ -390,7 +390,7 @@ Partial Class passwords_Shared_editpassword
                 If DisableAccountCheckbox.Checked Then
                     ' This assigns the whole userAccountControl value: 2 is the disabled flag, and
                     ' 512 below is a normal, enabled account.
-                    theUser.Properties("userAccountControl").Value = 2
+                    theUser.Properties("userAccountControl").Value = "2"
                     theUser.CommitChanges()
                 End If
 
@@ -398,7 +398,7 @@ Partial Class passwords_Shared_editpassword
                 ' enabled. Each action is committed on its own, so a failure partway leaves the
                 ' earlier actions applied.
                 If EnableAccountCheckbox.Checked Then
-                    theUser.Properties("userAccountControl").Value = 512
+                    theUser.Properties("userAccountControl").Value = "512"
                     theUser.CommitChanges()
                 End If
 
