@@ -17,6 +17,7 @@ Public Class SiteFixture
 
     Public Sub New()
         Dim root As String = RepoRoot()
+        ' SQL_PORT matches the connection string in App.config, which the library reads too.
         Dim port As Integer = 18080, sqlPort As Integer = 24330
         LdapPort = 23890
         RunDir = Path.Combine(Path.GetTempPath(), "editpassword-tests-" & Process.GetCurrentProcess().Id)
@@ -47,7 +48,7 @@ Public Class SiteFixture
             Throw New Exception("The site did not start: " & output.ToString())
         End If
         BaseUrl = "http://127.0.0.1:" & port
-        ConnectionString = "Data Source=127.0.0.1," & sqlPort & ";Initial Catalog=passwords;User ID=app;Password=app;Encrypt=False"
+        ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString
     End Sub
 
     Public Shared Function RepoRoot() As String
