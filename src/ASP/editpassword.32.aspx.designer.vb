@@ -61,7 +61,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         Me.SetStringResourcePointer(__stringResource, 0)
         __BuildControlTree(Me)
         Me.AddWrappedFileDependencies(__fileDependencies)
-        Me.ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
+        ' Mono's Page has no ValidateRequestMode; web.config turns request validation off instead.
+        ' Me.ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -6,6 +6,7 @@ Namespace Telerik.Web.UI
     ''' Date picker rendered as an &lt;input type="date"&gt; named by UniqueID (the browser posts
     ''' yyyy-MM-dd, or nothing when empty). The date lives in view state.
     ''' </summary>
+    <ValidationProperty("SelectedDate")>
     Public Class RadDatePicker
         Inherits WebControl
         Implements IPostBackDataHandler

@@ -6,6 +6,7 @@ Namespace Telerik.Web.UI
     ''' HTML editor rendered as a &lt;textarea&gt; named by UniqueID holding the content's markup.
     ''' The content lives in view state and is replaced by the posted text.
     ''' </summary>
+    <ValidationProperty("Content")>
     Public Class RadEditor
         Inherits WebControl
         Implements IPostBackDataHandler
