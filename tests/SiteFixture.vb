@@ -17,9 +17,10 @@ Public Class SiteFixture
 
     Public Sub New()
         Dim root As String = RepoRoot()
-        ' SQL_PORT matches the connection string in App.config, which the library reads too.
-        Dim port As Integer = 18080, sqlPort As Integer = 24330
-        LdapPort = 23890
+        ' TEST_PORT_OFFSET lets a second test run use other ports.
+        Dim offset As Integer = CInt(If(Environment.GetEnvironmentVariable("TEST_PORT_OFFSET"), "0"))
+        Dim port As Integer = 18080 + offset, sqlPort As Integer = 24330 + offset
+        LdapPort = 23890 + offset
         RunDir = Path.Combine(Path.GetTempPath(), "editpassword-tests-" & Process.GetCurrentProcess().Id)
         Dim info As New ProcessStartInfo("bash", "start.sh") With {
             .WorkingDirectory = root, .UseShellExecute = False,
@@ -48,7 +49,7 @@ Public Class SiteFixture
             Throw New Exception("The site did not start: " & output.ToString())
         End If
         BaseUrl = "http://127.0.0.1:" & port
-        ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString
+        ConnectionString = "Data Source=127.0.0.1," & sqlPort & ";Initial Catalog=passwords;User ID=app;Password=app;Encrypt=False"
     End Sub
 
     Public Shared Function RepoRoot() As String
@@ -80,6 +81,12 @@ Public Class SiteFixture
             cmd.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
         Next
         Return cmd
+    End Function
+
+    ''' <summary>A password of the test's own in the sample list (1, where the signed-in user has full access); returns its ID.</summary>
+    Public Function AddPassword(title As String, userName As String, password As String, Optional accountTypeID As Integer = 4, Optional listID As Integer = 1) As Integer
+        Return CInt(Scalar("INSERT INTO [Passwords] ([PasswordListID], [Title], [UserName], [Description], [AccountTypeID], [URL], [Password], [Notes], [GenericField1]) " &
+                           "VALUES (@p0, @p1, @p2, '', @p3, '', @p4, '', ''); SELECT SCOPE_IDENTITY()", listID, title, userName, accountTypeID, password))
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
