@@ -113,6 +113,8 @@ http {
     server {
         listen 127.0.0.1:$PORT;
         root $SITE_DIR;
+        # Mono sends text/html without a charset; the page is UTF-8 (its text holds non-breaking spaces).
+        charset utf-8;
         location ~* \.(css|js|png|gif|jpg|svg|ico)\$ {
         }
         location ^~ /bin/ {
