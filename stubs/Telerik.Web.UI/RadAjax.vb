@@ -23,9 +23,12 @@ Namespace Telerik.Web.UI
 
         Public ReadOnly Property AjaxSettings As New AjaxSettingsCollection()
 
-        ''' <summary>Shows the message in a browser alert once the page has loaded.</summary>
+        ''' <summary>
+        ''' Shows the message in a browser alert once the page has loaded. A "\n" the caller writes
+        ''' in the text stays a JavaScript line break.
+        ''' </summary>
         Public Sub Alert(message As String)
-            Dim script = "alert(" & HttpUtility.JavaScriptStringEncode(message, True) & ");"
+            Dim script = "alert(" & HttpUtility.JavaScriptStringEncode(message, True).Replace("\\n", "\n") & ");"
             ScriptManager.RegisterStartupScript(Page, GetType(RadAjaxManager), "alert" & script.GetHashCode(), script, True)
         End Sub
 
