@@ -44,7 +44,10 @@ Public Class SiteFixture
                                               End Sub
         Starter.BeginOutputReadLine()
         Starter.BeginErrorReadLine()
-        If Not ready.Wait(TimeSpan.FromMinutes(4)) Then
+        Dim deadline As Date = Date.Now.AddMinutes(4)
+        While Not ready.Wait(1000) AndAlso Not Starter.HasExited AndAlso Date.Now < deadline
+        End While
+        If Not ready.IsSet Then
             Dispose()
             Throw New Exception("The site did not start: " & output.ToString())
         End If
