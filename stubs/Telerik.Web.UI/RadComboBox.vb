@@ -8,6 +8,7 @@ Namespace Telerik.Web.UI
     ''' selection, and with AutoPostBack a change posts back through __doPostBack and raises
     ''' SelectedIndexChanged.
     ''' </summary>
+    <ValidationProperty("SelectedValue")>
     Public Class RadComboBox
         Inherits RadDataBoundControl
         Implements IPostBackDataHandler
