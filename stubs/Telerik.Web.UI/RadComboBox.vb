@@ -33,7 +33,7 @@ Namespace Telerik.Web.UI
 
         Public ReadOnly Property SelectedItem As RadComboBoxItem
             Get
-                Return Items.Find(Function(i) i.Selected)
+                Return Items.Where(Function(i) i.Selected).OrderBy(Function(i) i.SelectedAt).LastOrDefault()
             End Get
         End Property
 
@@ -96,7 +96,8 @@ Namespace Telerik.Web.UI
 
         ''' <summary>Saves every item (markup and code added alike) with its selection.</summary>
         Protected Overrides Function SaveViewState() As Object
-            Dim saved = Items.Select(Function(i) New Object() {i.Text, i.Value, i.ToolTip, i.ImageUrl, i.Enabled, i.Selected}).ToArray()
+            Dim selected = SelectedItem
+            Dim saved = Items.Select(Function(i) New Object() {i.Text, i.Value, i.ToolTip, i.ImageUrl, i.Enabled, i Is selected}).ToArray()
             Return New Pair(MyBase.SaveViewState(), saved)
         End Function
 
@@ -134,7 +135,21 @@ Namespace Telerik.Web.UI
 
         Public Property Text As String = ""
         Public Property Value As String = ""
+        ''' <summary>When the item was last selected: selecting one item deselects the others, so the
+        ''' combo's selection is the selected item set last.</summary>
+        Friend SelectedAt As Long
+        Private Shared LastSelectedAt As Long
+        Private IsSelected As Boolean
+
         Public Property Selected As Boolean
+            Get
+                Return IsSelected
+            End Get
+            Set(value As Boolean)
+                IsSelected = value
+                SelectedAt = Threading.Interlocked.Increment(LastSelectedAt)
+            End Set
+        End Property
         Public Property ImageUrl As String = ""
 
         Public Sub New()
