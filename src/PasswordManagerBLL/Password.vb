@@ -111,7 +111,8 @@ Namespace Passwordstate
 
         ''' <summary>
         ''' Saves the record's fields. With RecordHistory, a changed password's previous value goes
-        ''' to [PasswordHistory]. The change is audited as "Password Updated".
+        ''' to [PasswordHistory]. The change is audited, and mailed to the list's subscribers, as
+        ''' "Password Updated".
         ''' </summary>
         Public Shared Sub UpdatePassword(ByVal PasswordID As Integer, ByVal Title As String, ByVal UserName As String, ByVal Description As String,
                                          ByVal GenericField1 As Object, ByVal GenericField2 As Object, ByVal GenericField3 As Object, ByVal GenericField4 As Object, ByVal GenericField5 As Object,
@@ -141,6 +142,7 @@ Namespace Passwordstate
 
             Audit.AddAuditing("Password Updated", SessionValue("FirstName") & " " & SessionValue("Surname") & " (" & CurrentUserID() & ") updated the password record '" & Title &
                               "' (" & PasswordList & ")." & If(oldPassword <> NewPassword, " The password value was changed.", ""), PasswordListID, PasswordID)
+            Email.NotifySubscribers("Password Updated", PasswordListID, PasswordList, PasswordID, Title, "")
         End Sub
 
         ''' <summary>Saves check-out, check-in time ("HH:MM") and export settings of the password.</summary>
