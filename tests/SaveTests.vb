@@ -12,6 +12,11 @@ Public Class SaveTests
         Return New Browser(Site).Open(id).PostBack(changes:=changes, button:="SaveButton2")
     End Function
 
+    ''' <summary>True when the page answers with an alert of this message (a JavaScript string: apostrophes as \u0027).</summary>
+    Private Shared Function Alerted(page As Browser, message As String) As Boolean
+        Return page.Says("alert(""" & message.Replace("'", "\u0027") & """)")
+    End Function
+
     ''' <summary>The first row of a query on the site's database.</summary>
     Private Function FirstRow(sql As String, ParamArray values As Object()) As DataRow
         Dim dt As New DataTable
@@ -44,5 +49,93 @@ Public Class SaveTests
         Assert.Equal(1, CInt(Site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = 'Password Updated' AND [PasswordID] = @p0", id)))
         Assert.Contains(IO.Directory.GetFiles(IO.Path.Combine(Site.RunDir, "mail"), "*.eml"), Function(f) IO.File.ReadAllText(f).Contains("Save test renamed"))
     End Sub
+
+    ''' <summary>A Linux password on host linux01 (HostID 1), enabled for resets (script 2) and heartbeats (script 5).</summary>
+    Private Function AddHostPassword(title As String) As Integer
+        Dim id As Integer = Site.AddPassword(title, "deploy", "Deploy#Old2024", 3)
+        Site.Execute("UPDATE [Passwords] SET [PasswordResetEnabled] = 1, [ScriptID] = 2, [HeartbeatEnabled] = 1, [ValidationScriptID] = 5, [HostID] = 1 WHERE [PasswordID] = @p0", id)
+        Return id
+    End Function
+
+    ''' <summary>An Active Directory password in domain SAMPLE (ADDomainID 1) with a privileged account, enabled for resets.</summary>
+    Private Function AddDomainPassword(title As String, userName As String, password As String, Optional privilegedAccountID As Integer = 1) As Integer
+        Dim id As Integer = Site.AddPassword(title, userName, password, 1)
+        Site.Execute("UPDATE [Passwords] SET [PasswordResetEnabled] = 1, [ADDomainID] = 1, [PrivilegedAccountID] = @p1 WHERE [PasswordID] = @p0", id, privilegedAccountID)
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub Save_ChangedPasswordEnabledForResets_QueuesAResetTask()
+        Dim id As Integer = AddHostPassword("Queue test")
+        Dim page As Browser = Save(id, New Dictionary(Of String, String) From {{"Password", "Deploy#New2025"}, {"ConfirmPassword", "Deploy#New2025"}})
+
+        Assert.True(page.Says("SaveButtonClicked('Password successfully Saved.', 'Password Reset Tasks Have Been Queued');"), page.Html)
+        Assert.Equal("linux01", Site.Scalar("SELECT [HostName] FROM [ResetTasks] WHERE [PasswordID] = @p0 AND [NewPassword] = 'Deploy#New2025' AND [Status] = 'Queued'", id))
+        ' The task changes the password later; the record keeps the old one until then.
+        Assert.Equal("Deploy#Old2024", Site.Scalar("SELECT [Password] FROM [Passwords] WHERE [PasswordID] = @p0", id))
+    End Sub
+
+    <Fact>
+    Public Sub Save_ResetOrHeartbeatWithoutScript_Alerts()
+        Dim id As Integer = AddHostPassword("Script alert test")
+        Assert.True(Alerted(Save(id, New Dictionary(Of String, String) From {{"Title_Field", "Changed"}, {"Scripts", "0"}}), "You must select a Password Reset Script when you have the option 'Enabled for Resets' selected."))
+        Assert.True(Alerted(Save(id, New Dictionary(Of String, String) From {{"Title_Field", "Changed"}, {"ValidationScripts", "0"}}), "You must select a Heartbeat Validation Script when you have the option 'Enabled for Heartbeat' selected."))
+        Assert.Equal("Script alert test", Site.Scalar("SELECT [Title] FROM [Passwords] WHERE [PasswordID] = @p0", id))
+    End Sub
+
+    <Fact>
+    Public Sub Save_WithoutHostDomainOrPrivilegedAccount_Alerts()
+        Dim noHost As New Dictionary(Of String, String) From {{"DomainOrHost", ""}, {"DomainOrHost_Value", ""}}
+        Assert.True(Alerted(Save(AddHostPassword("Host alert test"), noHost), "You must select an appropriate Host Name before proceeding."))
+        Dim domainID As Integer = AddDomainPassword("Domain alert test", "bjones", "Winter#2024")
+        Assert.True(Alerted(Save(domainID, noHost), "You must select an appropriate Active Directory Domain before proceeding."))
+        Assert.True(Alerted(Save(domainID, New Dictionary(Of String, String) From {{"PrivilegedAccounts", "0"}}), "You must select an appropriate Privileged Account Credential when resetting Active Directory accounts."))
+        Assert.Equal(0, CInt(Site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = 'Password Updated' AND [PasswordID] = @p0", domainID)))
+    End Sub
+
+    <Fact>
+    Public Sub Save_BadPassword_Alerts()
+        Dim id As Integer = Site.AddPassword("Bad password test", "bad", "Bad#Pass2024")
+        Dim page As Browser = Save(id, New Dictionary(Of String, String) From {{"Password", "LetMeIn"}, {"ConfirmPassword", "LetMeIn"}})
+        Assert.True(Alerted(page, "A 'Bad Password' has been detected, and settings for this Password List are preventing you from saving the record. Please specify a different password."), page.Html)
+        Assert.Equal("Bad#Pass2024", Site.Scalar("SELECT [Password] FROM [Passwords] WHERE [PasswordID] = @p0", id))
+    End Sub
+
+    <Fact>
+    Public Sub Save_RecentlyUsedPassword_AlertsHowManyChangesRemain()
+        Dim id As Integer = Site.AddPassword("Reuse test", "reuser", "Third#Pass2024")
+        Site.Execute("INSERT INTO [PasswordHistory] ([PasswordID], [Password]) VALUES (@p0, 'First#Pass2024')", id)
+        Site.Execute("INSERT INTO [PasswordHistory] ([PasswordID], [Password]) VALUES (@p0, 'Second#Pass2024')", id)
+        ' The list keeps 5 values from reuse; First#Pass2024 is the second newest, so 5 - 2 changes remain.
+        Dim page As Browser = Save(id, New Dictionary(Of String, String) From {{"Password", "First#Pass2024"}, {"ConfirmPassword", "First#Pass2024"}})
+        Assert.True(Alerted(page, "A Password Reuse setting of '5' is preventing you from using this Password again until '3' more changes are made to the Password value."), page.Html)
+        Assert.Equal("Third#Pass2024", Site.Scalar("SELECT [Password] FROM [Passwords] WHERE [PasswordID] = @p0", id))
+    End Sub
+
+    <Fact>
+    Public Sub Save_WeakPasswordWhereComplianceIsMandatory_Alerts()
+        Dim policyID As Integer = CInt(Site.Scalar("INSERT INTO [PasswordStrengthPolicies] ([PolicyName], [MinimumLowerCaseCharacters], [MinimumUpperCaseCharacters], [MinimumNumericCharacters], " &
+            "[MinimumSymbolCharacters], [PreferredPasswordLength], [RequiresUpperAndLowerCase], [CalculationWeightings], [PasswordStrengthCompliance], [ComplianceMandatory]) " &
+            "VALUES ('Mandatory Strong', 1, 1, 1, 1, 12, 1, '50;15;15;20', 3, 1); SELECT SCOPE_IDENTITY()"))
+        Dim id As Integer = Site.AddPassword("Compliance test", "weak", "Strong#Pass2024", listID:=AddList(policyID))
+        Dim page As Browser = Save(id, New Dictionary(Of String, String) From {{"Password", "weakling"}, {"ConfirmPassword", "weakling"}})
+        Assert.True(Alerted(page, "Mandatory Password Strength Compliance of 'Strong' has not met. Please use a stronger Password."), page.Html)
+        Assert.Equal("Strong#Pass2024", Site.Scalar("SELECT [Password] FROM [Passwords] WHERE [PasswordID] = @p0", id))
+    End Sub
+
+    ''' <summary>A copy of the sample list 1 (options, column settings, jdoe's access) with another strength policy.</summary>
+    Private Function AddList(policyID As Integer) As Integer
+        Const Options As String = "[PasswordFolderID], [TreePath], [SiteID], [PasswordGeneratorID], [CodePage], [PreventPasswordReuse], [PreventExpiryDateModification], [ResetExpiryDate], " &
+            "[PreventBadPasswordUse], [ProvideAccessReason], [ShowActiveDirectoryActions], [EnablePasswordResetSchedule], [PasswordResetSchedule], [AddDaysToExpiryDate], [HidePasswords], " &
+            "[PasswordResetEnabled], [PrivatePasswordList], [AllowExport], [ForcePasswordGenerator], [PreventPersonalGenerator], [PreventGeneratorChange], [GuestCanCreatePasswords]"
+        Const Columns As String = "[UserName_Settings], [Description_Settings], [AccountType_Settings], [URL_Settings], [Password_Settings], [PasswordStrength_Settings], [ExpiryDate_Settings], " &
+            "[Notes_Settings], [GenericField1_Settings], [GenericField2_Settings], [GenericField3_Settings], [GenericField4_Settings], [GenericField5_Settings], [GenericField6_Settings], " &
+            "[GenericField7_Settings], [GenericField8_Settings], [GenericField9_Settings], [GenericField10_Settings]"
+        Dim listID As Integer = CInt(Site.Scalar("INSERT INTO [PasswordLists] ([PasswordList], [PasswordStrengthPolicyID], " & Options & ") SELECT 'Policy list', @p0, " & Options &
+                                                 " FROM [PasswordLists] WHERE [PasswordListID] = 1; SELECT SCOPE_IDENTITY()", policyID))
+        Site.Execute("INSERT INTO [PasswordListColumnSettings] ([PasswordListID], " & Columns & ") SELECT @p0, " & Columns & " FROM [PasswordListColumnSettings] WHERE [PasswordListID] = 1", listID)
+        Site.Execute("INSERT INTO [PasswordListACL] ([PasswordListID], [UserID], [SecurityGroupID], [Permissions], [ModifyPermissions]) VALUES (@p0, 'jdoe', 1, 'A', 'True:True')", listID)
+        Return listID
+    End Function
 
 End Class

@@ -36,6 +36,9 @@ Namespace Telerik.Web.UI
             End Get
         End Property
 
+        ' A value set before its item exists, selected by the next DataBind (as ListControl does).
+        Private CachedSelectedValue As String
+
         Public Property SelectedValue As String
             Get
                 Return If(SelectedItem?.Value, "")
@@ -45,8 +48,14 @@ Namespace Telerik.Web.UI
                 For Each item In Items
                     item.Selected = item Is match
                 Next
+                CachedSelectedValue = If(match Is Nothing, value, Nothing)
             End Set
         End Property
+
+        Public Overrides Sub DataBind()
+            MyBase.DataBind()
+            If CachedSelectedValue IsNot Nothing Then SelectedValue = CachedSelectedValue
+        End Sub
 
         Public Function FindItemByText(text As String) As RadComboBoxItem
             Return Items.Find(Function(i) i.Text = text)
