@@ -65,6 +65,17 @@ Public Class SaveTests
     End Function
 
     <Fact>
+    Public Sub Cancel_FromPasswordsHome_ForgetsThePasswordAndClosesTheDialog()
+        Dim id As Integer = Site.AddPassword("Cancel test", "canceller", "Cancel#Pass2024")
+        Dim page As Browser = New Browser(Site).Get("/passwords/shared/editpassword.aspx?PasswordID=" & id & "&NavFrom=PasswordsHome")
+        page.PostBack("CancelButton")
+        Assert.True(page.Says("CancelButtonClicked();"), page.Html)
+        ' The session no longer names the password, so opening the page again is refused.
+        page.Open(id)
+        Assert.Contains("/error/insufficientpermissions2.aspx", page.Location)
+    End Sub
+
+    <Fact>
     Public Sub Save_ChangedPasswordEnabledForResets_QueuesAResetTask()
         Dim id As Integer = AddHostPassword("Queue test")
         Dim page As Browser = Save(id, New Dictionary(Of String, String) From {{"Password", "Deploy#New2025"}, {"ConfirmPassword", "Deploy#New2025"}})
