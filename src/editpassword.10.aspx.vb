@@ -66,7 +66,7 @@ Partial Class passwords_Shared_editpassword
                         Dim split() As String
                         split = UserName.Text.Split("@")
                         ' Only the first two "@" segments are used, so "a@b@c" gives user "a" and
-                        ' FQDN "b". Username_Domain is filled only in this branch.
+                        ' FQDN "b".
                         Username_Domain = split(0)
                         FQDN = split(1)
 
@@ -90,6 +90,7 @@ Partial Class passwords_Shared_editpassword
                     ' The entry text is only used as the lookup key. It is then replaced by the
                     ' NetBIOS name stored on the domain record.
                     NetBIOS = DomainOrHost.Entries(0).Text.ToString
+                    Username_Domain = UserName.Text
                     objGetPrivilegedAccount = Passwordstate.ActiveDirectory.QueryADDomainByNetBIOSName(NetBIOS)
 
                     For Each dr In objGetPrivilegedAccount.Rows

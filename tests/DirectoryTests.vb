@@ -59,6 +59,19 @@ Public Class DirectoryTests
     End Sub
 
     <Fact>
+    Public Sub Save_ChangedPasswordQueuedForResetWithDirectoryActions_DisablesTheUser()
+        Dim id As Integer = AddBjonesPassword("Directory queue test", 1)
+        Dim page As Browser = New Browser(Site).Open(id).PostBack(changes:=New Dictionary(Of String, String) From {
+            {"Password", "Winter#2025"}, {"ConfirmPassword", "Winter#2025"}, {"DisableAccountCheckbox", "on"}}, button:="SaveButton2")
+        Assert.True(page.Says("SaveButtonClicked('Password successfully Saved.', 'Password Reset Tasks Have Been Queued');"), page.Html)
+        Assert.Contains("userAccountControl: 2" & vbLf, BjonesEntry())
+        Assert.Equal(1, CInt(Site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = 'Password Reset Successful' AND [PasswordID] = @p0", id)))
+
+        SaveWithActions(id, "EnableAccountCheckbox")
+        Assert.Contains("userAccountControl: 512" & vbLf, BjonesEntry())
+    End Sub
+
+    <Fact>
     Public Sub Save_WithDirectoryActionsAndAWrongPrivilegedPassword_AuditsTheFailure()
         Dim accountID As Integer = CInt(Site.Scalar("INSERT INTO [PrivilegedAccounts] ([Description], [UserName], [Password], [SiteID]) " &
                                                     "VALUES ('Wrong password', 'cn=svc-reset,ou=Users,dc=sample,dc=local', 'Wrong#Pass1', 0); SELECT SCOPE_IDENTITY()"))
