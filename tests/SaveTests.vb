@@ -50,6 +50,16 @@ Public Class SaveTests
         Assert.Contains(IO.Directory.GetFiles(IO.Path.Combine(Site.RunDir, "mail"), "*.eml"), Function(f) IO.File.ReadAllText(f).Contains("Save test renamed"))
     End Sub
 
+    <Fact>
+    Public Sub Save_UnchangedPassword_KeepsThePostedExpiryDateAndNotes()
+        Dim id As Integer = Site.AddPassword("Notes test", "noter", "Notes#Pass2024")
+        Dim page As Browser = Save(id, New Dictionary(Of String, String) From {{"Raddatepicker1", "2031-05-17"}, {"RadEditor1", "<p>Rotated by hand</p>"}})
+        Assert.True(page.Says("SaveButtonClicked('Password successfully Saved.', '');"), page.Html)
+        Dim saved As DataRow = FirstRow("SELECT * FROM [Passwords] WHERE [PasswordID] = @p0", id)
+        Assert.Equal(New Date(2031, 5, 17), CDate(saved("ExpiryDate")))
+        Assert.Equal("<p>Rotated by hand</p>", saved("Notes"))
+    End Sub
+
     ''' <summary>A Linux password on host linux01 (HostID 1), enabled for resets (script 2) and heartbeats (script 5).</summary>
     Private Function AddHostPassword(title As String) As Integer
         Dim id As Integer = Site.AddPassword(title, "deploy", "Deploy#Old2024", 3)
