@@ -15,21 +15,17 @@ Public Class HeartbeatTests
         Return id
     End Function
 
-    Private Function Audits(activity As String, id As Integer) As Integer
-        Return CInt(Site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = @p0 AND [PasswordID] = @p1", activity, id))
-    End Function
-
     <Fact>
     Public Sub Heartbeat_DomainAccount_CorrectThenWrongPassword()
         Dim id As Integer = AddHeartbeatPassword("Heartbeat AD", "jsmith", "Summer#2024", 1, 3, adDomainID:=1)
         Dim page As Browser = New Browser(Site).Open(id)
         page.PostBack(imageButton:="CheckPasswordButton")
         Assert.True(page.Says("displayPopupMessage('Username and Password Correct.');"))
-        Assert.Equal(1, Audits("Password Heartbeat Successful", id))
+        Assert.Equal(1, Site.Audits("Password Heartbeat Successful", id))
 
         page.PostBack(changes:=New Dictionary(Of String, String) From {{"Password", "Autumn#2024"}, {"ConfirmPassword", "Autumn#2024"}}, imageButton:="CheckPasswordButton")
         Assert.True(page.Says("displayPopupMessage('Failure - Please check auditing data for reason.');"))
-        Assert.Equal(1, Audits("Password Heartbeat Failed", id))
+        Assert.Equal(1, Site.Audits("Password Heartbeat Failed", id))
     End Sub
 
     <Fact>
@@ -41,7 +37,7 @@ Public Class HeartbeatTests
 
         page.PostBack(changes:=New Dictionary(Of String, String) From {{"Password", "Root#2024"}, {"ConfirmPassword", "Root#2024"}}, imageButton:="CheckPasswordButton")
         Assert.True(page.Says("displayPopupMessage('Failure - Please check auditing data for reason.');"))
-        Assert.Equal(1, Audits("Password Heartbeat Failed", id))
+        Assert.Equal(1, Site.Audits("Password Heartbeat Failed", id))
     End Sub
 
     <Fact>
@@ -55,6 +51,6 @@ Public Class HeartbeatTests
         page = New Browser(Site).Open(id)
         page.PostBack(changes:=New Dictionary(Of String, String) From {{"ValidatewithPrivAccount", "on"}, {"PrivilegedAccounts", "0"}}, imageButton:="CheckPasswordButton")
         Assert.True(page.Says("You have the option ticked to Validate using a Privileged Account , but no Privileged Account is selected.\n"))
-        Assert.Equal(0, Audits("Password Heartbeat Successful", id) + Audits("Password Heartbeat Failed", id))
+        Assert.Equal(0, Site.Audits("Password Heartbeat Successful", id) + Site.Audits("Password Heartbeat Failed", id))
     End Sub
 End Class

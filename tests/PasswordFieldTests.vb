@@ -16,10 +16,6 @@ Public Class PasswordFieldTests
                                 "VALUES (@p0, '', @p1, @p1, 0, 1, 1, '', '', '', '', '', ''); SELECT SCOPE_IDENTITY()", name, length))
     End Function
 
-    Private Function Audits(activity As String, id As Integer) As Integer
-        Return CInt(Site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = @p0 AND [PasswordID] = @p1", activity, id))
-    End Function
-
     Private Function Mails(subject As String) As Integer
         Return IO.Directory.GetFiles(IO.Path.Combine(Site.RunDir, "mail")).Count(Function(f) IO.File.ReadAllText(f).Contains("Subject: " & subject))
     End Function
@@ -60,11 +56,11 @@ Public Class PasswordFieldTests
         Dim generated As String = AssertFromGenerator(page.Value("GenericField2Password"), 9)
 
         ' Shown on opening (the user sees passwords); hiding is not audited, showing again is.
-        Dim viewed As Integer = Audits("Password Viewed", id)
+        Dim viewed As Integer = Site.Audits("Password Viewed", id)
         page.PostBack(imageButton:="GenericField2VisibilityButton")
         Assert.Equal("password", page.Element("GenericField2Password").GetAttribute("type"))
         Assert.Equal(generated, page.Value("GenericField2Password"))
-        Assert.Equal(viewed, Audits("Password Viewed", id))
+        Assert.Equal(viewed, Site.Audits("Password Viewed", id))
         page.PostBack(imageButton:="GenericField2VisibilityButton")
         Assert.Equal("text", page.Element("GenericField2Password").GetAttribute("type"))
         Assert.Equal(1, CInt(Site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = 'Password Viewed' AND [PasswordID] = @p0 AND [Description] LIKE '%viewed the password (PIN)%'", id)))
@@ -74,27 +70,27 @@ Public Class PasswordFieldTests
     Public Sub Visibility_HidesWithoutAuditAndShowsAudited()
         Dim id As Integer = Site.AddPassword("Visibility test", "viewer", "View#Pass2024")
         Dim page As Browser = New Browser(Site).Open(id)
-        Dim viewed As Integer = Audits("Password Viewed", id)
+        Dim viewed As Integer = Site.Audits("Password Viewed", id)
         page.PostBack(imageButton:="VisibilityButton")
         Assert.Equal("password", page.Element("Password").GetAttribute("type"))
         Assert.Equal("password", page.Element("ConfirmPassword").GetAttribute("type"))
         Assert.Equal("View#Pass2024", page.Value("Password"))
-        Assert.Equal(viewed, Audits("Password Viewed", id))
+        Assert.Equal(viewed, Site.Audits("Password Viewed", id))
 
         page.PostBack(imageButton:="VisibilityButton")
         Assert.Equal("text", page.Element("Password").GetAttribute("type"))
         Assert.Equal("View#Pass2024", page.Value("Password"))
-        Assert.Equal(viewed + 1, Audits("Password Viewed", id))
+        Assert.Equal(viewed + 1, Site.Audits("Password Viewed", id))
     End Sub
 
     <Fact>
     Public Sub Spell_OpensTheSpellOutWindowAuditedOnlyForUsersWhoDoNotSeePasswords()
         Dim id As Integer = Site.AddPassword("Spell test", "speller", "Spell#Pass2024")
         Dim page As Browser = New Browser(Site).Open(id)
-        Dim viewed As Integer = Audits("Password Viewed", id)
+        Dim viewed As Integer = Site.Audits("Password Viewed", id)
         page.PostBack(imageButton:="SpellButton")
         Assert.True(page.Says("top.openMyRadWindow('/passwords/shared/spelloutpassword.aspx', 720, 230);"))
-        Assert.Equal(viewed, Audits("Password Viewed", id))
+        Assert.Equal(viewed, Site.Audits("Password Viewed", id))
 
         ' A user whose passwords are masked (PasswordVisibility off): spelling out is a view.
         Site.Execute("UPDATE [Users] SET [PasswordVisibility] = 0 WHERE [UserID] = 'jdoe'")
@@ -103,11 +99,11 @@ Public Class PasswordFieldTests
         Finally
             Site.Execute("UPDATE [Users] SET [PasswordVisibility] = 1 WHERE [UserID] = 'jdoe'")
         End Try
-        viewed = Audits("Password Viewed", id)
+        viewed = Site.Audits("Password Viewed", id)
         Dim mailed As Integer = Mails("Password Viewed - Spell test")
         page.PostBack(imageButton:="SpellButton")
         Assert.True(page.Says("top.openMyRadWindow('/passwords/shared/spelloutpassword.aspx', 720, 230);"))
-        Assert.Equal(viewed + 1, Audits("Password Viewed", id))
+        Assert.Equal(viewed + 1, Site.Audits("Password Viewed", id))
         Assert.Equal(mailed + 1, Mails("Password Viewed - Spell test"))
         ' The browser function the script calls.
         Assert.Contains("function openMyRadWindow(", New Browser(Site).Get("/App_JScript/cs_library-8136.min.js").Html)
@@ -119,12 +115,12 @@ Public Class PasswordFieldTests
         Dim page As Browser = New Browser(Site).Open(id)
         page.PostBack("AddAuditLink", New Dictionary(Of String, String) From {{"hiddenPasswordField", page.Element("CopyClipboard").GetAttribute("commandargument")}})
         Assert.True(page.Says("top.initiateClipboardClear();"))
-        Assert.Equal(1, Audits("Password Copied to Clipboard", id))
+        Assert.Equal(1, Site.Audits("Password Copied to Clipboard", id))
         Assert.Equal(1, Mails("Password Copied To Clipboard - Copy test"))
 
         page.PostBack("AddAuditLink", New Dictionary(Of String, String) From {{"hiddenPasswordField", page.Element("CopyClipboard2").GetAttribute("commandargument")}})
-        Assert.Equal(1, Audits("UserName Copied to Clipboard", id))
-        Assert.Equal(1, Audits("Password Copied to Clipboard", id))
+        Assert.Equal(1, Site.Audits("UserName Copied to Clipboard", id))
+        Assert.Equal(1, Site.Audits("Password Copied to Clipboard", id))
         Assert.Equal(1, Mails("Password Copied To Clipboard - Copy test"))
     End Sub
 

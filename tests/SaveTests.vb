@@ -138,25 +138,10 @@ Public Class SaveTests
         Dim policyID As Integer = CInt(Site.Scalar("INSERT INTO [PasswordStrengthPolicies] ([PolicyName], [MinimumLowerCaseCharacters], [MinimumUpperCaseCharacters], [MinimumNumericCharacters], " &
             "[MinimumSymbolCharacters], [PreferredPasswordLength], [RequiresUpperAndLowerCase], [CalculationWeightings], [PasswordStrengthCompliance], [ComplianceMandatory]) " &
             "VALUES ('Mandatory Strong', 1, 1, 1, 1, 12, 1, '50;15;15;20', 3, 1); SELECT SCOPE_IDENTITY()"))
-        Dim id As Integer = Site.AddPassword("Compliance test", "weak", "Strong#Pass2024", listID:=AddList(policyID))
+        Dim id As Integer = Site.AddPassword("Compliance test", "weak", "Strong#Pass2024", listID:=OpenTests.AddList(Site, "A", policyID:=policyID))
         Dim page As Browser = Save(id, New Dictionary(Of String, String) From {{"Password", "weakling"}, {"ConfirmPassword", "weakling"}})
         Assert.True(Alerted(page, "Mandatory Password Strength Compliance of 'Strong' has not met. Please use a stronger Password."), page.Html)
         Assert.Equal("Strong#Pass2024", Site.Scalar("SELECT [Password] FROM [Passwords] WHERE [PasswordID] = @p0", id))
     End Sub
-
-    ''' <summary>A copy of the sample list 1 (options, column settings, jdoe's access) with another strength policy.</summary>
-    Private Function AddList(policyID As Integer) As Integer
-        Const Options As String = "[PasswordFolderID], [TreePath], [SiteID], [PasswordGeneratorID], [CodePage], [PreventPasswordReuse], [PreventExpiryDateModification], [ResetExpiryDate], " &
-            "[PreventBadPasswordUse], [ProvideAccessReason], [ShowActiveDirectoryActions], [EnablePasswordResetSchedule], [PasswordResetSchedule], [AddDaysToExpiryDate], [HidePasswords], " &
-            "[PasswordResetEnabled], [PrivatePasswordList], [AllowExport], [ForcePasswordGenerator], [PreventPersonalGenerator], [PreventGeneratorChange], [GuestCanCreatePasswords]"
-        Const Columns As String = "[UserName_Settings], [Description_Settings], [AccountType_Settings], [URL_Settings], [Password_Settings], [PasswordStrength_Settings], [ExpiryDate_Settings], " &
-            "[Notes_Settings], [GenericField1_Settings], [GenericField2_Settings], [GenericField3_Settings], [GenericField4_Settings], [GenericField5_Settings], [GenericField6_Settings], " &
-            "[GenericField7_Settings], [GenericField8_Settings], [GenericField9_Settings], [GenericField10_Settings]"
-        Dim listID As Integer = CInt(Site.Scalar("INSERT INTO [PasswordLists] ([PasswordList], [PasswordStrengthPolicyID], " & Options & ") SELECT 'Policy list', @p0, " & Options &
-                                                 " FROM [PasswordLists] WHERE [PasswordListID] = 1; SELECT SCOPE_IDENTITY()", policyID))
-        Site.Execute("INSERT INTO [PasswordListColumnSettings] ([PasswordListID], " & Columns & ") SELECT @p0, " & Columns & " FROM [PasswordListColumnSettings] WHERE [PasswordListID] = 1", listID)
-        Site.Execute("INSERT INTO [PasswordListACL] ([PasswordListID], [UserID], [SecurityGroupID], [Permissions], [ModifyPermissions]) VALUES (@p0, 'jdoe', 1, 'A', 'True:True')", listID)
-        Return listID
-    End Function
 
 End Class

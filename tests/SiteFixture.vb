@@ -92,6 +92,11 @@ Public Class SiteFixture
                            "VALUES (@p0, @p1, @p2, '', @p3, '', @p4, '', ''); SELECT SCOPE_IDENTITY()", listID, title, userName, accountTypeID, password))
     End Function
 
+    ''' <summary>How many audit rows of this activity the password has.</summary>
+    Public Function Audits(activity As String, passwordID As Integer) As Integer
+        Return CInt(Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = @p0 AND [PasswordID] = @p1", activity, passwordID))
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not Starter.HasExited Then
             Process.Start("kill", "-TERM " & Starter.Id).WaitForExit()
