@@ -8,23 +8,13 @@ Namespace Telerik.Web.UI
     ''' the selected index is posted in a hidden field named by UniqueID.
     ''' </summary>
     Public Class RadMultiPage
-        Inherits WebControl
-        Implements IPostBackDataHandler
+        Inherits SelectedIndexControl
 
         Private Const Script As String =
             "function RadMultiPage_select(multiPageId, index) {" &
             " document.getElementById(multiPageId + '_state').value = index;" &
             " var views = document.getElementById(multiPageId).children, n = 0;" &
             " for (var i = 0; i < views.length; i++) if (views[i].hasAttribute('data-view')) views[i].style.display = (n++ == index) ? '' : 'none'; }"
-
-        Public Property SelectedIndex As Integer
-            Get
-                Return If(ViewState("SelectedIndex"), -1)
-            End Get
-            Set(value As Integer)
-                ViewState("SelectedIndex") = value
-            End Set
-        End Property
 
         ''' <summary>Position of a view among the page views, or -1.</summary>
         Friend Function IndexOf(view As RadPageView) As Integer
@@ -36,29 +26,9 @@ Namespace Telerik.Web.UI
             Page.ClientScript.RegisterClientScriptBlock(GetType(RadMultiPage), "select", Script, True)
         End Sub
 
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
-            End Get
-        End Property
-
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
-            writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")
-            writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID & "_state")
-            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
-            writer.AddAttribute(HtmlTextWriterAttribute.Value, SelectedIndex.ToString())
-            writer.RenderBeginTag(HtmlTextWriterTag.Input)
-            writer.RenderEndTag()
+            RenderStateField(writer)
             MyBase.RenderContents(writer)
-        End Sub
-
-        Public Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
-            Dim index As Integer
-            If Integer.TryParse(postCollection(postDataKey), index) Then SelectedIndex = index
-            Return False
-        End Function
-
-        Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
         End Sub
 
     End Class

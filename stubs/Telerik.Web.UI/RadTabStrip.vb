@@ -8,8 +8,7 @@ Namespace Telerik.Web.UI
     ''' posted in a hidden field named by UniqueID. Tab visibility and selection live in view state.
     ''' </summary>
     Public Class RadTabStrip
-        Inherits WebControl
-        Implements IPostBackDataHandler
+        Inherits SelectedIndexControl
 
         Private Const Script As String =
             "function RadTabStrip_select(stripId, multiPageId, index) {" &
@@ -27,15 +26,6 @@ Namespace Telerik.Web.UI
         Public Property ScrollChildren As Boolean
         Public Property ScrollButtonsPosition As TabStripScrollButtonsPosition
 
-        Public Property SelectedIndex As Integer
-            Get
-                Return If(ViewState("SelectedIndex"), -1)
-            End Get
-            Set(value As Integer)
-                ViewState("SelectedIndex") = value
-            End Set
-        End Property
-
         Public Function FindTabByText(text As String) As RadTab
             Return Tabs.Find(Function(t) t.Text = text)
         End Function
@@ -45,21 +35,10 @@ Namespace Telerik.Web.UI
             Page.ClientScript.RegisterClientScriptBlock(GetType(RadTabStrip), "select", Script, True)
         End Sub
 
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
-            End Get
-        End Property
-
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             Dim multiPage = If(MultiPageID = "", Nothing, NamingContainer.FindControl(MultiPageID))
             Dim multiPageClientId = If(multiPage Is Nothing, "", multiPage.ClientID)
-            writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")
-            writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID & "_state")
-            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
-            writer.AddAttribute(HtmlTextWriterAttribute.Value, SelectedIndex.ToString())
-            writer.RenderBeginTag(HtmlTextWriterTag.Input)
-            writer.RenderEndTag()
+            RenderStateField(writer)
             For i = 0 To Tabs.Count - 1
                 If Not Tabs(i).Visible Then Continue For
                 writer.AddAttribute(HtmlTextWriterAttribute.Href, "#")
@@ -83,15 +62,6 @@ Namespace Telerik.Web.UI
             For i = 0 To Math.Min(visible.Length, Tabs.Count) - 1
                 Tabs(i).Visible = visible(i)
             Next
-        End Sub
-
-        Public Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
-            Dim index As Integer
-            If Integer.TryParse(postCollection(postDataKey), index) Then SelectedIndex = index
-            Return False
-        End Function
-
-        Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
         End Sub
 
     End Class
