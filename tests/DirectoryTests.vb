@@ -13,7 +13,7 @@ Public Class DirectoryTests
 
     ''' <summary>Runs an OpenLDAP client (ldapsearch, ldapmodify) against the stand-in; returns its output.</summary>
     Private Function Ldap(tool As String, args As String, Optional input As String = "") As String
-        Dim info As New ProcessStartInfo(tool, "-x -LLL -H ldap://127.0.0.1:" & Site.LdapPort & " " & args) With {
+        Dim info As New ProcessStartInfo(tool, "-x -H ldap://127.0.0.1:" & Site.LdapPort & " " & args) With {
             .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True}
         Using p As Process = Process.Start(info)
             p.StandardInput.Write(input)
@@ -25,7 +25,7 @@ Public Class DirectoryTests
     End Function
 
     Private Function BjonesEntry() As String
-        Return Ldap("ldapsearch", "-b " & Bjones & " -s base lockoutTime userAccountControl")
+        Return Ldap("ldapsearch", "-LLL -b " & Bjones & " -s base lockoutTime userAccountControl")
     End Function
 
     ''' <summary>Saves the password unchanged with these action boxes ticked.</summary>
