@@ -11,10 +11,7 @@ Namespace Passwordstate
         Public Shared Function QueryAccountTypes(ByVal AccountTypeID As String, ByVal ResetCapableOnly As Boolean) As DataTable
             Dim sql As String = "SELECT [AccountTypeID], [AccountType], [ImageFileName] FROM [AccountTypes] WHERE 1 = 1"
             Dim args As New List(Of Object)
-            If AccountTypeID <> "" Then
-                sql &= " AND [AccountTypeID] = @AccountTypeID"
-                args.AddRange({"@AccountTypeID", ToID(AccountTypeID)})
-            End If
+            If AccountTypeID <> "" Then AddFilter(sql, args, "AccountTypeID", ToID(AccountTypeID))
             If ResetCapableOnly Then sql &= " AND [SupportsReset] = 1"
             Return QueryTable(sql & " ORDER BY [AccountType]", args.ToArray())
         End Function

@@ -50,6 +50,12 @@ Namespace Passwordstate
             End Using
         End Function
 
+        ''' <summary>Adds " AND [column] = @column" to a WHERE clause, with its value to the name/value pairs.</summary>
+        Friend Sub AddFilter(ByRef sql As String, parameters As List(Of Object), column As String, value As Object)
+            sql &= " AND [" & column & "] = @" & column
+            parameters.AddRange({"@" & column, value})
+        End Sub
+
         ''' <summary>Reads a value of the current user's session, or Nothing outside a web request.</summary>
         Friend Function SessionValue(name As String) As Object
             If HttpContext.Current Is Nothing OrElse HttpContext.Current.Session Is Nothing Then Return Nothing

@@ -31,21 +31,12 @@ Namespace Passwordstate
                                           Optional ByVal SQLInstanceName As String = "", Optional ByVal SiteID As String = "") As DataTable
             Dim sql As String = "SELECT * FROM [Hosts] WHERE 1 = 1"
             Dim args As New List(Of Object)
-            If HostID <> "" Then
-                sql &= " AND [HostID] = @HostID"
-                args.AddRange({"@HostID", ToID(HostID)})
-            End If
-            If SiteID <> "" Then
-                sql &= " AND [SiteID] = @SiteID"
-                args.AddRange({"@SiteID", ToID(SiteID)})
-            End If
+            If HostID <> "" Then AddFilter(sql, args, "HostID", ToID(HostID))
+            If SiteID <> "" Then AddFilter(sql, args, "SiteID", ToID(SiteID))
             Dim textFilters As String(,) = {{"HostName", HostName}, {"HostType", HostType}, {"OperatingSystem", OperatingSystem},
                                             {"RemoteConnectionType", RemoteConnectionType}, {"SQLInstanceName", SQLInstanceName}}
             For i As Integer = 0 To textFilters.GetLength(0) - 1
-                If textFilters(i, 1) <> "" Then
-                    sql &= " AND [" & textFilters(i, 0) & "] = @" & textFilters(i, 0)
-                    args.AddRange({"@" & textFilters(i, 0), textFilters(i, 1)})
-                End If
+                If textFilters(i, 1) <> "" Then AddFilter(sql, args, textFilters(i, 0), textFilters(i, 1))
             Next
             Return QueryTable(sql & " ORDER BY [HostName]", args.ToArray())
         End Function

@@ -95,10 +95,7 @@ Namespace Passwordstate
                                                ByVal FirstName As String, ByVal Surname As String)
             Dim sql As String = "DELETE FROM [PasswordACL] WHERE [PasswordID] = @PasswordID AND [ExpiresOnPasswordChange] = 1"
             Dim args As New List(Of Object) From {"@PasswordID", PasswordID}
-            If UserID <> "" Then
-                sql &= " AND [UserID] = @UserID"
-                args.AddRange({"@UserID", UserID})
-            End If
+            If UserID <> "" Then AddFilter(sql, args, "UserID", UserID)
             If Execute(sql, args.ToArray()) = 0 Then Return
             Dim whose As String = If(UserID = "", "all users", FirstName & " " & Surname & " (" & UserID & ")")
             Audit.AddAuditing("Password Access Removed", "Access of " & whose & " to the password '" & Title & "' (" & PasswordList & ") ended because the password was changed.",

@@ -11,14 +11,8 @@ Namespace Passwordstate
         Public Shared Function QueryPrivilegedAccount(ByVal PrivilegedAccountID As String, ByVal UserName As String, ByVal IncludePassword As Boolean) As DataTable
             Dim sql As String = "SELECT [PrivilegedAccountID], [Description], [UserName], [SiteID]" & If(IncludePassword, ", [Password]", "") & " FROM [PrivilegedAccounts] WHERE 1 = 1"
             Dim args As New List(Of Object)
-            If PrivilegedAccountID <> "" Then
-                sql &= " AND [PrivilegedAccountID] = @PrivilegedAccountID"
-                args.AddRange({"@PrivilegedAccountID", ToID(PrivilegedAccountID)})
-            End If
-            If UserName <> "" Then
-                sql &= " AND [UserName] = @UserName"
-                args.AddRange({"@UserName", UserName})
-            End If
+            If PrivilegedAccountID <> "" Then AddFilter(sql, args, "PrivilegedAccountID", ToID(PrivilegedAccountID))
+            If UserName <> "" Then AddFilter(sql, args, "UserName", UserName)
             Return QueryTable(sql, args.ToArray())
         End Function
 

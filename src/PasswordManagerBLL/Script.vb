@@ -20,10 +20,7 @@ Namespace Passwordstate
         Private Shared Function QueryScriptsOfType(ByVal ScriptType As String, ByVal ScriptID As String, ByVal EnabledOnly As Boolean, ByVal IncludeScriptText As Boolean, ByVal SortByName As Boolean) As DataTable
             Dim sql As String = "SELECT [ScriptID], [ScriptName], [ScriptDescription]" & If(IncludeScriptText, ", [Script]", "") & " FROM [Scripts] WHERE [ScriptType] = @ScriptType"
             Dim args As New List(Of Object) From {"@ScriptType", ScriptType}
-            If ScriptID <> "" Then
-                sql &= " AND [ScriptID] = @ScriptID"
-                args.AddRange({"@ScriptID", ToID(ScriptID)})
-            End If
+            If ScriptID <> "" Then AddFilter(sql, args, "ScriptID", ToID(ScriptID))
             If EnabledOnly Then sql &= " AND [Enabled] = 1"
             If SortByName Then sql &= " ORDER BY [ScriptName]"
             Return QueryTable(sql, args.ToArray())
