@@ -3,9 +3,10 @@ Namespace ASP
     ''' <summary>
     ''' Stand-in for the sign-in and password-list screens, which are not part of this program.
     ''' The site's HttpApplication, precompiled for /global.asax (bin/App_global.asax.compiled).
-    ''' When a session starts it puts in the session what those screens would: the signed-in user
-    ''' is the one the web.config appSetting "SignedInUserID" names, and the password is the one
-    ''' the first request's query string names (?PasswordID=…). Values are read from the database.
+    ''' It puts in the session what those screens would: when a session starts, the signed-in
+    ''' user's values (the user the web.config appSetting "SignedInUserID" names); on each GET whose
+    ''' query string names a password (?PasswordID=…), that password's and its list's values, as
+    ''' the list screen does each time the user opens one. Values are read from the database.
     ''' </summary>
     Public Class global_asax
         Inherits HttpApplication
@@ -24,14 +25,31 @@ Namespace ASP
                         New SqlClient.SqlParameter("@SiteID", Session("SiteID")))
                 CopyRow(conn, "SELECT [BadPasswordStrengthIndicator], [DefaultPasswordGenerator], [DelayPasswordResetTasks], [PassiveNode], [UseRegExMatchingBadPasswords], [PwnedCheck], [BrowserRSL], [ClientRSL], [RSLMatchingPasswords], [PasswordMaskingLength] FROM [SystemSettings]")
 
-                ' Without a PasswordID in the query string only the user's values are set.
-                Dim passwordID As Integer
-                If Integer.TryParse(Request.QueryString("PasswordID"), passwordID) Then
+            End Using
 
-                    CopyRow(conn, "SELECT [PasswordID], [PasswordListID] FROM [Passwords] WHERE [PasswordID] = @PasswordID",
-                            New SqlClient.SqlParameter("@PasswordID", passwordID))
+        End Sub
 
-                End If
+        ''' <summary>
+        ''' Runs once the request has its session. Postbacks, and requests without a PasswordID in
+        ''' the query string, change nothing.
+        ''' </summary>
+        Protected Sub Application_PostAcquireRequestState(ByVal sender As Object, ByVal e As EventArgs)
+
+            Dim passwordID As Integer
+            If Context.Session Is Nothing OrElse Request.HttpMethod <> "GET" OrElse Not Integer.TryParse(Request.QueryString("PasswordID"), passwordID) Then Return
+
+            ' The values of the password opened before go first: a list without an ACL row for the
+            ' user leaves no ModifyPermissions.
+            For Each key As String In {"PasswordID", "PasswordListID", "ModifyPermissions"}
+                Session.Remove(key)
+            Next
+
+            Using conn As New SqlClient.SqlConnection(ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+
+                conn.Open()
+
+                CopyRow(conn, "SELECT [PasswordID], [PasswordListID] FROM [Passwords] WHERE [PasswordID] = @PasswordID",
+                        New SqlClient.SqlParameter("@PasswordID", passwordID))
 
                 ' The list's values, when the password was found.
                 If Session("PasswordListID") IsNot Nothing Then
@@ -40,7 +58,7 @@ Namespace ASP
                             New SqlClient.SqlParameter("@PasswordListID", Session("PasswordListID")))
                     CopyRow(conn, "SELECT [ModifyPermissions] FROM [PasswordListACL] WHERE [PasswordListID] = @PasswordListID AND [UserID] = @UserID",
                             New SqlClient.SqlParameter("@PasswordListID", Session("PasswordListID")),
-                            New SqlClient.SqlParameter("@UserID", userID))
+                            New SqlClient.SqlParameter("@UserID", Session("UserID")))
 
                 End If
 

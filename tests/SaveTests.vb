@@ -80,8 +80,8 @@ Public Class SaveTests
         Dim page As Browser = New Browser(Site).Get("/passwords/shared/editpassword.aspx?PasswordID=" & id & "&NavFrom=PasswordsHome")
         page.PostBack("CancelButton")
         Assert.True(page.Says("CancelButtonClicked();"), page.Html)
-        ' The session no longer names the password, so opening the page again is refused.
-        page.Open(id)
+        ' The session no longer names the password, so the page, opened without one, is refused.
+        page.Get("/passwords/shared/editpassword.aspx")
         Assert.Contains("/error/insufficientpermissions2.aspx", page.Location)
     End Sub
 
