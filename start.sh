@@ -48,26 +48,30 @@ wait_for() {
 if [ "${NO_BUILD:-}" != 1 ]; then
     dotnet build src/App.vbproj -nologo -v q
     dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q
+    dotnet build stubs/RemoteSessionLauncher/RemoteSessionLauncher.vbproj -nologo -v q
 fi
 if [ ! -f node_modules/jquery/jquery.min.js ] || [ ! -f node_modules/clipboard/dist/clipboard.min.js ]; then
     npm ci --no-audit --no-fund >&2
 fi
 
 # The site folder: web/ (the preserve files go to bin/), the page's marker file, the build's
-# libraries, the browser libraries and blank images.
+# libraries, the remote session launcher stand-in, the browser libraries and blank images.
 rm -rf "$SITE_DIR/bin" "$SITE_DIR/compiled"
 cp -r web/. "$SITE_DIR/"
 mkdir -p "$SITE_DIR/bin" "$SITE_DIR/passwords/shared" "$SITE_DIR/App_JScript" "$SITE_DIR/images/LookupImages"
 mv "$SITE_DIR"/compiled/*.compiled "$SITE_DIR/bin/"
 rmdir "$SITE_DIR/compiled"
 cp src/bin/Debug/net48/*.dll src/bin/Debug/net48/*.pdb "$SITE_DIR/bin/"
+cp stubs/RemoteSessionLauncher/bin/Debug/net48/RemoteSessionLauncher.dll stubs/RemoteSessionLauncher/*.compiled "$SITE_DIR/bin/"
 cp src/ASP/editpassword.aspx "$SITE_DIR/passwords/shared/editpassword.aspx"
 sed -e "s|@ROOT@|$ROOT|g" -e "s|@RUN_DIR@|$RUN_DIR|g" -e "s|@SQL_PORT@|$SQL_PORT|g" web/web.config > "$SITE_DIR/web.config"
 cp node_modules/jquery/jquery.min.js "$SITE_DIR/App_JScript/jquery-1.9.1.min.js"
 cp node_modules/clipboard/dist/clipboard.min.js "$SITE_DIR/App_JScript/clipboard.min.js"
-# 1x1 transparent images for the names the page uses and the account types' images in the sample.
+# Placeholders for the names the page uses and the account types' images in the sample: the
+# icons (.png) 16x16 in one light colour, so their buttons can be seen and clicked; the spacer
+# (.gif) 1x1 transparent.
 gif=R0lGODlhAQABAIAAAAAAAP///yH5BAEAAAAALAAAAAABAAEAAAIBRAA7
-png=iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAQAAAC1HAwCAAAAC0lEQVR42mNkYAAAAAYAAjCB0C8AAAAASUVORK5CYII=
+png=iVBORw0KGgoAAAANSUhEUgAAABAAAAAQCAIAAACQkWg2AAAAFklEQVR42mO4++QdSYhhVMOohuGrAQAntK8fIPZdSQAAAABJRU5ErkJggg==
 for name in $(grep -ohE '/images/[A-Za-z0-9_.-]+\.(png|gif)' src/*.vb src/ASP/*.vb src/ASP/editpassword.aspx | sort -u) \
             $(grep -ohE "'[A-Za-z0-9_.-]+\.png'" db/sample.sql | tr -d "'" | sed 's|^|/images/LookupImages/|' | sort -u); do
     case $name in

@@ -91,6 +91,9 @@ Public Class PasswordFieldTests
         page.PostBack(imageButton:="SpellButton")
         Assert.True(page.Says("top.openMyRadWindow('/passwords/shared/spelloutpassword.aspx', 720, 230);"))
         Assert.Equal(viewed, Site.Audits("Password Viewed", id))
+        ' The window it opens, in the same session.
+        Assert.Equal("CAPITAL S, lower p, lower e, lower l, lower l, Hash, CAPITAL P, lower a, lower s, lower s, Two, Zero, Two, Four",
+                     page.Get("/passwords/shared/spelloutpassword.aspx").Element("SpeltOut").TextContent)
 
         ' A user whose passwords are masked (PasswordVisibility off): spelling out is a view.
         Site.Execute("UPDATE [Users] SET [PasswordVisibility] = 0 WHERE [UserID] = 'jdoe'")
@@ -132,6 +135,10 @@ Public Class PasswordFieldTests
         Assert.NotNull(page.Element("RemoteSessionButton"))
         page.PostBack(imageButton:="RemoteSessionButton")
         Assert.True(page.Says("RemoteSessionToHost('linux01');"))
+        ' The launcher it opens, in the same session.
+        page.Get("/remotesession/launch.aspx?HostName=linux01&AccountType=Linux")
+        Assert.Equal("linux01", page.Element("HostName").TextContent)
+        Assert.Equal("deploy", page.Element("UserName").TextContent)
     End Sub
 
     <Fact>
