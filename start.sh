@@ -55,7 +55,7 @@ if [ ! -f node_modules/jquery/jquery.min.js ] || [ ! -f node_modules/clipboard/d
 fi
 
 # The site folder: web/ (the preserve files go to bin/), the page's marker file, the build's
-# libraries, the remote session launcher stand-in, the browser libraries and blank images.
+# libraries, the remote session launcher stand-in, the browser libraries and placeholder images.
 rm -rf "$SITE_DIR/bin" "$SITE_DIR/compiled"
 cp -r web/. "$SITE_DIR/"
 mkdir -p "$SITE_DIR/bin" "$SITE_DIR/passwords/shared" "$SITE_DIR/App_JScript" "$SITE_DIR/images/LookupImages"

@@ -2,7 +2,7 @@
 ' /remotesession/launch.aspx (precompiled through bin/remotesession_launch.aspx.compiled). The real
 ' one opens a remote desktop or shell session on another machine, which is not rebuilt here: this
 ' page only shows what it would connect with, from the RSL_ values that RemoteSessionButton_Click
-' puts in the session.
+' puts in the session (the record is read from the session's password list).
 
 Namespace ASP
 
@@ -11,19 +11,9 @@ Namespace ASP
         Implements System.Web.SessionState.IRequiresSessionState
 
         Protected Overrides Sub Render(ByVal writer As HtmlTextWriter)
-            Dim hostName As String = "", userName As String = ""
-            Using conn As New SqlConnection(ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString),
-                  cmd As New SqlCommand("SELECT (SELECT [HostName] FROM [Hosts] WHERE [HostID] = @HostID), (SELECT [UserName] FROM [Passwords] WHERE [PasswordID] = @PasswordID)", conn)
-                cmd.Parameters.AddWithValue("@HostID", Session("RSL_HostID"))
-                cmd.Parameters.AddWithValue("@PasswordID", Session("RSL_PasswordID"))
-                conn.Open()
-                Using dr As SqlDataReader = cmd.ExecuteReader()
-                    If dr.Read() Then
-                        If Not dr.IsDBNull(0) Then hostName = dr.GetString(0)
-                        If Not dr.IsDBNull(1) Then userName = dr.GetString(1)
-                    End If
-                End Using
-            End Using
+            Dim hostName As String = Passwordstate.Host.GetHostName(Session("RSL_HostID"))
+            Dim record As DataTable = Passwordstate.Password.QueryPassword({Session("PasswordListID"), Session("RSL_PasswordID")})
+            Dim userName As String = If(record.Rows.Count = 0, "", record.Rows(0)("UserName").ToString())
             writer.Write("<!DOCTYPE html>" & vbCrLf & "<html><head><title>Remote Session</title></head><body>")
             writer.Write("<p>Remote session launcher stand-in: no session is opened.</p><dl>")
             writer.Write("<dt>Host</dt><dd id=""HostName"">" & HttpUtility.HtmlEncode(hostName) & "</dd>")
