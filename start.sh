@@ -91,8 +91,15 @@ wait_for "The SQL Server stand-in" $! grep -q "listening on" "$RUN_DIR/sqlserver
 
 stubs/ldap/start.sh "$LDAP_PORT" "$RUN_DIR/ldap" > "$RUN_DIR/ldap.log" 2>&1
 
+# Mono's directory client (under System.DirectoryServices) reads replies in a thread of its own,
+# which can meet its connection just closed by the page and throw there; by default that ends the
+# whole server. The server runs from a copy whose .config keeps such an exception to its thread.
 rm -f "$RUN_DIR/fastcgi.sock"
-MONO_IOMAP=all TMPDIR="$RUN_DIR/tmp" fastcgi-mono-server4 /applications=/:"$SITE_DIR" \
+mkdir -p "$RUN_DIR/fastcgi"
+cp /usr/lib/mono/4.5/fastcgi-mono-server4.exe "$RUN_DIR/fastcgi/"
+sed 's|</configuration>|<runtime><legacyUnhandledExceptionPolicy enabled="1"/></runtime></configuration>|' \
+    /usr/lib/mono/4.5/fastcgi-mono-server4.exe.config > "$RUN_DIR/fastcgi/fastcgi-mono-server4.exe.config"
+MONO_IOMAP=all TMPDIR="$RUN_DIR/tmp" mono "$RUN_DIR/fastcgi/fastcgi-mono-server4.exe" /applications=/:"$SITE_DIR" \
     /socket=unix /filename="$RUN_DIR/fastcgi.sock" > "$RUN_DIR/fastcgi.log" 2>&1 &
 pids+=($!)
 wait_for fastcgi-mono-server4 $! test -S "$RUN_DIR/fastcgi.sock"
