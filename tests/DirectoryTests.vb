@@ -52,7 +52,7 @@ Public Class DirectoryTests
         Assert.True(page.Says("SaveButtonClicked('Password successfully Saved.', '');"), page.Html)
         Assert.Contains("lockoutTime: 0" & vbLf, BjonesEntry())
         Assert.Contains("userAccountControl: 2" & vbLf, BjonesEntry())
-        Assert.Equal(1, CInt(Site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = 'Password Reset Successful' AND [PasswordID] = @p0", id)))
+        Assert.Equal(1, Site.Audits("Password Reset Successful", id))
 
         SaveWithActions(id, "EnableAccountCheckbox")
         Assert.Contains("userAccountControl: 512" & vbLf, BjonesEntry())
@@ -65,7 +65,7 @@ Public Class DirectoryTests
             {"Password", "Winter#2025"}, {"ConfirmPassword", "Winter#2025"}, {"DisableAccountCheckbox", "on"}}, button:="SaveButton2")
         Assert.True(page.Says("SaveButtonClicked('Password successfully Saved.', 'Password Reset Tasks Have Been Queued');"), page.Html)
         Assert.Contains("userAccountControl: 2" & vbLf, BjonesEntry())
-        Assert.Equal(1, CInt(Site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = 'Password Reset Successful' AND [PasswordID] = @p0", id)))
+        Assert.Equal(1, Site.Audits("Password Reset Successful", id))
 
         SaveWithActions(id, "EnableAccountCheckbox")
         Assert.Contains("userAccountControl: 512" & vbLf, BjonesEntry())
@@ -79,7 +79,7 @@ Public Class DirectoryTests
         Dim id As Integer = AddBjonesPassword("Directory failure test", accountID)
 
         SaveWithActions(id, "DisableAccountCheckbox")
-        Assert.Equal(1, CInt(Site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = 'Password Reset Failed' AND [PasswordID] = @p0", id)))
+        Assert.Equal(1, Site.Audits("Password Reset Failed", id))
         Assert.Contains("userAccountControl: 512" & vbLf, BjonesEntry())
     End Sub
 

@@ -46,7 +46,7 @@ Public Class SaveTests
         Assert.Equal("login-user", saved("WebUser_ID"))
         Assert.Equal(30, CInt(saved("AddDaysToExpiryDate")))
         Assert.Equal("Save#Pass2024", Site.Scalar("SELECT [Password] FROM [PasswordHistory] WHERE [PasswordID] = @p0", id))
-        Assert.Equal(1, CInt(Site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = 'Password Updated' AND [PasswordID] = @p0", id)))
+        Assert.Equal(1, Site.Audits("Password Updated", id))
         Assert.Contains(IO.Directory.GetFiles(IO.Path.Combine(Site.RunDir, "mail"), "*.eml"), Function(f) IO.File.ReadAllText(f).Contains("Save test renamed"))
     End Sub
 
@@ -111,7 +111,7 @@ Public Class SaveTests
         Dim domainID As Integer = AddDomainPassword("Domain alert test", "bjones", "Winter#2024")
         Assert.True(Alerted(Save(domainID, noHost), "You must select an appropriate Active Directory Domain before proceeding."))
         Assert.True(Alerted(Save(domainID, New Dictionary(Of String, String) From {{"PrivilegedAccounts", "0"}}), "You must select an appropriate Privileged Account Credential when resetting Active Directory accounts."))
-        Assert.Equal(0, CInt(Site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE [ActivityType] = 'Password Updated' AND [PasswordID] = @p0", domainID)))
+        Assert.Equal(0, Site.Audits("Password Updated", domainID))
     End Sub
 
     <Fact>
