@@ -307,9 +307,9 @@ Partial Class passwords_Shared_editpassword
 
     Private Function sanitizeScripts(ByVal htmlContent As String) As String
 
-        ' A match runs from "<script" to the second '>' after it. For "<script>alert(1)</script>",
-        ' [^>]* takes "alert(1)</script", so the whole element is removed.
-        Dim x As Regex = New Regex("<script[^>]*>[^>]*>")
+        ' A match runs, ignoring case, from "<script" through the closing "</script>" tag, or to
+        ' the end of the content when no closing tag follows, so the whole element is removed.
+        Dim x As Regex = New Regex("<script[^>]*>.*?(</script[^>]*>|$)", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
 
         Dim cleanOutput As String = x.Replace(htmlContent, "")
 
