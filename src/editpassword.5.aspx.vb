@@ -292,11 +292,10 @@ Partial Class passwords_Shared_editpassword
                                 Session("CheckInAt") = dr("CheckInAt").ToString()
                                 Session("CheckOutUserID") = dr("CheckOutUserID").ToString()
                                 Session("CheckOutUserName") = dr("CheckOutUserName").ToString()
-                                ' The False argument lets the rest of this loop run, so the form
-                                ' keeps filling after the redirect is issued. The checkedout page
-                                ' receives the holder details through the three session values set
-                                ' just above.
-                                Response.Redirect("/passwords/shared/checkedout.aspx", False)
+                                ' The True argument ends the response once the redirect is issued.
+                                ' The checkedout page receives the holder details through the three
+                                ' session values set just above.
+                                Response.Redirect("/passwords/shared/checkedout.aspx", True)
                             End If
                         Else
                             If dr("CheckInAt").ToString() = "" And dr("CheckOutUserID").ToString() = Session("UserID") Then
@@ -307,18 +306,18 @@ Partial Class passwords_Shared_editpassword
                                 Session("CheckOutUserID") = dr("CheckOutUserID").ToString()
                                 Session("CheckOutUserName") = dr("CheckOutUserName").ToString()
 
-                                Response.Redirect("/passwords/shared/checkedout.aspx", False)
+                                Response.Redirect("/passwords/shared/checkedout.aspx", True)
 
                             Else
                                 ' password needs to be checked out 
                                 If Session("PassiveNode") = False Then
                                     If dr("Deleted") = "True" Then
-                                        ' Deleted records go to the recycle checkout page. This is
-                                        ' the only redirect here passing True, so it ends the
-                                        ' response instead of letting the method run on.
+                                        ' Deleted records go to the recycle checkout page. Passing
+                                        ' True ends the response instead of letting the method run
+                                        ' on.
                                         Response.Redirect("/passwords/shared/checkoutrecycle.aspx", True)
                                     Else
-                                        Response.Redirect("/passwords/shared/checkout.aspx?" & (System.Web.HttpContext.Current.Request.QueryString.ToString()), False) ' needed to redirect this way because of querystrings containing PasswordListID value when clicked from Discovery page
+                                        Response.Redirect("/passwords/shared/checkout.aspx?" & (System.Web.HttpContext.Current.Request.QueryString.ToString()), True) ' needed to redirect this way because of querystrings containing PasswordListID value when clicked from Discovery page
                                     End If
                                 End If
                             End If
@@ -603,6 +602,8 @@ Partial Class passwords_Shared_editpassword
 
                 Next
             End If
+        Catch ex As System.Threading.ThreadAbortException
+            Throw
         Catch ex As Exception
             ' No redirect happens from here, so the page renders with whatever controls were
             ' filled before the failure.
