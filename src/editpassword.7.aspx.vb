@@ -247,8 +247,8 @@ Partial Public Class passwords_Shared_editpassword
                     End If
 
                     ' This runs after the password check above and sets PasswordStrengthDiv and
-                    ' PasswordComplianceStrengthDiv in both branches. For these two divs the
-                    ' strength flag therefore decides, whatever the password flag said. The status
+                    ' PasswordComplianceStrengthDiv in both branches. These two divs are shown only
+                    ' when both the strength flag and the password flag are set. The status
                     ' caption changes with it. PasswordStrengthVisible again holds the flag as
                     ' text, "False" or "True".
                     If CBool(arrPasswordStrength(0)) = False Then
@@ -257,8 +257,8 @@ Partial Public Class passwords_Shared_editpassword
                         PasswordStrengthVisible.Text = False
                         StrengthStatus.Text = "Status:&nbsp;"
                     Else
-                        PasswordStrengthDiv.Visible = CBool(True)
-                        PasswordComplianceStrengthDiv.Visible = CBool(True)
+                        PasswordStrengthDiv.Visible = CBool(arrPassword(0))
+                        PasswordComplianceStrengthDiv.Visible = CBool(arrPassword(0))
                         PasswordStrengthVisible.Text = True
                         StrengthStatus.Text = "Strength Status:&nbsp;"
                     End If
@@ -288,9 +288,11 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField1Label.Text = "Generic Field 1"
                         Else
                             ' The label text from settings is HTML-encoded before display, so
-                            ' markup characters in a label appear as typed.
+                            ' markup characters in a label appear as typed. The message box shows the
+                            ' validator message as plain text, from a string written into a script, so
+                            ' only "</" is broken up there, which would otherwise close that script.
                             GenericField1Label.Text = HttpUtility.HtmlEncode(arrGenericField1(2))
-                            GenericField1_RequiredFieldValidator.ErrorMessage = arrGenericField1(2) & " is a required field"
+                            GenericField1_RequiredFieldValidator.ErrorMessage = arrGenericField1(2).Replace("</", "<\/") & " is a required field"
                         End If
 
                         GenericField1Div.Visible = CBool(True)
@@ -431,7 +433,7 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField2Label.Text = "Generic Field 2"
                         Else
                             GenericField2Label.Text = HttpUtility.HtmlEncode(arrGenericField2(2))
-                            GenericField2_RequiredFieldValidator.ErrorMessage = arrGenericField2(2) & " is a required field"
+                            GenericField2_RequiredFieldValidator.ErrorMessage = arrGenericField2(2).Replace("</", "<\/") & " is a required field"
                         End If
 
                         GenericField2Div.Visible = CBool(True)
@@ -556,7 +558,7 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField3Label.Text = "Generic Field 3"
                         Else
                             GenericField3Label.Text = HttpUtility.HtmlEncode(arrGenericField3(2))
-                            GenericField3_RequiredFieldValidator.ErrorMessage = arrGenericField3(2) & " is a required field"
+                            GenericField3_RequiredFieldValidator.ErrorMessage = arrGenericField3(2).Replace("</", "<\/") & " is a required field"
                         End If
 
                         GenericField3Div.Visible = CBool(True)
@@ -677,7 +679,7 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField4Label.Text = "Generic Field 4"
                         Else
                             GenericField4Label.Text = HttpUtility.HtmlEncode(arrGenericField4(2))
-                            GenericField4_RequiredFieldValidator.ErrorMessage = arrGenericField4(2) & " is a required field"
+                            GenericField4_RequiredFieldValidator.ErrorMessage = arrGenericField4(2).Replace("</", "<\/") & " is a required field"
                         End If
 
                         GenericField4Div.Visible = CBool(True)
@@ -797,7 +799,7 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField5Label.Text = "Generic Field 5"
                         Else
                             GenericField5Label.Text = HttpUtility.HtmlEncode(arrGenericField5(2))
-                            GenericField5_RequiredFieldValidator.ErrorMessage = arrGenericField5(2) & " is a required field"
+                            GenericField5_RequiredFieldValidator.ErrorMessage = arrGenericField5(2).Replace("</", "<\/") & " is a required field"
                         End If
 
                         GenericField5Div.Visible = CBool(True)
@@ -917,7 +919,7 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField6Label.Text = "Generic Field 6"
                         Else
                             GenericField6Label.Text = HttpUtility.HtmlEncode(arrGenericField6(2))
-                            GenericField6_RequiredFieldValidator.ErrorMessage = arrGenericField6(2) & " is a required field"
+                            GenericField6_RequiredFieldValidator.ErrorMessage = arrGenericField6(2).Replace("</", "<\/") & " is a required field"
                         End If
 
                         GenericField6Div.Visible = CBool(True)
@@ -1037,7 +1039,7 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField7Label.Text = "Generic Field 7"
                         Else
                             GenericField7Label.Text = HttpUtility.HtmlEncode(arrGenericField7(2))
-                            GenericField7_RequiredFieldValidator.ErrorMessage = arrGenericField7(2) & " is a required field"
+                            GenericField7_RequiredFieldValidator.ErrorMessage = arrGenericField7(2).Replace("</", "<\/") & " is a required field"
                         End If
 
                         GenericField7Div.Visible = CBool(True)
@@ -1157,7 +1159,7 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField8Label.Text = "Generic Field 8"
                         Else
                             GenericField8Label.Text = HttpUtility.HtmlEncode(arrGenericField8(2))
-                            GenericField8_RequiredFieldValidator.ErrorMessage = arrGenericField8(2) & " is a required field"
+                            GenericField8_RequiredFieldValidator.ErrorMessage = arrGenericField8(2).Replace("</", "<\/") & " is a required field"
                         End If
 
                         GenericField8Div.Visible = CBool(True)
@@ -1277,7 +1279,7 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField9Label.Text = "Generic Field 9"
                         Else
                             GenericField9Label.Text = HttpUtility.HtmlEncode(arrGenericField9(2))
-                            GenericField9_RequiredFieldValidator.ErrorMessage = arrGenericField9(2) & " is a required field"
+                            GenericField9_RequiredFieldValidator.ErrorMessage = arrGenericField9(2).Replace("</", "<\/") & " is a required field"
                         End If
 
                         GenericField9Div.Visible = CBool(True)
@@ -1397,7 +1399,7 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField10Label.Text = "Generic Field 10"
                         Else
                             GenericField10Label.Text = HttpUtility.HtmlEncode(arrGenericField10(2))
-                            GenericField10_RequiredFieldValidator.ErrorMessage = arrGenericField10(2) & " is a required field"
+                            GenericField10_RequiredFieldValidator.ErrorMessage = arrGenericField10(2).Replace("</", "<\/") & " is a required field"
                         End If
 
                         GenericField10Div.Visible = CBool(True)
