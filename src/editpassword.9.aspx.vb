@@ -354,7 +354,9 @@ Partial Class passwords_Shared_editpassword
                 Dim rowsAffected As Integer = 0
                 Dim db_linkid As OleDb.OleDbConnection = New OleDb.OleDbConnection("Provider=SQLNCLI11;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
                 Dim cmd_linkid As OleDb.OleDbCommand = New OleDb.OleDbCommand(sql_linkid, db_linkid)
+                Dim dr_linkid As OleDb.OleDbDataReader = Nothing
 
+                Try
                 db_linkid.Open()
 
                 sql_linkid = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
@@ -373,7 +375,7 @@ Partial Class passwords_Shared_editpassword
                 cmd_linkid.Parameters.AddWithValue("LinkID", LinkID.Text)
                 cmd_linkid.Parameters.AddWithValue("PasswordID", Session("PasswordID"))
 
-                Dim dr_linkid As OleDb.OleDbDataReader = cmd_linkid.ExecuteReader
+                dr_linkid = cmd_linkid.ExecuteReader
 
                 If dr_linkid.HasRows Then
 
@@ -403,9 +405,11 @@ Partial Class passwords_Shared_editpassword
 
                 End If
 
-                dr_linkid.Dispose()
-                cmd_linkid.Dispose()
-                db_linkid.Dispose()
+                Finally
+                    If dr_linkid IsNot Nothing Then dr_linkid.Dispose()
+                    cmd_linkid.Dispose()
+                    db_linkid.Dispose()
+                End Try
 
             Else
 
