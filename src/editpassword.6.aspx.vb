@@ -83,7 +83,7 @@ Partial Public Class passwords_Shared_editpassword
                 ' NodeImage stays as it was.
                 If strAccountTypeID = dr("AccountTypeID").ToString Then
                     rcbCombo.Selected = True
-                    ImageComboBox.Width = CInt("392")
+                    ImageComboBox.Width = 392
                     NodeImage.ImageUrl = rcbCombo.ImageUrl
                     NodeImage.Visible = True
                 End If

@@ -239,11 +239,11 @@ Partial Public Class passwords_Shared_editpassword
                     ' StrengthStatusDiv, line1 and line2 are only touched here, so the strength
                     ' flag below cannot bring them back.
                     If CBool(arrPassword(0)) = False Then
-                        PasswordStrengthDiv.Visible = CBool(False)
-                        PasswordComplianceStrengthDiv.Visible = CBool(False)
-                        StrengthStatusDiv.Visible = CBool(False)
-                        line1.Visible = CBool(False)
-                        line2.Visible = CBool(False)
+                        PasswordStrengthDiv.Visible = False
+                        PasswordComplianceStrengthDiv.Visible = False
+                        StrengthStatusDiv.Visible = False
+                        line1.Visible = False
+                        line2.Visible = False
                     End If
 
                     ' This runs after the password check above and sets PasswordStrengthDiv and
@@ -252,8 +252,8 @@ Partial Public Class passwords_Shared_editpassword
                     ' caption changes with it. PasswordStrengthVisible again holds the flag as
                     ' text, "False" or "True".
                     If CBool(arrPasswordStrength(0)) = False Then
-                        PasswordStrengthDiv.Visible = CBool(False)
-                        PasswordComplianceStrengthDiv.Visible = CBool(False)
+                        PasswordStrengthDiv.Visible = False
+                        PasswordComplianceStrengthDiv.Visible = False
                         PasswordStrengthVisible.Text = False
                         StrengthStatus.Text = "Status:&nbsp;"
                     Else
@@ -295,7 +295,7 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField1_RequiredFieldValidator.ErrorMessage = arrGenericField1(2).Replace("</", "<\/") & " is a required field"
                         End If
 
-                        GenericField1Div.Visible = CBool(True)
+                        GenericField1Div.Visible = True
                         GenericField1_Required.Visible = CBool(arrGenericField1(1))
                         ' The required marker and the validator take the same flag, so what the
                         ' form marks as required is exactly what gets checked.
@@ -309,36 +309,36 @@ Partial Public Class passwords_Shared_editpassword
                         Select Case GenericField1FieldType.Text
 
                             Case "1"
-                                GenericField1TextDiv.Visible = CBool(True)
-                                GenericField1FreeTextDiv.Visible = CBool(False)
-                                GenericField1PasswordDiv.Visible = CBool(False)
-                                GenericField1SelectDiv.Visible = CBool(False)
-                                GenericField1RadioDiv.Visible = CBool(False)
-                                GenericField1DateDiv.Visible = CBool(False)
+                                GenericField1TextDiv.Visible = True
+                                GenericField1FreeTextDiv.Visible = False
+                                GenericField1PasswordDiv.Visible = False
+                                GenericField1SelectDiv.Visible = False
+                                GenericField1RadioDiv.Visible = False
+                                GenericField1DateDiv.Visible = False
                                 GenericField1_RequiredFieldValidator.ControlToValidate = "GenericField1"
                             Case "2"
-                                GenericField1TextDiv.Visible = CBool(False)
-                                GenericField1FreeTextDiv.Visible = CBool(True)
-                                GenericField1PasswordDiv.Visible = CBool(False)
-                                GenericField1SelectDiv.Visible = CBool(False)
-                                GenericField1RadioDiv.Visible = CBool(False)
-                                GenericField1DateDiv.Visible = CBool(False)
+                                GenericField1TextDiv.Visible = False
+                                GenericField1FreeTextDiv.Visible = True
+                                GenericField1PasswordDiv.Visible = False
+                                GenericField1SelectDiv.Visible = False
+                                GenericField1RadioDiv.Visible = False
+                                GenericField1DateDiv.Visible = False
                                 GenericField1_RequiredFieldValidator.ControlToValidate = "GenericField1FreeText"
                             Case "3"
-                                GenericField1TextDiv.Visible = CBool(False)
-                                GenericField1FreeTextDiv.Visible = CBool(False)
-                                GenericField1PasswordDiv.Visible = CBool(True)
-                                GenericField1SelectDiv.Visible = CBool(False)
-                                GenericField1RadioDiv.Visible = CBool(False)
-                                GenericField1DateDiv.Visible = CBool(False)
+                                GenericField1TextDiv.Visible = False
+                                GenericField1FreeTextDiv.Visible = False
+                                GenericField1PasswordDiv.Visible = True
+                                GenericField1SelectDiv.Visible = False
+                                GenericField1RadioDiv.Visible = False
+                                GenericField1DateDiv.Visible = False
                                 GenericField1_RequiredFieldValidator.ControlToValidate = "GenericField1Password"
                             Case "4"
-                                GenericField1TextDiv.Visible = CBool(False)
-                                GenericField1FreeTextDiv.Visible = CBool(False)
-                                GenericField1PasswordDiv.Visible = CBool(False)
-                                GenericField1SelectDiv.Visible = CBool(True)
-                                GenericField1RadioDiv.Visible = CBool(False)
-                                GenericField1DateDiv.Visible = CBool(False)
+                                GenericField1TextDiv.Visible = False
+                                GenericField1FreeTextDiv.Visible = False
+                                GenericField1PasswordDiv.Visible = False
+                                GenericField1SelectDiv.Visible = True
+                                GenericField1RadioDiv.Visible = False
+                                GenericField1DateDiv.Visible = False
 
                                 ' Choices come from position 6 and are split on commas with no
                                 ' trimming. "Red, Green" gives "Red" and " Green", with the
@@ -364,12 +364,12 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField1_RequiredFieldValidator.ControlToValidate = "GenericField1Select"
 
                             Case "5"
-                                GenericField1TextDiv.Visible = CBool(False)
-                                GenericField1FreeTextDiv.Visible = CBool(False)
-                                GenericField1PasswordDiv.Visible = CBool(False)
-                                GenericField1SelectDiv.Visible = CBool(False)
-                                GenericField1RadioDiv.Visible = CBool(True)
-                                GenericField1DateDiv.Visible = CBool(False)
+                                GenericField1TextDiv.Visible = False
+                                GenericField1FreeTextDiv.Visible = False
+                                GenericField1PasswordDiv.Visible = False
+                                GenericField1SelectDiv.Visible = False
+                                GenericField1RadioDiv.Visible = True
+                                GenericField1DateDiv.Visible = False
 
                                 Dim SplitArray() As String = arrGenericField1(6).Split(",")
                                 Dim itemCount1 As Integer = 0
@@ -396,31 +396,31 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField1_RequiredFieldValidator.ControlToValidate = "GenericField1Radio"
 
                             Case "6"
-                                GenericField1TextDiv.Visible = CBool(False)
-                                GenericField1FreeTextDiv.Visible = CBool(False)
-                                GenericField1PasswordDiv.Visible = CBool(False)
-                                GenericField1SelectDiv.Visible = CBool(False)
-                                GenericField1RadioDiv.Visible = CBool(False)
-                                GenericField1DateDiv.Visible = CBool(True)
+                                GenericField1TextDiv.Visible = False
+                                GenericField1FreeTextDiv.Visible = False
+                                GenericField1PasswordDiv.Visible = False
+                                GenericField1SelectDiv.Visible = False
+                                GenericField1RadioDiv.Visible = False
+                                GenericField1DateDiv.Visible = True
                                 GenericField1_RequiredFieldValidator.ControlToValidate = "GenericField1Date"
 
                             ' Type "7" renders the same as type "1": the plain text box, validated
                             ' as GenericField1.
                             Case "7"
-                                GenericField1TextDiv.Visible = CBool(True)
-                                GenericField1FreeTextDiv.Visible = CBool(False)
-                                GenericField1PasswordDiv.Visible = CBool(False)
-                                GenericField1SelectDiv.Visible = CBool(False)
-                                GenericField1RadioDiv.Visible = CBool(False)
-                                GenericField1DateDiv.Visible = CBool(False)
+                                GenericField1TextDiv.Visible = True
+                                GenericField1FreeTextDiv.Visible = False
+                                GenericField1PasswordDiv.Visible = False
+                                GenericField1SelectDiv.Visible = False
+                                GenericField1RadioDiv.Visible = False
+                                GenericField1DateDiv.Visible = False
                                 GenericField1_RequiredFieldValidator.ControlToValidate = "GenericField1"
 
                         End Select
 
                     Else
-                        GenericField1Div.Visible = CBool(False)
-                        GenericField1_Required.Visible = CBool(False)
-                        GenericField1_RequiredFieldValidator.Enabled = CBool(False)
+                        GenericField1Div.Visible = False
+                        GenericField1_Required.Visible = False
+                        GenericField1_RequiredFieldValidator.Enabled = False
                     End If
 
                     ' Field 2 follows the same rules as field 1. It is built only when its visible
@@ -436,7 +436,7 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField2_RequiredFieldValidator.ErrorMessage = arrGenericField2(2).Replace("</", "<\/") & " is a required field"
                         End If
 
-                        GenericField2Div.Visible = CBool(True)
+                        GenericField2Div.Visible = True
                         GenericField2_Required.Visible = CBool(arrGenericField2(1))
                         GenericField2_RequiredFieldValidator.Enabled = CBool(arrGenericField2(1))
 
@@ -445,36 +445,36 @@ Partial Public Class passwords_Shared_editpassword
                         Select Case GenericField2FieldType.Text
 
                             Case "1"
-                                GenericField2TextDiv.Visible = CBool(True)
-                                GenericField2FreeTextDiv.Visible = CBool(False)
-                                GenericField2PasswordDiv.Visible = CBool(False)
-                                GenericField2SelectDiv.Visible = CBool(False)
-                                GenericField2RadioDiv.Visible = CBool(False)
-                                GenericField2DateDiv.Visible = CBool(False)
+                                GenericField2TextDiv.Visible = True
+                                GenericField2FreeTextDiv.Visible = False
+                                GenericField2PasswordDiv.Visible = False
+                                GenericField2SelectDiv.Visible = False
+                                GenericField2RadioDiv.Visible = False
+                                GenericField2DateDiv.Visible = False
                                 GenericField2_RequiredFieldValidator.ControlToValidate = "GenericField2"
                             Case "2"
-                                GenericField2TextDiv.Visible = CBool(False)
-                                GenericField2FreeTextDiv.Visible = CBool(True)
-                                GenericField2PasswordDiv.Visible = CBool(False)
-                                GenericField2SelectDiv.Visible = CBool(False)
-                                GenericField2RadioDiv.Visible = CBool(False)
-                                GenericField2DateDiv.Visible = CBool(False)
+                                GenericField2TextDiv.Visible = False
+                                GenericField2FreeTextDiv.Visible = True
+                                GenericField2PasswordDiv.Visible = False
+                                GenericField2SelectDiv.Visible = False
+                                GenericField2RadioDiv.Visible = False
+                                GenericField2DateDiv.Visible = False
                                 GenericField2_RequiredFieldValidator.ControlToValidate = "GenericField2FreeText"
                             Case "3"
-                                GenericField2TextDiv.Visible = CBool(False)
-                                GenericField2FreeTextDiv.Visible = CBool(False)
-                                GenericField2PasswordDiv.Visible = CBool(True)
-                                GenericField2SelectDiv.Visible = CBool(False)
-                                GenericField2RadioDiv.Visible = CBool(False)
-                                GenericField2DateDiv.Visible = CBool(False)
+                                GenericField2TextDiv.Visible = False
+                                GenericField2FreeTextDiv.Visible = False
+                                GenericField2PasswordDiv.Visible = True
+                                GenericField2SelectDiv.Visible = False
+                                GenericField2RadioDiv.Visible = False
+                                GenericField2DateDiv.Visible = False
                                 GenericField2_RequiredFieldValidator.ControlToValidate = "GenericField2Password"
                             Case "4"
-                                GenericField2TextDiv.Visible = CBool(False)
-                                GenericField2FreeTextDiv.Visible = CBool(False)
-                                GenericField2PasswordDiv.Visible = CBool(False)
-                                GenericField2SelectDiv.Visible = CBool(True)
-                                GenericField2RadioDiv.Visible = CBool(False)
-                                GenericField2DateDiv.Visible = CBool(False)
+                                GenericField2TextDiv.Visible = False
+                                GenericField2FreeTextDiv.Visible = False
+                                GenericField2PasswordDiv.Visible = False
+                                GenericField2SelectDiv.Visible = True
+                                GenericField2RadioDiv.Visible = False
+                                GenericField2DateDiv.Visible = False
 
                                 ' Position 6 is split on commas without trimming; an empty string
                                 ' gives a single empty choice.
@@ -494,12 +494,12 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField2_RequiredFieldValidator.ControlToValidate = "GenericField2Select"
 
                             Case "5"
-                                GenericField2TextDiv.Visible = CBool(False)
-                                GenericField2FreeTextDiv.Visible = CBool(False)
-                                GenericField2PasswordDiv.Visible = CBool(False)
-                                GenericField2SelectDiv.Visible = CBool(False)
-                                GenericField2RadioDiv.Visible = CBool(True)
-                                GenericField2DateDiv.Visible = CBool(False)
+                                GenericField2TextDiv.Visible = False
+                                GenericField2FreeTextDiv.Visible = False
+                                GenericField2PasswordDiv.Visible = False
+                                GenericField2SelectDiv.Visible = False
+                                GenericField2RadioDiv.Visible = True
+                                GenericField2DateDiv.Visible = False
 
                                 Dim SplitArray() As String = arrGenericField2(6).Split(",")
                                 Dim itemCount2 As Integer = 0
@@ -523,29 +523,29 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField2_RequiredFieldValidator.ControlToValidate = "GenericField2Radio"
 
                             Case "6"
-                                GenericField2TextDiv.Visible = CBool(False)
-                                GenericField2FreeTextDiv.Visible = CBool(False)
-                                GenericField2PasswordDiv.Visible = CBool(False)
-                                GenericField2SelectDiv.Visible = CBool(False)
-                                GenericField2RadioDiv.Visible = CBool(False)
-                                GenericField2DateDiv.Visible = CBool(True)
+                                GenericField2TextDiv.Visible = False
+                                GenericField2FreeTextDiv.Visible = False
+                                GenericField2PasswordDiv.Visible = False
+                                GenericField2SelectDiv.Visible = False
+                                GenericField2RadioDiv.Visible = False
+                                GenericField2DateDiv.Visible = True
                                 GenericField2_RequiredFieldValidator.ControlToValidate = "GenericField2Date"
 
                             Case "7"
-                                GenericField2TextDiv.Visible = CBool(True)
-                                GenericField2FreeTextDiv.Visible = CBool(False)
-                                GenericField2PasswordDiv.Visible = CBool(False)
-                                GenericField2SelectDiv.Visible = CBool(False)
-                                GenericField2RadioDiv.Visible = CBool(False)
-                                GenericField2DateDiv.Visible = CBool(False)
+                                GenericField2TextDiv.Visible = True
+                                GenericField2FreeTextDiv.Visible = False
+                                GenericField2PasswordDiv.Visible = False
+                                GenericField2SelectDiv.Visible = False
+                                GenericField2RadioDiv.Visible = False
+                                GenericField2DateDiv.Visible = False
                                 GenericField2_RequiredFieldValidator.ControlToValidate = "GenericField2"
 
                         End Select
 
                     Else
-                        GenericField2Div.Visible = CBool(False)
-                        GenericField2_Required.Visible = CBool(False)
-                        GenericField2_RequiredFieldValidator.Enabled = CBool(False)
+                        GenericField2Div.Visible = False
+                        GenericField2_Required.Visible = False
+                        GenericField2_RequiredFieldValidator.Enabled = False
                     End If
 
                     ' Field 3 follows the same rules: it is built only when visible, and when
@@ -561,43 +561,43 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField3_RequiredFieldValidator.ErrorMessage = arrGenericField3(2).Replace("</", "<\/") & " is a required field"
                         End If
 
-                        GenericField3Div.Visible = CBool(True)
+                        GenericField3Div.Visible = True
                         GenericField3_Required.Visible = CBool(arrGenericField3(1))
                         GenericField3_RequiredFieldValidator.Enabled = CBool(arrGenericField3(1))
 
                         Select Case GenericField3FieldType.Text
 
                             Case "1"
-                                GenericField3TextDiv.Visible = CBool(True)
-                                GenericField3FreeTextDiv.Visible = CBool(False)
-                                GenericField3PasswordDiv.Visible = CBool(False)
-                                GenericField3SelectDiv.Visible = CBool(False)
-                                GenericField3RadioDiv.Visible = CBool(False)
-                                GenericField3DateDiv.Visible = CBool(False)
+                                GenericField3TextDiv.Visible = True
+                                GenericField3FreeTextDiv.Visible = False
+                                GenericField3PasswordDiv.Visible = False
+                                GenericField3SelectDiv.Visible = False
+                                GenericField3RadioDiv.Visible = False
+                                GenericField3DateDiv.Visible = False
                                 GenericField3_RequiredFieldValidator.ControlToValidate = "GenericField3"
                             Case "2"
-                                GenericField3TextDiv.Visible = CBool(False)
-                                GenericField3FreeTextDiv.Visible = CBool(True)
-                                GenericField3PasswordDiv.Visible = CBool(False)
-                                GenericField3SelectDiv.Visible = CBool(False)
-                                GenericField3RadioDiv.Visible = CBool(False)
-                                GenericField3DateDiv.Visible = CBool(False)
+                                GenericField3TextDiv.Visible = False
+                                GenericField3FreeTextDiv.Visible = True
+                                GenericField3PasswordDiv.Visible = False
+                                GenericField3SelectDiv.Visible = False
+                                GenericField3RadioDiv.Visible = False
+                                GenericField3DateDiv.Visible = False
                                 GenericField3_RequiredFieldValidator.ControlToValidate = "GenericField3FreeText"
                             Case "3"
-                                GenericField3TextDiv.Visible = CBool(False)
-                                GenericField3FreeTextDiv.Visible = CBool(False)
-                                GenericField3PasswordDiv.Visible = CBool(True)
-                                GenericField3SelectDiv.Visible = CBool(False)
-                                GenericField3RadioDiv.Visible = CBool(False)
-                                GenericField3DateDiv.Visible = CBool(False)
+                                GenericField3TextDiv.Visible = False
+                                GenericField3FreeTextDiv.Visible = False
+                                GenericField3PasswordDiv.Visible = True
+                                GenericField3SelectDiv.Visible = False
+                                GenericField3RadioDiv.Visible = False
+                                GenericField3DateDiv.Visible = False
                                 GenericField3_RequiredFieldValidator.ControlToValidate = "GenericField3Password"
                             Case "4"
-                                GenericField3TextDiv.Visible = CBool(False)
-                                GenericField3FreeTextDiv.Visible = CBool(False)
-                                GenericField3PasswordDiv.Visible = CBool(False)
-                                GenericField3SelectDiv.Visible = CBool(True)
-                                GenericField3RadioDiv.Visible = CBool(False)
-                                GenericField3DateDiv.Visible = CBool(False)
+                                GenericField3TextDiv.Visible = False
+                                GenericField3FreeTextDiv.Visible = False
+                                GenericField3PasswordDiv.Visible = False
+                                GenericField3SelectDiv.Visible = True
+                                GenericField3RadioDiv.Visible = False
+                                GenericField3DateDiv.Visible = False
 
                                 ' Position 6 is split on commas without trimming; each choice
                                 ' serves as both text and value.
@@ -615,12 +615,12 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField3_RequiredFieldValidator.ControlToValidate = "GenericField3Select"
 
                             Case "5"
-                                GenericField3TextDiv.Visible = CBool(False)
-                                GenericField3FreeTextDiv.Visible = CBool(False)
-                                GenericField3PasswordDiv.Visible = CBool(False)
-                                GenericField3SelectDiv.Visible = CBool(False)
-                                GenericField3RadioDiv.Visible = CBool(True)
-                                GenericField3DateDiv.Visible = CBool(False)
+                                GenericField3TextDiv.Visible = False
+                                GenericField3FreeTextDiv.Visible = False
+                                GenericField3PasswordDiv.Visible = False
+                                GenericField3SelectDiv.Visible = False
+                                GenericField3RadioDiv.Visible = True
+                                GenericField3DateDiv.Visible = False
 
                                 Dim SplitArray() As String = arrGenericField3(6).Split(",")
                                 Dim itemCount3 As Integer = 0
@@ -644,29 +644,29 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField3_RequiredFieldValidator.ControlToValidate = "GenericField3Radio"
 
                             Case "6"
-                                GenericField3TextDiv.Visible = CBool(False)
-                                GenericField3FreeTextDiv.Visible = CBool(False)
-                                GenericField3PasswordDiv.Visible = CBool(False)
-                                GenericField3SelectDiv.Visible = CBool(False)
-                                GenericField3RadioDiv.Visible = CBool(False)
-                                GenericField3DateDiv.Visible = CBool(True)
+                                GenericField3TextDiv.Visible = False
+                                GenericField3FreeTextDiv.Visible = False
+                                GenericField3PasswordDiv.Visible = False
+                                GenericField3SelectDiv.Visible = False
+                                GenericField3RadioDiv.Visible = False
+                                GenericField3DateDiv.Visible = True
                                 GenericField3_RequiredFieldValidator.ControlToValidate = "GenericField3Date"
 
                             ' Type "7" uses the plain text box, the same as type "1".
                             Case "7"
-                                GenericField3TextDiv.Visible = CBool(True)
-                                GenericField3FreeTextDiv.Visible = CBool(False)
-                                GenericField3PasswordDiv.Visible = CBool(False)
-                                GenericField3SelectDiv.Visible = CBool(False)
-                                GenericField3RadioDiv.Visible = CBool(False)
-                                GenericField3DateDiv.Visible = CBool(False)
+                                GenericField3TextDiv.Visible = True
+                                GenericField3FreeTextDiv.Visible = False
+                                GenericField3PasswordDiv.Visible = False
+                                GenericField3SelectDiv.Visible = False
+                                GenericField3RadioDiv.Visible = False
+                                GenericField3DateDiv.Visible = False
                                 GenericField3_RequiredFieldValidator.ControlToValidate = "GenericField3"
 
                         End Select
                     Else
-                        GenericField3Div.Visible = CBool(False)
-                        GenericField3_Required.Visible = CBool(False)
-                        GenericField3_RequiredFieldValidator.Enabled = CBool(False)
+                        GenericField3Div.Visible = False
+                        GenericField3_Required.Visible = False
+                        GenericField3_RequiredFieldValidator.Enabled = False
                     End If
 
                     ' Field 4 follows the same rules: it is built only when visible, and when
@@ -682,43 +682,43 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField4_RequiredFieldValidator.ErrorMessage = arrGenericField4(2).Replace("</", "<\/") & " is a required field"
                         End If
 
-                        GenericField4Div.Visible = CBool(True)
+                        GenericField4Div.Visible = True
                         GenericField4_Required.Visible = CBool(arrGenericField4(1))
                         GenericField4_RequiredFieldValidator.Enabled = CBool(arrGenericField4(1))
 
                         Select Case GenericField4FieldType.Text
 
                             Case "1"
-                                GenericField4TextDiv.Visible = CBool(True)
-                                GenericField4FreeTextDiv.Visible = CBool(False)
-                                GenericField4PasswordDiv.Visible = CBool(False)
-                                GenericField4SelectDiv.Visible = CBool(False)
-                                GenericField4RadioDiv.Visible = CBool(False)
-                                GenericField4DateDiv.Visible = CBool(False)
+                                GenericField4TextDiv.Visible = True
+                                GenericField4FreeTextDiv.Visible = False
+                                GenericField4PasswordDiv.Visible = False
+                                GenericField4SelectDiv.Visible = False
+                                GenericField4RadioDiv.Visible = False
+                                GenericField4DateDiv.Visible = False
                                 GenericField4_RequiredFieldValidator.ControlToValidate = "GenericField4"
                             Case "2"
-                                GenericField4TextDiv.Visible = CBool(False)
-                                GenericField4FreeTextDiv.Visible = CBool(True)
-                                GenericField4PasswordDiv.Visible = CBool(False)
-                                GenericField4SelectDiv.Visible = CBool(False)
-                                GenericField4RadioDiv.Visible = CBool(False)
-                                GenericField4DateDiv.Visible = CBool(False)
+                                GenericField4TextDiv.Visible = False
+                                GenericField4FreeTextDiv.Visible = True
+                                GenericField4PasswordDiv.Visible = False
+                                GenericField4SelectDiv.Visible = False
+                                GenericField4RadioDiv.Visible = False
+                                GenericField4DateDiv.Visible = False
                                 GenericField4_RequiredFieldValidator.ControlToValidate = "GenericField4FreeText"
                             Case "3"
-                                GenericField4TextDiv.Visible = CBool(False)
-                                GenericField4FreeTextDiv.Visible = CBool(False)
-                                GenericField4PasswordDiv.Visible = CBool(True)
-                                GenericField4SelectDiv.Visible = CBool(False)
-                                GenericField4RadioDiv.Visible = CBool(False)
-                                GenericField4DateDiv.Visible = CBool(False)
+                                GenericField4TextDiv.Visible = False
+                                GenericField4FreeTextDiv.Visible = False
+                                GenericField4PasswordDiv.Visible = True
+                                GenericField4SelectDiv.Visible = False
+                                GenericField4RadioDiv.Visible = False
+                                GenericField4DateDiv.Visible = False
                                 GenericField4_RequiredFieldValidator.ControlToValidate = "GenericField4Password"
                             Case "4"
-                                GenericField4TextDiv.Visible = CBool(False)
-                                GenericField4FreeTextDiv.Visible = CBool(False)
-                                GenericField4PasswordDiv.Visible = CBool(False)
-                                GenericField4SelectDiv.Visible = CBool(True)
-                                GenericField4RadioDiv.Visible = CBool(False)
-                                GenericField4DateDiv.Visible = CBool(False)
+                                GenericField4TextDiv.Visible = False
+                                GenericField4FreeTextDiv.Visible = False
+                                GenericField4PasswordDiv.Visible = False
+                                GenericField4SelectDiv.Visible = True
+                                GenericField4RadioDiv.Visible = False
+                                GenericField4DateDiv.Visible = False
 
                                 ' Position 6 is split on commas without trimming; an empty string
                                 ' gives one empty choice.
@@ -736,12 +736,12 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField4_RequiredFieldValidator.ControlToValidate = "GenericField4Select"
 
                             Case "5"
-                                GenericField4TextDiv.Visible = CBool(False)
-                                GenericField4FreeTextDiv.Visible = CBool(False)
-                                GenericField4PasswordDiv.Visible = CBool(False)
-                                GenericField4SelectDiv.Visible = CBool(False)
-                                GenericField4RadioDiv.Visible = CBool(True)
-                                GenericField4DateDiv.Visible = CBool(False)
+                                GenericField4TextDiv.Visible = False
+                                GenericField4FreeTextDiv.Visible = False
+                                GenericField4PasswordDiv.Visible = False
+                                GenericField4SelectDiv.Visible = False
+                                GenericField4RadioDiv.Visible = True
+                                GenericField4DateDiv.Visible = False
 
                                 Dim SplitArray() As String = arrGenericField4(6).Split(",")
                                 Dim itemCount4 As Integer = 0
@@ -765,28 +765,28 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField4_RequiredFieldValidator.ControlToValidate = "GenericField4Radio"
 
                             Case "6"
-                                GenericField4TextDiv.Visible = CBool(False)
-                                GenericField4FreeTextDiv.Visible = CBool(False)
-                                GenericField4PasswordDiv.Visible = CBool(False)
-                                GenericField4SelectDiv.Visible = CBool(False)
-                                GenericField4RadioDiv.Visible = CBool(False)
-                                GenericField4DateDiv.Visible = CBool(True)
+                                GenericField4TextDiv.Visible = False
+                                GenericField4FreeTextDiv.Visible = False
+                                GenericField4PasswordDiv.Visible = False
+                                GenericField4SelectDiv.Visible = False
+                                GenericField4RadioDiv.Visible = False
+                                GenericField4DateDiv.Visible = True
                                 GenericField4_RequiredFieldValidator.ControlToValidate = "GenericField4Date"
 
                             Case "7"
-                                GenericField4TextDiv.Visible = CBool(True)
-                                GenericField4FreeTextDiv.Visible = CBool(False)
-                                GenericField4PasswordDiv.Visible = CBool(False)
-                                GenericField4SelectDiv.Visible = CBool(False)
-                                GenericField4RadioDiv.Visible = CBool(False)
-                                GenericField4DateDiv.Visible = CBool(False)
+                                GenericField4TextDiv.Visible = True
+                                GenericField4FreeTextDiv.Visible = False
+                                GenericField4PasswordDiv.Visible = False
+                                GenericField4SelectDiv.Visible = False
+                                GenericField4RadioDiv.Visible = False
+                                GenericField4DateDiv.Visible = False
                                 GenericField4_RequiredFieldValidator.ControlToValidate = "GenericField4"
 
                         End Select
                     Else
-                        GenericField4Div.Visible = CBool(False)
-                        GenericField4_Required.Visible = CBool(False)
-                        GenericField4_RequiredFieldValidator.Enabled = CBool(False)
+                        GenericField4Div.Visible = False
+                        GenericField4_Required.Visible = False
+                        GenericField4_RequiredFieldValidator.Enabled = False
                     End If
 
                     ' Field 5 follows the same rules: it is built only when visible, and when
@@ -802,43 +802,43 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField5_RequiredFieldValidator.ErrorMessage = arrGenericField5(2).Replace("</", "<\/") & " is a required field"
                         End If
 
-                        GenericField5Div.Visible = CBool(True)
+                        GenericField5Div.Visible = True
                         GenericField5_Required.Visible = CBool(arrGenericField5(1))
                         GenericField5_RequiredFieldValidator.Enabled = CBool(arrGenericField5(1))
 
                         Select Case GenericField5FieldType.Text
 
                             Case "1"
-                                GenericField5TextDiv.Visible = CBool(True)
-                                GenericField5FreeTextDiv.Visible = CBool(False)
-                                GenericField5PasswordDiv.Visible = CBool(False)
-                                GenericField5SelectDiv.Visible = CBool(False)
-                                GenericField5RadioDiv.Visible = CBool(False)
-                                GenericField5DateDiv.Visible = CBool(False)
+                                GenericField5TextDiv.Visible = True
+                                GenericField5FreeTextDiv.Visible = False
+                                GenericField5PasswordDiv.Visible = False
+                                GenericField5SelectDiv.Visible = False
+                                GenericField5RadioDiv.Visible = False
+                                GenericField5DateDiv.Visible = False
                                 GenericField5_RequiredFieldValidator.ControlToValidate = "GenericField5"
                             Case "2"
-                                GenericField5TextDiv.Visible = CBool(False)
-                                GenericField5FreeTextDiv.Visible = CBool(True)
-                                GenericField5PasswordDiv.Visible = CBool(False)
-                                GenericField5SelectDiv.Visible = CBool(False)
-                                GenericField5RadioDiv.Visible = CBool(False)
-                                GenericField5DateDiv.Visible = CBool(False)
+                                GenericField5TextDiv.Visible = False
+                                GenericField5FreeTextDiv.Visible = True
+                                GenericField5PasswordDiv.Visible = False
+                                GenericField5SelectDiv.Visible = False
+                                GenericField5RadioDiv.Visible = False
+                                GenericField5DateDiv.Visible = False
                                 GenericField5_RequiredFieldValidator.ControlToValidate = "GenericField5FreeText"
                             Case "3"
-                                GenericField5TextDiv.Visible = CBool(False)
-                                GenericField5FreeTextDiv.Visible = CBool(False)
-                                GenericField5PasswordDiv.Visible = CBool(True)
-                                GenericField5SelectDiv.Visible = CBool(False)
-                                GenericField5RadioDiv.Visible = CBool(False)
-                                GenericField5DateDiv.Visible = CBool(False)
+                                GenericField5TextDiv.Visible = False
+                                GenericField5FreeTextDiv.Visible = False
+                                GenericField5PasswordDiv.Visible = True
+                                GenericField5SelectDiv.Visible = False
+                                GenericField5RadioDiv.Visible = False
+                                GenericField5DateDiv.Visible = False
                                 GenericField5_RequiredFieldValidator.ControlToValidate = "GenericField5Password"
                             Case "4"
-                                GenericField5TextDiv.Visible = CBool(False)
-                                GenericField5FreeTextDiv.Visible = CBool(False)
-                                GenericField5PasswordDiv.Visible = CBool(False)
-                                GenericField5SelectDiv.Visible = CBool(True)
-                                GenericField5RadioDiv.Visible = CBool(False)
-                                GenericField5DateDiv.Visible = CBool(False)
+                                GenericField5TextDiv.Visible = False
+                                GenericField5FreeTextDiv.Visible = False
+                                GenericField5PasswordDiv.Visible = False
+                                GenericField5SelectDiv.Visible = True
+                                GenericField5RadioDiv.Visible = False
+                                GenericField5DateDiv.Visible = False
 
                                 ' Position 6 is split on commas without trimming; each choice
                                 ' serves as both text and value.
@@ -856,12 +856,12 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField5_RequiredFieldValidator.ControlToValidate = "GenericField5Select"
 
                             Case "5"
-                                GenericField5TextDiv.Visible = CBool(False)
-                                GenericField5FreeTextDiv.Visible = CBool(False)
-                                GenericField5PasswordDiv.Visible = CBool(False)
-                                GenericField5SelectDiv.Visible = CBool(False)
-                                GenericField5RadioDiv.Visible = CBool(True)
-                                GenericField5DateDiv.Visible = CBool(False)
+                                GenericField5TextDiv.Visible = False
+                                GenericField5FreeTextDiv.Visible = False
+                                GenericField5PasswordDiv.Visible = False
+                                GenericField5SelectDiv.Visible = False
+                                GenericField5RadioDiv.Visible = True
+                                GenericField5DateDiv.Visible = False
 
                                 Dim SplitArray() As String = arrGenericField5(6).Split(",")
                                 Dim itemCount5 As Integer = 0
@@ -885,28 +885,28 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField5_RequiredFieldValidator.ControlToValidate = "GenericField5Radio"
 
                             Case "6"
-                                GenericField5TextDiv.Visible = CBool(False)
-                                GenericField5FreeTextDiv.Visible = CBool(False)
-                                GenericField5PasswordDiv.Visible = CBool(False)
-                                GenericField5SelectDiv.Visible = CBool(False)
-                                GenericField5RadioDiv.Visible = CBool(False)
-                                GenericField5DateDiv.Visible = CBool(True)
+                                GenericField5TextDiv.Visible = False
+                                GenericField5FreeTextDiv.Visible = False
+                                GenericField5PasswordDiv.Visible = False
+                                GenericField5SelectDiv.Visible = False
+                                GenericField5RadioDiv.Visible = False
+                                GenericField5DateDiv.Visible = True
                                 GenericField5_RequiredFieldValidator.ControlToValidate = "GenericField5Date"
 
                             Case "7"
-                                GenericField5TextDiv.Visible = CBool(True)
-                                GenericField5FreeTextDiv.Visible = CBool(False)
-                                GenericField5PasswordDiv.Visible = CBool(False)
-                                GenericField5SelectDiv.Visible = CBool(False)
-                                GenericField5RadioDiv.Visible = CBool(False)
-                                GenericField5DateDiv.Visible = CBool(False)
+                                GenericField5TextDiv.Visible = True
+                                GenericField5FreeTextDiv.Visible = False
+                                GenericField5PasswordDiv.Visible = False
+                                GenericField5SelectDiv.Visible = False
+                                GenericField5RadioDiv.Visible = False
+                                GenericField5DateDiv.Visible = False
                                 GenericField5_RequiredFieldValidator.ControlToValidate = "GenericField5"
 
                         End Select
                     Else
-                        GenericField5Div.Visible = CBool(False)
-                        GenericField5_Required.Visible = CBool(False)
-                        GenericField5_RequiredFieldValidator.Enabled = CBool(False)
+                        GenericField5Div.Visible = False
+                        GenericField5_Required.Visible = False
+                        GenericField5_RequiredFieldValidator.Enabled = False
                     End If
 
                     ' Field 6 follows the same rules: it is built only when visible, and when
@@ -922,43 +922,43 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField6_RequiredFieldValidator.ErrorMessage = arrGenericField6(2).Replace("</", "<\/") & " is a required field"
                         End If
 
-                        GenericField6Div.Visible = CBool(True)
+                        GenericField6Div.Visible = True
                         GenericField6_Required.Visible = CBool(arrGenericField6(1))
                         GenericField6_RequiredFieldValidator.Enabled = CBool(arrGenericField6(1))
 
                         Select Case GenericField6FieldType.Text
 
                             Case "1"
-                                GenericField6TextDiv.Visible = CBool(True)
-                                GenericField6FreeTextDiv.Visible = CBool(False)
-                                GenericField6PasswordDiv.Visible = CBool(False)
-                                GenericField6SelectDiv.Visible = CBool(False)
-                                GenericField6RadioDiv.Visible = CBool(False)
-                                GenericField6DateDiv.Visible = CBool(False)
+                                GenericField6TextDiv.Visible = True
+                                GenericField6FreeTextDiv.Visible = False
+                                GenericField6PasswordDiv.Visible = False
+                                GenericField6SelectDiv.Visible = False
+                                GenericField6RadioDiv.Visible = False
+                                GenericField6DateDiv.Visible = False
                                 GenericField6_RequiredFieldValidator.ControlToValidate = "GenericField6"
                             Case "2"
-                                GenericField6TextDiv.Visible = CBool(False)
-                                GenericField6FreeTextDiv.Visible = CBool(True)
-                                GenericField6PasswordDiv.Visible = CBool(False)
-                                GenericField6SelectDiv.Visible = CBool(False)
-                                GenericField6RadioDiv.Visible = CBool(False)
-                                GenericField6DateDiv.Visible = CBool(False)
+                                GenericField6TextDiv.Visible = False
+                                GenericField6FreeTextDiv.Visible = True
+                                GenericField6PasswordDiv.Visible = False
+                                GenericField6SelectDiv.Visible = False
+                                GenericField6RadioDiv.Visible = False
+                                GenericField6DateDiv.Visible = False
                                 GenericField6_RequiredFieldValidator.ControlToValidate = "GenericField6FreeText"
                             Case "3"
-                                GenericField6TextDiv.Visible = CBool(False)
-                                GenericField6FreeTextDiv.Visible = CBool(False)
-                                GenericField6PasswordDiv.Visible = CBool(True)
-                                GenericField6SelectDiv.Visible = CBool(False)
-                                GenericField6RadioDiv.Visible = CBool(False)
-                                GenericField6DateDiv.Visible = CBool(False)
+                                GenericField6TextDiv.Visible = False
+                                GenericField6FreeTextDiv.Visible = False
+                                GenericField6PasswordDiv.Visible = True
+                                GenericField6SelectDiv.Visible = False
+                                GenericField6RadioDiv.Visible = False
+                                GenericField6DateDiv.Visible = False
                                 GenericField6_RequiredFieldValidator.ControlToValidate = "GenericField6Password"
                             Case "4"
-                                GenericField6TextDiv.Visible = CBool(False)
-                                GenericField6FreeTextDiv.Visible = CBool(False)
-                                GenericField6PasswordDiv.Visible = CBool(False)
-                                GenericField6SelectDiv.Visible = CBool(True)
-                                GenericField6RadioDiv.Visible = CBool(False)
-                                GenericField6DateDiv.Visible = CBool(False)
+                                GenericField6TextDiv.Visible = False
+                                GenericField6FreeTextDiv.Visible = False
+                                GenericField6PasswordDiv.Visible = False
+                                GenericField6SelectDiv.Visible = True
+                                GenericField6RadioDiv.Visible = False
+                                GenericField6DateDiv.Visible = False
 
                                 ' Position 6 is split on commas without trimming; an empty string
                                 ' gives one empty choice.
@@ -976,12 +976,12 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField6_RequiredFieldValidator.ControlToValidate = "GenericField6Select"
 
                             Case "5"
-                                GenericField6TextDiv.Visible = CBool(False)
-                                GenericField6FreeTextDiv.Visible = CBool(False)
-                                GenericField6PasswordDiv.Visible = CBool(False)
-                                GenericField6SelectDiv.Visible = CBool(False)
-                                GenericField6RadioDiv.Visible = CBool(True)
-                                GenericField6DateDiv.Visible = CBool(False)
+                                GenericField6TextDiv.Visible = False
+                                GenericField6FreeTextDiv.Visible = False
+                                GenericField6PasswordDiv.Visible = False
+                                GenericField6SelectDiv.Visible = False
+                                GenericField6RadioDiv.Visible = True
+                                GenericField6DateDiv.Visible = False
 
                                 Dim SplitArray() As String = arrGenericField6(6).Split(",")
                                 Dim itemCount6 As Integer = 0
@@ -1005,28 +1005,28 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField6_RequiredFieldValidator.ControlToValidate = "GenericField6Radio"
 
                             Case "6"
-                                GenericField6TextDiv.Visible = CBool(False)
-                                GenericField6FreeTextDiv.Visible = CBool(False)
-                                GenericField6PasswordDiv.Visible = CBool(False)
-                                GenericField6SelectDiv.Visible = CBool(False)
-                                GenericField6RadioDiv.Visible = CBool(False)
-                                GenericField6DateDiv.Visible = CBool(True)
+                                GenericField6TextDiv.Visible = False
+                                GenericField6FreeTextDiv.Visible = False
+                                GenericField6PasswordDiv.Visible = False
+                                GenericField6SelectDiv.Visible = False
+                                GenericField6RadioDiv.Visible = False
+                                GenericField6DateDiv.Visible = True
                                 GenericField6_RequiredFieldValidator.ControlToValidate = "GenericField6Date"
 
                             Case "7"
-                                GenericField6TextDiv.Visible = CBool(True)
-                                GenericField6FreeTextDiv.Visible = CBool(False)
-                                GenericField6PasswordDiv.Visible = CBool(False)
-                                GenericField6SelectDiv.Visible = CBool(False)
-                                GenericField6RadioDiv.Visible = CBool(False)
-                                GenericField6DateDiv.Visible = CBool(False)
+                                GenericField6TextDiv.Visible = True
+                                GenericField6FreeTextDiv.Visible = False
+                                GenericField6PasswordDiv.Visible = False
+                                GenericField6SelectDiv.Visible = False
+                                GenericField6RadioDiv.Visible = False
+                                GenericField6DateDiv.Visible = False
                                 GenericField6_RequiredFieldValidator.ControlToValidate = "GenericField6"
 
                         End Select
                     Else
-                        GenericField6Div.Visible = CBool(False)
-                        GenericField6_Required.Visible = CBool(False)
-                        GenericField6_RequiredFieldValidator.Enabled = CBool(False)
+                        GenericField6Div.Visible = False
+                        GenericField6_Required.Visible = False
+                        GenericField6_RequiredFieldValidator.Enabled = False
                     End If
 
                     ' Field 7 follows the same rules: it is built only when visible, and when
@@ -1042,43 +1042,43 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField7_RequiredFieldValidator.ErrorMessage = arrGenericField7(2).Replace("</", "<\/") & " is a required field"
                         End If
 
-                        GenericField7Div.Visible = CBool(True)
+                        GenericField7Div.Visible = True
                         GenericField7_Required.Visible = CBool(arrGenericField7(1))
                         GenericField7_RequiredFieldValidator.Enabled = CBool(arrGenericField7(1))
 
                         Select Case GenericField7FieldType.Text
 
                             Case "1"
-                                GenericField7TextDiv.Visible = CBool(True)
-                                GenericField7FreeTextDiv.Visible = CBool(False)
-                                GenericField7PasswordDiv.Visible = CBool(False)
-                                GenericField7SelectDiv.Visible = CBool(False)
-                                GenericField7RadioDiv.Visible = CBool(False)
-                                GenericField7DateDiv.Visible = CBool(False)
+                                GenericField7TextDiv.Visible = True
+                                GenericField7FreeTextDiv.Visible = False
+                                GenericField7PasswordDiv.Visible = False
+                                GenericField7SelectDiv.Visible = False
+                                GenericField7RadioDiv.Visible = False
+                                GenericField7DateDiv.Visible = False
                                 GenericField7_RequiredFieldValidator.ControlToValidate = "GenericField7"
                             Case "2"
-                                GenericField7TextDiv.Visible = CBool(False)
-                                GenericField7FreeTextDiv.Visible = CBool(True)
-                                GenericField7PasswordDiv.Visible = CBool(False)
-                                GenericField7SelectDiv.Visible = CBool(False)
-                                GenericField7RadioDiv.Visible = CBool(False)
-                                GenericField7DateDiv.Visible = CBool(False)
+                                GenericField7TextDiv.Visible = False
+                                GenericField7FreeTextDiv.Visible = True
+                                GenericField7PasswordDiv.Visible = False
+                                GenericField7SelectDiv.Visible = False
+                                GenericField7RadioDiv.Visible = False
+                                GenericField7DateDiv.Visible = False
                                 GenericField7_RequiredFieldValidator.ControlToValidate = "GenericField7FreeText"
                             Case "3"
-                                GenericField7TextDiv.Visible = CBool(False)
-                                GenericField7FreeTextDiv.Visible = CBool(False)
-                                GenericField7PasswordDiv.Visible = CBool(True)
-                                GenericField7SelectDiv.Visible = CBool(False)
-                                GenericField7RadioDiv.Visible = CBool(False)
-                                GenericField7DateDiv.Visible = CBool(False)
+                                GenericField7TextDiv.Visible = False
+                                GenericField7FreeTextDiv.Visible = False
+                                GenericField7PasswordDiv.Visible = True
+                                GenericField7SelectDiv.Visible = False
+                                GenericField7RadioDiv.Visible = False
+                                GenericField7DateDiv.Visible = False
                                 GenericField7_RequiredFieldValidator.ControlToValidate = "GenericField7Password"
                             Case "4"
-                                GenericField7TextDiv.Visible = CBool(False)
-                                GenericField7FreeTextDiv.Visible = CBool(False)
-                                GenericField7PasswordDiv.Visible = CBool(False)
-                                GenericField7SelectDiv.Visible = CBool(True)
-                                GenericField7RadioDiv.Visible = CBool(False)
-                                GenericField7DateDiv.Visible = CBool(False)
+                                GenericField7TextDiv.Visible = False
+                                GenericField7FreeTextDiv.Visible = False
+                                GenericField7PasswordDiv.Visible = False
+                                GenericField7SelectDiv.Visible = True
+                                GenericField7RadioDiv.Visible = False
+                                GenericField7DateDiv.Visible = False
 
                                 ' Position 6 is split on commas without trimming; each choice
                                 ' serves as both text and value.
@@ -1096,12 +1096,12 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField7_RequiredFieldValidator.ControlToValidate = "GenericField7Select"
 
                             Case "5"
-                                GenericField7TextDiv.Visible = CBool(False)
-                                GenericField7FreeTextDiv.Visible = CBool(False)
-                                GenericField7PasswordDiv.Visible = CBool(False)
-                                GenericField7SelectDiv.Visible = CBool(False)
-                                GenericField7RadioDiv.Visible = CBool(True)
-                                GenericField7DateDiv.Visible = CBool(False)
+                                GenericField7TextDiv.Visible = False
+                                GenericField7FreeTextDiv.Visible = False
+                                GenericField7PasswordDiv.Visible = False
+                                GenericField7SelectDiv.Visible = False
+                                GenericField7RadioDiv.Visible = True
+                                GenericField7DateDiv.Visible = False
 
                                 Dim SplitArray() As String = arrGenericField7(6).Split(",")
                                 Dim itemCount7 As Integer = 0
@@ -1125,28 +1125,28 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField7_RequiredFieldValidator.ControlToValidate = "GenericField7Radio"
 
                             Case "6"
-                                GenericField7TextDiv.Visible = CBool(False)
-                                GenericField7FreeTextDiv.Visible = CBool(False)
-                                GenericField7PasswordDiv.Visible = CBool(False)
-                                GenericField7SelectDiv.Visible = CBool(False)
-                                GenericField7RadioDiv.Visible = CBool(False)
-                                GenericField7DateDiv.Visible = CBool(True)
+                                GenericField7TextDiv.Visible = False
+                                GenericField7FreeTextDiv.Visible = False
+                                GenericField7PasswordDiv.Visible = False
+                                GenericField7SelectDiv.Visible = False
+                                GenericField7RadioDiv.Visible = False
+                                GenericField7DateDiv.Visible = True
                                 GenericField7_RequiredFieldValidator.ControlToValidate = "GenericField7Date"
 
                             Case "7"
-                                GenericField7TextDiv.Visible = CBool(True)
-                                GenericField7FreeTextDiv.Visible = CBool(False)
-                                GenericField7PasswordDiv.Visible = CBool(False)
-                                GenericField7SelectDiv.Visible = CBool(False)
-                                GenericField7RadioDiv.Visible = CBool(False)
-                                GenericField7DateDiv.Visible = CBool(False)
+                                GenericField7TextDiv.Visible = True
+                                GenericField7FreeTextDiv.Visible = False
+                                GenericField7PasswordDiv.Visible = False
+                                GenericField7SelectDiv.Visible = False
+                                GenericField7RadioDiv.Visible = False
+                                GenericField7DateDiv.Visible = False
                                 GenericField7_RequiredFieldValidator.ControlToValidate = "GenericField7"
 
                         End Select
                     Else
-                        GenericField7Div.Visible = CBool(False)
-                        GenericField7_Required.Visible = CBool(False)
-                        GenericField7_RequiredFieldValidator.Enabled = CBool(False)
+                        GenericField7Div.Visible = False
+                        GenericField7_Required.Visible = False
+                        GenericField7_RequiredFieldValidator.Enabled = False
                     End If
 
                     ' Field 8 follows the same rules: it is built only when visible, and when
@@ -1162,43 +1162,43 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField8_RequiredFieldValidator.ErrorMessage = arrGenericField8(2).Replace("</", "<\/") & " is a required field"
                         End If
 
-                        GenericField8Div.Visible = CBool(True)
+                        GenericField8Div.Visible = True
                         GenericField8_Required.Visible = CBool(arrGenericField8(1))
                         GenericField8_RequiredFieldValidator.Enabled = CBool(arrGenericField8(1))
 
                         Select Case GenericField8FieldType.Text
 
                             Case "1"
-                                GenericField8TextDiv.Visible = CBool(True)
-                                GenericField8FreeTextDiv.Visible = CBool(False)
-                                GenericField8PasswordDiv.Visible = CBool(False)
-                                GenericField8SelectDiv.Visible = CBool(False)
-                                GenericField8RadioDiv.Visible = CBool(False)
-                                GenericField8DateDiv.Visible = CBool(False)
+                                GenericField8TextDiv.Visible = True
+                                GenericField8FreeTextDiv.Visible = False
+                                GenericField8PasswordDiv.Visible = False
+                                GenericField8SelectDiv.Visible = False
+                                GenericField8RadioDiv.Visible = False
+                                GenericField8DateDiv.Visible = False
                                 GenericField8_RequiredFieldValidator.ControlToValidate = "GenericField8"
                             Case "2"
-                                GenericField8TextDiv.Visible = CBool(False)
-                                GenericField8FreeTextDiv.Visible = CBool(True)
-                                GenericField8PasswordDiv.Visible = CBool(False)
-                                GenericField8SelectDiv.Visible = CBool(False)
-                                GenericField8RadioDiv.Visible = CBool(False)
-                                GenericField8DateDiv.Visible = CBool(False)
+                                GenericField8TextDiv.Visible = False
+                                GenericField8FreeTextDiv.Visible = True
+                                GenericField8PasswordDiv.Visible = False
+                                GenericField8SelectDiv.Visible = False
+                                GenericField8RadioDiv.Visible = False
+                                GenericField8DateDiv.Visible = False
                                 GenericField8_RequiredFieldValidator.ControlToValidate = "GenericField8FreeText"
                             Case "3"
-                                GenericField8TextDiv.Visible = CBool(False)
-                                GenericField8FreeTextDiv.Visible = CBool(False)
-                                GenericField8PasswordDiv.Visible = CBool(True)
-                                GenericField8SelectDiv.Visible = CBool(False)
-                                GenericField8RadioDiv.Visible = CBool(False)
-                                GenericField8DateDiv.Visible = CBool(False)
+                                GenericField8TextDiv.Visible = False
+                                GenericField8FreeTextDiv.Visible = False
+                                GenericField8PasswordDiv.Visible = True
+                                GenericField8SelectDiv.Visible = False
+                                GenericField8RadioDiv.Visible = False
+                                GenericField8DateDiv.Visible = False
                                 GenericField8_RequiredFieldValidator.ControlToValidate = "GenericField8Password"
                             Case "4"
-                                GenericField8TextDiv.Visible = CBool(False)
-                                GenericField8FreeTextDiv.Visible = CBool(False)
-                                GenericField8PasswordDiv.Visible = CBool(False)
-                                GenericField8SelectDiv.Visible = CBool(True)
-                                GenericField8RadioDiv.Visible = CBool(False)
-                                GenericField8DateDiv.Visible = CBool(False)
+                                GenericField8TextDiv.Visible = False
+                                GenericField8FreeTextDiv.Visible = False
+                                GenericField8PasswordDiv.Visible = False
+                                GenericField8SelectDiv.Visible = True
+                                GenericField8RadioDiv.Visible = False
+                                GenericField8DateDiv.Visible = False
 
                                 ' Position 6 is split on commas without trimming; an empty string
                                 ' gives one empty choice.
@@ -1216,12 +1216,12 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField8_RequiredFieldValidator.ControlToValidate = "GenericField8Select"
 
                             Case "5"
-                                GenericField8TextDiv.Visible = CBool(False)
-                                GenericField8FreeTextDiv.Visible = CBool(False)
-                                GenericField8PasswordDiv.Visible = CBool(False)
-                                GenericField8SelectDiv.Visible = CBool(False)
-                                GenericField8RadioDiv.Visible = CBool(True)
-                                GenericField8DateDiv.Visible = CBool(False)
+                                GenericField8TextDiv.Visible = False
+                                GenericField8FreeTextDiv.Visible = False
+                                GenericField8PasswordDiv.Visible = False
+                                GenericField8SelectDiv.Visible = False
+                                GenericField8RadioDiv.Visible = True
+                                GenericField8DateDiv.Visible = False
 
                                 Dim SplitArray() As String = arrGenericField8(6).Split(",")
                                 Dim itemCount8 As Integer = 0
@@ -1245,28 +1245,28 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField8_RequiredFieldValidator.ControlToValidate = "GenericField8Radio"
 
                             Case "6"
-                                GenericField8TextDiv.Visible = CBool(False)
-                                GenericField8FreeTextDiv.Visible = CBool(False)
-                                GenericField8PasswordDiv.Visible = CBool(False)
-                                GenericField8SelectDiv.Visible = CBool(False)
-                                GenericField8RadioDiv.Visible = CBool(False)
-                                GenericField8DateDiv.Visible = CBool(True)
+                                GenericField8TextDiv.Visible = False
+                                GenericField8FreeTextDiv.Visible = False
+                                GenericField8PasswordDiv.Visible = False
+                                GenericField8SelectDiv.Visible = False
+                                GenericField8RadioDiv.Visible = False
+                                GenericField8DateDiv.Visible = True
                                 GenericField8_RequiredFieldValidator.ControlToValidate = "GenericField8Date"
 
                             Case "7"
-                                GenericField8TextDiv.Visible = CBool(True)
-                                GenericField8FreeTextDiv.Visible = CBool(False)
-                                GenericField8PasswordDiv.Visible = CBool(False)
-                                GenericField8SelectDiv.Visible = CBool(False)
-                                GenericField8RadioDiv.Visible = CBool(False)
-                                GenericField8DateDiv.Visible = CBool(False)
+                                GenericField8TextDiv.Visible = True
+                                GenericField8FreeTextDiv.Visible = False
+                                GenericField8PasswordDiv.Visible = False
+                                GenericField8SelectDiv.Visible = False
+                                GenericField8RadioDiv.Visible = False
+                                GenericField8DateDiv.Visible = False
                                 GenericField8_RequiredFieldValidator.ControlToValidate = "GenericField8"
 
                         End Select
                     Else
-                        GenericField8Div.Visible = CBool(False)
-                        GenericField8_Required.Visible = CBool(False)
-                        GenericField8_RequiredFieldValidator.Enabled = CBool(False)
+                        GenericField8Div.Visible = False
+                        GenericField8_Required.Visible = False
+                        GenericField8_RequiredFieldValidator.Enabled = False
                     End If
 
                     ' Field 9 follows the same rules: it is built only when visible, and when
@@ -1282,43 +1282,43 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField9_RequiredFieldValidator.ErrorMessage = arrGenericField9(2).Replace("</", "<\/") & " is a required field"
                         End If
 
-                        GenericField9Div.Visible = CBool(True)
+                        GenericField9Div.Visible = True
                         GenericField9_Required.Visible = CBool(arrGenericField9(1))
                         GenericField9_RequiredFieldValidator.Enabled = CBool(arrGenericField9(1))
 
                         Select Case GenericField9FieldType.Text
 
                             Case "1"
-                                GenericField9TextDiv.Visible = CBool(True)
-                                GenericField9FreeTextDiv.Visible = CBool(False)
-                                GenericField9PasswordDiv.Visible = CBool(False)
-                                GenericField9SelectDiv.Visible = CBool(False)
-                                GenericField9RadioDiv.Visible = CBool(False)
-                                GenericField9DateDiv.Visible = CBool(False)
+                                GenericField9TextDiv.Visible = True
+                                GenericField9FreeTextDiv.Visible = False
+                                GenericField9PasswordDiv.Visible = False
+                                GenericField9SelectDiv.Visible = False
+                                GenericField9RadioDiv.Visible = False
+                                GenericField9DateDiv.Visible = False
                                 GenericField9_RequiredFieldValidator.ControlToValidate = "GenericField9"
                             Case "2"
-                                GenericField9TextDiv.Visible = CBool(False)
-                                GenericField9FreeTextDiv.Visible = CBool(True)
-                                GenericField9PasswordDiv.Visible = CBool(False)
-                                GenericField9SelectDiv.Visible = CBool(False)
-                                GenericField9RadioDiv.Visible = CBool(False)
-                                GenericField9DateDiv.Visible = CBool(False)
+                                GenericField9TextDiv.Visible = False
+                                GenericField9FreeTextDiv.Visible = True
+                                GenericField9PasswordDiv.Visible = False
+                                GenericField9SelectDiv.Visible = False
+                                GenericField9RadioDiv.Visible = False
+                                GenericField9DateDiv.Visible = False
                                 GenericField9_RequiredFieldValidator.ControlToValidate = "GenericField9FreeText"
                             Case "3"
-                                GenericField9TextDiv.Visible = CBool(False)
-                                GenericField9FreeTextDiv.Visible = CBool(False)
-                                GenericField9PasswordDiv.Visible = CBool(True)
-                                GenericField9SelectDiv.Visible = CBool(False)
-                                GenericField9RadioDiv.Visible = CBool(False)
-                                GenericField9DateDiv.Visible = CBool(False)
+                                GenericField9TextDiv.Visible = False
+                                GenericField9FreeTextDiv.Visible = False
+                                GenericField9PasswordDiv.Visible = True
+                                GenericField9SelectDiv.Visible = False
+                                GenericField9RadioDiv.Visible = False
+                                GenericField9DateDiv.Visible = False
                                 GenericField9_RequiredFieldValidator.ControlToValidate = "GenericField9Password"
                             Case "4"
-                                GenericField9TextDiv.Visible = CBool(False)
-                                GenericField9FreeTextDiv.Visible = CBool(False)
-                                GenericField9PasswordDiv.Visible = CBool(False)
-                                GenericField9SelectDiv.Visible = CBool(True)
-                                GenericField9RadioDiv.Visible = CBool(False)
-                                GenericField9DateDiv.Visible = CBool(False)
+                                GenericField9TextDiv.Visible = False
+                                GenericField9FreeTextDiv.Visible = False
+                                GenericField9PasswordDiv.Visible = False
+                                GenericField9SelectDiv.Visible = True
+                                GenericField9RadioDiv.Visible = False
+                                GenericField9DateDiv.Visible = False
 
                                 ' Position 6 is split on commas without trimming; each choice
                                 ' serves as both text and value.
@@ -1336,12 +1336,12 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField9_RequiredFieldValidator.ControlToValidate = "GenericField9Select"
 
                             Case "5"
-                                GenericField9TextDiv.Visible = CBool(False)
-                                GenericField9FreeTextDiv.Visible = CBool(False)
-                                GenericField9PasswordDiv.Visible = CBool(False)
-                                GenericField9SelectDiv.Visible = CBool(False)
-                                GenericField9RadioDiv.Visible = CBool(True)
-                                GenericField9DateDiv.Visible = CBool(False)
+                                GenericField9TextDiv.Visible = False
+                                GenericField9FreeTextDiv.Visible = False
+                                GenericField9PasswordDiv.Visible = False
+                                GenericField9SelectDiv.Visible = False
+                                GenericField9RadioDiv.Visible = True
+                                GenericField9DateDiv.Visible = False
 
                                 Dim SplitArray() As String = arrGenericField9(6).Split(",")
                                 Dim itemCount9 As Integer = 0
@@ -1365,28 +1365,28 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField9_RequiredFieldValidator.ControlToValidate = "GenericField9Radio"
 
                             Case "6"
-                                GenericField9TextDiv.Visible = CBool(False)
-                                GenericField9FreeTextDiv.Visible = CBool(False)
-                                GenericField9PasswordDiv.Visible = CBool(False)
-                                GenericField9SelectDiv.Visible = CBool(False)
-                                GenericField9RadioDiv.Visible = CBool(False)
-                                GenericField9DateDiv.Visible = CBool(True)
+                                GenericField9TextDiv.Visible = False
+                                GenericField9FreeTextDiv.Visible = False
+                                GenericField9PasswordDiv.Visible = False
+                                GenericField9SelectDiv.Visible = False
+                                GenericField9RadioDiv.Visible = False
+                                GenericField9DateDiv.Visible = True
                                 GenericField9_RequiredFieldValidator.ControlToValidate = "GenericField9Date"
 
                             Case "7"
-                                GenericField9TextDiv.Visible = CBool(True)
-                                GenericField9FreeTextDiv.Visible = CBool(False)
-                                GenericField9PasswordDiv.Visible = CBool(False)
-                                GenericField9SelectDiv.Visible = CBool(False)
-                                GenericField9RadioDiv.Visible = CBool(False)
-                                GenericField9DateDiv.Visible = CBool(False)
+                                GenericField9TextDiv.Visible = True
+                                GenericField9FreeTextDiv.Visible = False
+                                GenericField9PasswordDiv.Visible = False
+                                GenericField9SelectDiv.Visible = False
+                                GenericField9RadioDiv.Visible = False
+                                GenericField9DateDiv.Visible = False
                                 GenericField9_RequiredFieldValidator.ControlToValidate = "GenericField9"
 
                         End Select
                     Else
-                        GenericField9Div.Visible = CBool(False)
-                        GenericField9_Required.Visible = CBool(False)
-                        GenericField9_RequiredFieldValidator.Enabled = CBool(False)
+                        GenericField9Div.Visible = False
+                        GenericField9_Required.Visible = False
+                        GenericField9_RequiredFieldValidator.Enabled = False
                     End If
 
                     ' Field 10 follows the same rules: it is built only when visible, and when
@@ -1402,43 +1402,43 @@ Partial Public Class passwords_Shared_editpassword
                             GenericField10_RequiredFieldValidator.ErrorMessage = arrGenericField10(2).Replace("</", "<\/") & " is a required field"
                         End If
 
-                        GenericField10Div.Visible = CBool(True)
+                        GenericField10Div.Visible = True
                         GenericField10_Required.Visible = CBool(arrGenericField10(1))
                         GenericField10_RequiredFieldValidator.Enabled = CBool(arrGenericField10(1))
 
                         Select Case GenericField10FieldType.Text
 
                             Case "1"
-                                GenericField10TextDiv.Visible = CBool(True)
-                                GenericField10FreeTextDiv.Visible = CBool(False)
-                                GenericField10PasswordDiv.Visible = CBool(False)
-                                GenericField10SelectDiv.Visible = CBool(False)
-                                GenericField10RadioDiv.Visible = CBool(False)
-                                GenericField10DateDiv.Visible = CBool(False)
+                                GenericField10TextDiv.Visible = True
+                                GenericField10FreeTextDiv.Visible = False
+                                GenericField10PasswordDiv.Visible = False
+                                GenericField10SelectDiv.Visible = False
+                                GenericField10RadioDiv.Visible = False
+                                GenericField10DateDiv.Visible = False
                                 GenericField10_RequiredFieldValidator.ControlToValidate = "GenericField10"
                             Case "2"
-                                GenericField10TextDiv.Visible = CBool(False)
-                                GenericField10FreeTextDiv.Visible = CBool(True)
-                                GenericField10PasswordDiv.Visible = CBool(False)
-                                GenericField10SelectDiv.Visible = CBool(False)
-                                GenericField10RadioDiv.Visible = CBool(False)
-                                GenericField10DateDiv.Visible = CBool(False)
+                                GenericField10TextDiv.Visible = False
+                                GenericField10FreeTextDiv.Visible = True
+                                GenericField10PasswordDiv.Visible = False
+                                GenericField10SelectDiv.Visible = False
+                                GenericField10RadioDiv.Visible = False
+                                GenericField10DateDiv.Visible = False
                                 GenericField10_RequiredFieldValidator.ControlToValidate = "GenericField10FreeText"
                             Case "3"
-                                GenericField10TextDiv.Visible = CBool(False)
-                                GenericField10FreeTextDiv.Visible = CBool(False)
-                                GenericField10PasswordDiv.Visible = CBool(True)
-                                GenericField10SelectDiv.Visible = CBool(False)
-                                GenericField10RadioDiv.Visible = CBool(False)
-                                GenericField10DateDiv.Visible = CBool(False)
+                                GenericField10TextDiv.Visible = False
+                                GenericField10FreeTextDiv.Visible = False
+                                GenericField10PasswordDiv.Visible = True
+                                GenericField10SelectDiv.Visible = False
+                                GenericField10RadioDiv.Visible = False
+                                GenericField10DateDiv.Visible = False
                                 GenericField10_RequiredFieldValidator.ControlToValidate = "GenericField10Password"
                             Case "4"
-                                GenericField10TextDiv.Visible = CBool(False)
-                                GenericField10FreeTextDiv.Visible = CBool(False)
-                                GenericField10PasswordDiv.Visible = CBool(False)
-                                GenericField10SelectDiv.Visible = CBool(True)
-                                GenericField10RadioDiv.Visible = CBool(False)
-                                GenericField10DateDiv.Visible = CBool(False)
+                                GenericField10TextDiv.Visible = False
+                                GenericField10FreeTextDiv.Visible = False
+                                GenericField10PasswordDiv.Visible = False
+                                GenericField10SelectDiv.Visible = True
+                                GenericField10RadioDiv.Visible = False
+                                GenericField10DateDiv.Visible = False
 
                                 ' Position 6 is split on commas without trimming; an empty string
                                 ' gives one empty choice.
@@ -1456,12 +1456,12 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField10_RequiredFieldValidator.ControlToValidate = "GenericField10Select"
 
                             Case "5"
-                                GenericField10TextDiv.Visible = CBool(False)
-                                GenericField10FreeTextDiv.Visible = CBool(False)
-                                GenericField10PasswordDiv.Visible = CBool(False)
-                                GenericField10SelectDiv.Visible = CBool(False)
-                                GenericField10RadioDiv.Visible = CBool(True)
-                                GenericField10DateDiv.Visible = CBool(False)
+                                GenericField10TextDiv.Visible = False
+                                GenericField10FreeTextDiv.Visible = False
+                                GenericField10PasswordDiv.Visible = False
+                                GenericField10SelectDiv.Visible = False
+                                GenericField10RadioDiv.Visible = True
+                                GenericField10DateDiv.Visible = False
 
                                 Dim SplitArray() As String = arrGenericField10(6).Split(",")
                                 Dim itemCount10 As Integer = 0
@@ -1485,29 +1485,29 @@ Partial Public Class passwords_Shared_editpassword
                                 GenericField10_RequiredFieldValidator.ControlToValidate = "GenericField10Radio"
 
                             Case "6"
-                                GenericField10TextDiv.Visible = CBool(False)
-                                GenericField10FreeTextDiv.Visible = CBool(False)
-                                GenericField10PasswordDiv.Visible = CBool(False)
-                                GenericField10SelectDiv.Visible = CBool(False)
-                                GenericField10RadioDiv.Visible = CBool(False)
-                                GenericField10DateDiv.Visible = CBool(True)
+                                GenericField10TextDiv.Visible = False
+                                GenericField10FreeTextDiv.Visible = False
+                                GenericField10PasswordDiv.Visible = False
+                                GenericField10SelectDiv.Visible = False
+                                GenericField10RadioDiv.Visible = False
+                                GenericField10DateDiv.Visible = True
                                 GenericField10_RequiredFieldValidator.ControlToValidate = "GenericField10Date"
 
                             ' Type "7" uses the plain text box, the same as type "1".
                             Case "7"
-                                GenericField10TextDiv.Visible = CBool(True)
-                                GenericField10FreeTextDiv.Visible = CBool(False)
-                                GenericField10PasswordDiv.Visible = CBool(False)
-                                GenericField10SelectDiv.Visible = CBool(False)
-                                GenericField10RadioDiv.Visible = CBool(False)
-                                GenericField10DateDiv.Visible = CBool(False)
+                                GenericField10TextDiv.Visible = True
+                                GenericField10FreeTextDiv.Visible = False
+                                GenericField10PasswordDiv.Visible = False
+                                GenericField10SelectDiv.Visible = False
+                                GenericField10RadioDiv.Visible = False
+                                GenericField10DateDiv.Visible = False
                                 GenericField10_RequiredFieldValidator.ControlToValidate = "GenericField10"
 
                         End Select
                     Else
-                        GenericField10Div.Visible = CBool(False)
-                        GenericField10_Required.Visible = CBool(False)
-                        GenericField10_RequiredFieldValidator.Enabled = CBool(False)
+                        GenericField10Div.Visible = False
+                        GenericField10_Required.Visible = False
+                        GenericField10_RequiredFieldValidator.Enabled = False
                     End If
 
                 Next
