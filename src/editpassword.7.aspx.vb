@@ -348,17 +348,9 @@ Partial Public Class passwords_Shared_editpassword
                                 Dim itemCount1 As Integer = 0
 
                                 While (itemCount1 < SplitArray.Count())
-                                    Dim item1 As New RadComboBoxItem()
-
                                     Dim item2 As New RadComboBoxItem(SplitArray(itemCount1).ToString(), SplitArray(itemCount1).ToString())
                                     GenericField1Select.Items.Add(item2)
-                                    ' Interlocked.Increment bumps itemCount1 and returns the new
-                                    ' value. Arguments are evaluated left to right, so the second
-                                    ' argument already sees the bumped counter. With itemCount1 =
-                                    ' 2 the call yields 3, itemCount1 - 1 is then 2, and Math.Max
-                                    ' gives 3. The net effect is exactly one step per item, which
-                                    ' the loop bound relies on.
-                                    itemCount1 = Math.Max(System.Threading.Interlocked.Increment(itemCount1), itemCount1 - 1)
+                                    itemCount1 += 1
                                 End While
 
                                 GenericField1_RequiredFieldValidator.ControlToValidate = "GenericField1Select"
@@ -388,9 +380,7 @@ Partial Public Class passwords_Shared_editpassword
                                     End If
 
                                     GenericField1Radio.Items.Add(item1)
-                                    ' Advances the counter by exactly one, as in the drop-down
-                                    ' loop: with itemCount1 = 0 the result is 1.
-                                    itemCount1 = Math.Max(System.Threading.Interlocked.Increment(itemCount1), itemCount1 - 1)
+                                    itemCount1 += 1
                                 End While
 
                                 GenericField1_RequiredFieldValidator.ControlToValidate = "GenericField1Radio"
@@ -482,13 +472,9 @@ Partial Public Class passwords_Shared_editpassword
                                 Dim itemCount2 As Integer = 0
 
                                 While (itemCount2 < SplitArray.Count())
-                                    Dim item1 As New RadComboBoxItem()
-
                                     Dim item2 As New RadComboBoxItem(SplitArray(itemCount2).ToString(), SplitArray(itemCount2).ToString())
                                     GenericField2Select.Items.Add(item2)
-                                    ' Net step of one per pass: with itemCount2 = 1 the counter
-                                    ' becomes 2.
-                                    itemCount2 = Math.Max(System.Threading.Interlocked.Increment(itemCount2), itemCount2 - 1)
+                                    itemCount2 += 1
                                 End While
 
                                 GenericField2_RequiredFieldValidator.ControlToValidate = "GenericField2Select"
@@ -517,7 +503,7 @@ Partial Public Class passwords_Shared_editpassword
                                     End If
 
                                     GenericField2Radio.Items.Add(item1)
-                                    itemCount2 = Math.Max(System.Threading.Interlocked.Increment(itemCount2), itemCount2 - 1)
+                                    itemCount2 += 1
                                 End While
 
                                 GenericField2_RequiredFieldValidator.ControlToValidate = "GenericField2Radio"
@@ -605,11 +591,9 @@ Partial Public Class passwords_Shared_editpassword
                                 Dim itemCount3 As Integer = 0
 
                                 While (itemCount3 < SplitArray.Count())
-                                    Dim item1 As New RadComboBoxItem()
-
                                     Dim item2 As New RadComboBoxItem(SplitArray(itemCount3).ToString(), SplitArray(itemCount3).ToString())
                                     GenericField3Select.Items.Add(item2)
-                                    itemCount3 = Math.Max(System.Threading.Interlocked.Increment(itemCount3), itemCount3 - 1)
+                                    itemCount3 += 1
                                 End While
 
                                 GenericField3_RequiredFieldValidator.ControlToValidate = "GenericField3Select"
@@ -638,7 +622,7 @@ Partial Public Class passwords_Shared_editpassword
                                     End If
 
                                     GenericField3Radio.Items.Add(item1)
-                                    itemCount3 = Math.Max(System.Threading.Interlocked.Increment(itemCount3), itemCount3 - 1)
+                                    itemCount3 += 1
                                 End While
 
                                 GenericField3_RequiredFieldValidator.ControlToValidate = "GenericField3Radio"
@@ -726,11 +710,9 @@ Partial Public Class passwords_Shared_editpassword
                                 Dim itemCount4 As Integer = 0
 
                                 While (itemCount4 < SplitArray.Count())
-                                    Dim item1 As New RadComboBoxItem()
-
                                     Dim item2 As New RadComboBoxItem(SplitArray(itemCount4).ToString(), SplitArray(itemCount4).ToString())
                                     GenericField4Select.Items.Add(item2)
-                                    itemCount4 = Math.Max(System.Threading.Interlocked.Increment(itemCount4), itemCount4 - 1)
+                                    itemCount4 += 1
                                 End While
 
                                 GenericField4_RequiredFieldValidator.ControlToValidate = "GenericField4Select"
@@ -759,7 +741,7 @@ Partial Public Class passwords_Shared_editpassword
                                     End If
 
                                     GenericField4Radio.Items.Add(item1)
-                                    itemCount4 = Math.Max(System.Threading.Interlocked.Increment(itemCount4), itemCount4 - 1)
+                                    itemCount4 += 1
                                 End While
 
                                 GenericField4_RequiredFieldValidator.ControlToValidate = "GenericField4Radio"
@@ -846,11 +828,9 @@ Partial Public Class passwords_Shared_editpassword
                                 Dim itemCount5 As Integer = 0
 
                                 While (itemCount5 < SplitArray.Count())
-                                    Dim item1 As New RadComboBoxItem()
-
                                     Dim item2 As New RadComboBoxItem(SplitArray(itemCount5).ToString(), SplitArray(itemCount5).ToString())
                                     GenericField5Select.Items.Add(item2)
-                                    itemCount5 = Math.Max(System.Threading.Interlocked.Increment(itemCount5), itemCount5 - 1)
+                                    itemCount5 += 1
                                 End While
 
                                 GenericField5_RequiredFieldValidator.ControlToValidate = "GenericField5Select"
@@ -879,7 +859,7 @@ Partial Public Class passwords_Shared_editpassword
                                     End If
 
                                     GenericField5Radio.Items.Add(item1)
-                                    itemCount5 = Math.Max(System.Threading.Interlocked.Increment(itemCount5), itemCount5 - 1)
+                                    itemCount5 += 1
                                 End While
 
                                 GenericField5_RequiredFieldValidator.ControlToValidate = "GenericField5Radio"
@@ -966,11 +946,9 @@ Partial Public Class passwords_Shared_editpassword
                                 Dim itemCount6 As Integer = 0
 
                                 While (itemCount6 < SplitArray.Count())
-                                    Dim item1 As New RadComboBoxItem()
-
                                     Dim item2 As New RadComboBoxItem(SplitArray(itemCount6).ToString(), SplitArray(itemCount6).ToString())
                                     GenericField6Select.Items.Add(item2)
-                                    itemCount6 = Math.Max(System.Threading.Interlocked.Increment(itemCount6), itemCount6 - 1)
+                                    itemCount6 += 1
                                 End While
 
                                 GenericField6_RequiredFieldValidator.ControlToValidate = "GenericField6Select"
@@ -999,7 +977,7 @@ Partial Public Class passwords_Shared_editpassword
                                     End If
 
                                     GenericField6Radio.Items.Add(item1)
-                                    itemCount6 = Math.Max(System.Threading.Interlocked.Increment(itemCount6), itemCount6 - 1)
+                                    itemCount6 += 1
                                 End While
 
                                 GenericField6_RequiredFieldValidator.ControlToValidate = "GenericField6Radio"
@@ -1086,11 +1064,9 @@ Partial Public Class passwords_Shared_editpassword
                                 Dim itemCount7 As Integer = 0
 
                                 While (itemCount7 < SplitArray.Count())
-                                    Dim item1 As New RadComboBoxItem()
-
                                     Dim item2 As New RadComboBoxItem(SplitArray(itemCount7).ToString(), SplitArray(itemCount7).ToString())
                                     GenericField7Select.Items.Add(item2)
-                                    itemCount7 = Math.Max(System.Threading.Interlocked.Increment(itemCount7), itemCount7 - 1)
+                                    itemCount7 += 1
                                 End While
 
                                 GenericField7_RequiredFieldValidator.ControlToValidate = "GenericField7Select"
@@ -1119,7 +1095,7 @@ Partial Public Class passwords_Shared_editpassword
                                     End If
 
                                     GenericField7Radio.Items.Add(item1)
-                                    itemCount7 = Math.Max(System.Threading.Interlocked.Increment(itemCount7), itemCount7 - 1)
+                                    itemCount7 += 1
                                 End While
 
                                 GenericField7_RequiredFieldValidator.ControlToValidate = "GenericField7Radio"
@@ -1206,11 +1182,9 @@ Partial Public Class passwords_Shared_editpassword
                                 Dim itemCount8 As Integer = 0
 
                                 While (itemCount8 < SplitArray.Count())
-                                    Dim item1 As New RadComboBoxItem()
-
                                     Dim item2 As New RadComboBoxItem(SplitArray(itemCount8).ToString(), SplitArray(itemCount8).ToString())
                                     GenericField8Select.Items.Add(item2)
-                                    itemCount8 = Math.Max(System.Threading.Interlocked.Increment(itemCount8), itemCount8 - 1)
+                                    itemCount8 += 1
                                 End While
 
                                 GenericField8_RequiredFieldValidator.ControlToValidate = "GenericField8Select"
@@ -1239,7 +1213,7 @@ Partial Public Class passwords_Shared_editpassword
                                     End If
 
                                     GenericField8Radio.Items.Add(item1)
-                                    itemCount8 = Math.Max(System.Threading.Interlocked.Increment(itemCount8), itemCount8 - 1)
+                                    itemCount8 += 1
                                 End While
 
                                 GenericField8_RequiredFieldValidator.ControlToValidate = "GenericField8Radio"
@@ -1326,11 +1300,9 @@ Partial Public Class passwords_Shared_editpassword
                                 Dim itemCount9 As Integer = 0
 
                                 While (itemCount9 < SplitArray.Count())
-                                    Dim item1 As New RadComboBoxItem()
-
                                     Dim item2 As New RadComboBoxItem(SplitArray(itemCount9).ToString(), SplitArray(itemCount9).ToString())
                                     GenericField9Select.Items.Add(item2)
-                                    itemCount9 = Math.Max(System.Threading.Interlocked.Increment(itemCount9), itemCount9 - 1)
+                                    itemCount9 += 1
                                 End While
 
                                 GenericField9_RequiredFieldValidator.ControlToValidate = "GenericField9Select"
@@ -1359,7 +1331,7 @@ Partial Public Class passwords_Shared_editpassword
                                     End If
 
                                     GenericField9Radio.Items.Add(item1)
-                                    itemCount9 = Math.Max(System.Threading.Interlocked.Increment(itemCount9), itemCount9 - 1)
+                                    itemCount9 += 1
                                 End While
 
                                 GenericField9_RequiredFieldValidator.ControlToValidate = "GenericField9Radio"
@@ -1446,11 +1418,9 @@ Partial Public Class passwords_Shared_editpassword
                                 Dim itemCount10 As Integer = 0
 
                                 While (itemCount10 < SplitArray.Count())
-                                    Dim item1 As New RadComboBoxItem()
-
                                     Dim item2 As New RadComboBoxItem(SplitArray(itemCount10).ToString(), SplitArray(itemCount10).ToString())
                                     GenericField10Select.Items.Add(item2)
-                                    itemCount10 = Math.Max(System.Threading.Interlocked.Increment(itemCount10), itemCount10 - 1)
+                                    itemCount10 += 1
                                 End While
 
                                 GenericField10_RequiredFieldValidator.ControlToValidate = "GenericField10Select"
@@ -1479,7 +1449,7 @@ Partial Public Class passwords_Shared_editpassword
                                     End If
 
                                     GenericField10Radio.Items.Add(item1)
-                                    itemCount10 = Math.Max(System.Threading.Interlocked.Increment(itemCount10), itemCount10 - 1)
+                                    itemCount10 += 1
                                 End While
 
                                 GenericField10_RequiredFieldValidator.ControlToValidate = "GenericField10Radio"
