@@ -25,7 +25,7 @@ Partial Class passwords_Shared_editpassword
 
         Dim ScheduledAccountName As String = ""
         Dim ScheduledAccountPassword As String = ""
-        Dim currentUserId As String = "0"
+        Dim privilegedAccountID As String = "0"
 
         Dim FQDN As String = ""
         Dim LDAP As String = ""
@@ -52,7 +52,7 @@ Partial Class passwords_Shared_editpassword
                 ' Need to obtain the service account credentials for this domain
                 UseDomainCredentials = True
 
-                currentUserId = PrivilegedAccounts.SelectedValue
+                privilegedAccountID = PrivilegedAccounts.SelectedValue
 
                 objGetPrivilegedAccount = New DataTable
 
@@ -103,7 +103,7 @@ Partial Class passwords_Shared_editpassword
                 End If
 
                 ' Need to get the service account credentials for the corresponding domain record - here is user trying to reset a domain account
-                objGetPrivilegedAccount = Passwordstate.PrivilegedAccount.QueryPrivilegedAccount(currentUserId, "", True)
+                objGetPrivilegedAccount = Passwordstate.PrivilegedAccount.QueryPrivilegedAccount(privilegedAccountID, "", True)
 
                 ' We have a record found for a Domain record selected
                 For Each dr In objGetPrivilegedAccount.Rows
@@ -334,18 +334,18 @@ Partial Class passwords_Shared_editpassword
             End If
 
             Dim HostID As String = "0"
-            Dim HostHostID As String = "0"
+            Dim ADDomainID As String = "0"
             Dim HostName As String = ""
             Dim HostType As String = ""
             Dim HostSQLInstanceName As String = ""
             Dim HostSQLPortNumber As String = ""
             Dim HostRemoteConnectionPortNumber As Int32 = 0
             Dim HostOperatingSystem As String = ""
-            ' The same entry becomes HostHostID for a domain image and HostID otherwise. The other
+            ' The same entry becomes ADDomainID for a domain image and HostID otherwise. The other
             ' one stays "0", and both are saved separately in the reset options below.
             If DomainOrHost.Entries.Count <> "0" Then
                 If ImageComboBox.SelectedItem.Text = "Active Directory" Then
-                    HostHostID = DomainOrHost.Entries(0).Value.ToString
+                    ADDomainID = DomainOrHost.Entries(0).Value.ToString
                 Else
                     HostID = DomainOrHost.Entries(0).Value.ToString
                 End If
@@ -403,12 +403,12 @@ Partial Class passwords_Shared_editpassword
 
             ' Times are joined as "hour:minute", so an hour of "2" and a minute of "30" give
             ' "2:30".
-            Dim PasswordExpiryScheduledTime As String = AG_HourRadComboBox.SelectedValue + ":" + AG_MinuteRadComboBox.SelectedValue
-            Dim PasswordResetScheduledTime As String = Val_HourRadComboBox.SelectedValue + ":" + Val_MinuteRadComboBox.SelectedValue
+            Dim EnableResetSchedule_Time As String = AG_HourRadComboBox.SelectedValue + ":" + AG_MinuteRadComboBox.SelectedValue
+            Dim HeartBeatTime As String = Val_HourRadComboBox.SelectedValue + ":" + Val_MinuteRadComboBox.SelectedValue
 
-            Passwordstate.Password.UpdateResetAndHeartbeatOptions(Session("PasswordID"), EnablePasswordResetSchedule.Checked, PasswordExpiryScheduledTime, AddDaysToExpiryDate.Text,
-                                                    PasswordResetEnabled.Checked, Scripts.SelectedValue, PrivilegedAccounts.SelectedValue, PasswordResetScheduledTime,
-                                                    HeartbeatEnabled.Checked, ValidationScripts.SelectedValue, HostID, HostHostID, ValidatewithPrivAccount.Checked)
+            Passwordstate.Password.UpdateResetAndHeartbeatOptions(Session("PasswordID"), EnablePasswordResetSchedule.Checked, EnableResetSchedule_Time, AddDaysToExpiryDate.Text,
+                                                    PasswordResetEnabled.Checked, Scripts.SelectedValue, PrivilegedAccounts.SelectedValue, HeartBeatTime,
+                                                    HeartbeatEnabled.Checked, ValidationScripts.SelectedValue, HostID, ADDomainID, ValidatewithPrivAccount.Checked)
 
             ' The access reason is cleared after a save.
             Session("AccessReason") = Nothing

@@ -361,7 +361,7 @@ Partial Class passwords_Shared_editpassword
         ' Me. is required here because the local variables have the same names as the controls.
         Dim Description As String = Me.Description.Text
         Dim UserName As String = Me.UserName.Text
-        Dim UserNameForAudit As String = ""
+        Dim RecordDetails As String = ""
 
         ' SingleLine means the password is currently shown, so this branch masks it again without
         ' auditing.
@@ -383,19 +383,19 @@ Partial Class passwords_Shared_editpassword
             ' For example: "Ann Lee (12) viewed the password for 'Web Server' (Infrastructure).
             ' (Title = Web Server, UserName = admin)."
             AuditData = HttpContext.Current.Session("FirstName") & " " & HttpContext.Current.Session("Surname") & " (" & HttpContext.Current.Session("UserID") & ") viewed the password for '" & Title_Field.Text & "' (" & Session("PasswordList") & "). "
-            UserNameForAudit = "(Title = " + Title
+            RecordDetails = "(Title = " + Title
 
             ' Empty user names and descriptions are left out of the summary, so the audit line has
             ' no blank entries.
             If UserName <> "" Then
-                UserNameForAudit = UserNameForAudit + ", UserName = " + UserName
+                RecordDetails = RecordDetails + ", UserName = " + UserName
             End If
 
             If Description <> "" Then
-                UserNameForAudit = UserNameForAudit + ", Description = " + Description
+                RecordDetails = RecordDetails + ", Description = " + Description
             End If
 
-            AuditData = AuditData + UserNameForAudit + ")."
+            AuditData = AuditData + RecordDetails + ")."
 
             ' A missing session value compares equal to "" here, so a missing access reason and an
             ' empty one are treated the same.

@@ -23,17 +23,17 @@ Partial Class passwords_Shared_editpassword
 
     Private Sub PopulateHiddenPasswordGeneratorFields(ByVal PasswordGeneratorID As Integer)
 
-        Dim ds As New DataTable
-        ds = Passwordstate.PasswordGenerator.QueryPasswordGeneratorOptions(PasswordGeneratorID)
+        Dim dt As New DataTable
+        dt = Passwordstate.PasswordGenerator.QueryPasswordGeneratorOptions(PasswordGeneratorID)
         Dim dr As DataRow
-        ' Redirect with False does not end the response, so execution continues to ds.Dispose.
+        ' Redirect with False does not end the response, so execution continues to dt.Dispose.
         ' FunctionCall records where the missing record was detected.
-        If ds.Rows.Count = 0 Then
+        If dt.Rows.Count = 0 Then
             System.Web.HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", " + "Method = " + System.Reflection.MethodInfo.GetCurrentMethod.Name.ToString
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
             ' If several rows come back, the last one's options win.
-            For Each dr In ds.Rows
+            For Each dr In dt.Rows
 
                 PG_IncludeAlphaSpecial.Checked = dr("PG_IncludeAlphaSpecial")
                 PG_IncludeWordPhrases.Checked = dr("PG_IncludeWordPhrases")
@@ -64,7 +64,7 @@ Partial Class passwords_Shared_editpassword
 
         End If
 
-        ds.Dispose()
+        dt.Dispose()
 
     End Sub
 
@@ -74,12 +74,12 @@ Partial Class passwords_Shared_editpassword
 
     Protected Sub GeneratePasswordButton_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles GeneratePasswordButton.Click
 
-        Dim publicKey As String = ""
-        Dim selectValue As String
+        Dim newPassword As String = ""
+        Dim script As String
 
         ' CInt throws on empty or non-numeric length and word-count boxes, so these fields must
         ' hold integers before generating.
-        publicKey = Passwordstate.RandomPassword.Generate(PG_IncludeAlphaSpecial.Checked, PG_IncludeWordPhrases.Checked, CInt(MinLength.Text), CInt(MaxLength.Text), LowerCaseChars.Checked, UpperCaseChars.Checked, NumberChars.Checked, _
+        newPassword = Passwordstate.RandomPassword.Generate(PG_IncludeAlphaSpecial.Checked, PG_IncludeWordPhrases.Checked, CInt(MinLength.Text), CInt(MaxLength.Text), LowerCaseChars.Checked, UpperCaseChars.Checked, NumberChars.Checked, _
                                                        IncludeHigherAlphaRatio.Checked, IncludeAmbiguousChars.Checked, IncludeSpecialChars.Checked, SpecialChars.Text, IncludeBrackets.Checked, BracketChars.Text, CInt(PG_NumberOfWords.Text), CInt(PG_MaximumWordLength.Text), _
                                                        PG_PrefixAppendWords.Text, PG_SeparateWordsWith.Text, CInt(Session("PasswordListID")), PG_ExcludeChars.Text, PG_GeneratePattern.Checked, PG_Pattern.Text)
 
@@ -87,26 +87,26 @@ Partial Class passwords_Shared_editpassword
         ' attribute has to carry the generated password. Both branches also fill the confirm box
         ' and the copy button.
         If Password.TextMode = TextBoxMode.SingleLine Then
-            Password.Text = publicKey
-            ConfirmPassword.Text = publicKey
-            CopyClipboard.Attributes("PasswordValue") = publicKey
+            Password.Text = newPassword
+            ConfirmPassword.Text = newPassword
+            CopyClipboard.Attributes("PasswordValue") = newPassword
             Password.Focus()
         Else
-            Password.Attributes.Add("value", publicKey)
-            ConfirmPassword.Attributes.Add("value", publicKey)
-            CopyClipboard.Attributes("PasswordValue") = publicKey
+            Password.Attributes.Add("value", newPassword)
+            ConfirmPassword.Attributes.Add("value", newPassword)
+            CopyClipboard.Attributes("PasswordValue") = newPassword
             Password.Focus()
         End If
 
         ' The compliance check runs on the client once the new password is in place.
-        selectValue = "BeginPasswordCheckCompliance();"
-        ScriptManager.RegisterStartupScript(Me, Me.GetType, "BeginPasswordCheckCompliance4", selectValue.ToString, True)
+        script = "BeginPasswordCheckCompliance();"
+        ScriptManager.RegisterStartupScript(Me, Me.GetType, "BeginPasswordCheckCompliance4", script.ToString, True)
 
     End Sub
 
     Protected Sub AddAuditLink_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddAuditLink.Click
 
-        Dim selectValue As String
+        Dim script As String
         Dim results() As String
         Dim passwordName As String = ""
         Dim passwordFieldLabel As String = ""
@@ -195,8 +195,8 @@ Partial Class passwords_Shared_editpassword
         Passwordstate.Audit.AddAuditing(passwordName, reason, CInt(Session("PasswordListID")), CInt(Session("PasswordID")))
 
         ' The clipboard-clear script is registered only after the audit entry is written.
-        selectValue = "top.initiateClipboardClear();"
-        ScriptManager.RegisterStartupScript(Me, Me.GetType, "initiateClipboardClear", selectValue.ToString, True)
+        script = "top.initiateClipboardClear();"
+        ScriptManager.RegisterStartupScript(Me, Me.GetType, "initiateClipboardClear", script.ToString, True)
 
     End Sub
 
@@ -213,8 +213,8 @@ Partial Class passwords_Shared_editpassword
                 badPasswordsFound = "True"
             End If
         Else
-            For Each _bp As String In badPasswordsArray
-                If strPassword.Contains(LCase(_bp)) Then
+            For Each badPassword As String In badPasswordsArray
+                If strPassword.Contains(LCase(badPassword)) Then
                     badPasswordsFound = "True"
                     Exit For
                 End If
@@ -247,21 +247,21 @@ Partial Class passwords_Shared_editpassword
 
     Protected Sub CheckPasswordButton_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles CheckPasswordButton.Click
 
-        Dim displayActionPopup As Boolean = True
-        Dim validationErrors As String = ""
+        Dim isActiveDirectory As Boolean = True
+        Dim popupScript As String = ""
         Dim allRequiredFieldsSpecified As Boolean = True
         Dim domainName As String = ""
         Dim hostName As String = ""
-        Dim ViewSelected As String = ""
+        Dim accountType As String = ""
         Dim validationScriptID As String = "0"
         Dim privilegedAccountID As String = "0"
-        Dim setPasswordsInOtherSystems As Boolean = False
+        Dim heartbeatSucceeded As Boolean = False
         ' "\n" is written here as an escape sequence inside the alert text rather than as a real
         ' newline.
         Dim popUpMessage As String = "Please select the following before a Heartbeat is performed:\n\n"
 
         ' Validation Check of all Required Fields 
-        ViewSelected = ImageComboBox.SelectedItem.Text
+        accountType = ImageComboBox.SelectedItem.Text
         validationScriptID = ValidationScripts.SelectedValue
 
         If UserName.Text = "" Or Password.Text = "" Then
@@ -269,7 +269,7 @@ Partial Class passwords_Shared_editpassword
             popUpMessage += "Username or Password not Specified.\n"
         End If
 
-        If ViewSelected = "" Then
+        If accountType = "" Then
             allRequiredFieldsSpecified = False
             popUpMessage += "No Account Type Selected.\n"
         End If
@@ -290,11 +290,11 @@ Partial Class passwords_Shared_editpassword
 
             ' Active Directory accounts are checked against the domain alone. Other types pass the
             ' host and can use a privileged account, which must then be chosen (ID not "0").
-            If ViewSelected = "Active Directory" Then
-                displayActionPopup = True
+            If accountType = "Active Directory" Then
+                isActiveDirectory = True
                 domainName = DomainOrHost.Entries.Item(0).Value.ToString
             Else
-                displayActionPopup = False
+                isActiveDirectory = False
                 hostName = DomainOrHost.Entries.Item(0).Value.ToString
                 If ValidatewithPrivAccount.Checked Then
                     privilegedAccountID = PrivilegedAccounts.SelectedValue
@@ -313,21 +313,21 @@ Partial Class passwords_Shared_editpassword
         Else
 
             ' Execute the Heartbeat Process
-            If displayActionPopup Then
-                setPasswordsInOtherSystems = Passwordstate.Password.ProcessAccountHeartbeatFromEditAddScreen(Session("PasswordID"), Session("PasswordListID"), "", domainName, ViewSelected, UserName.Text, Password.Text, validationScriptID, "", "", "")
+            If isActiveDirectory Then
+                heartbeatSucceeded = Passwordstate.Password.ProcessAccountHeartbeatFromEditAddScreen(Session("PasswordID"), Session("PasswordListID"), "", domainName, accountType, UserName.Text, Password.Text, validationScriptID, "", "", "")
             Else
-                setPasswordsInOtherSystems = Passwordstate.Password.ProcessAccountHeartbeatFromEditAddScreen(Session("PasswordID"), Session("PasswordListID"), hostName, "", ViewSelected, UserName.Text, Password.Text, validationScriptID, privilegedAccountID, Title_Field.Text, URL.Text)
+                heartbeatSucceeded = Passwordstate.Password.ProcessAccountHeartbeatFromEditAddScreen(Session("PasswordID"), Session("PasswordListID"), hostName, "", accountType, UserName.Text, Password.Text, validationScriptID, privilegedAccountID, Title_Field.Text, URL.Text)
             End If
 
-            If setPasswordsInOtherSystems Then
-                validationErrors = "displayPopupMessage('Username and Password Correct.');"
+            If heartbeatSucceeded Then
+                popupScript = "displayPopupMessage('Username and Password Correct.');"
             Else
-                validationErrors = "displayPopupMessage('Failure - Please check auditing data for reason.');"
+                popupScript = "displayPopupMessage('Failure - Please check auditing data for reason.');"
             End If
 
             ' The icon changes after every heartbeat attempt, whether it passed or failed.
             CheckPasswordButton.ImageUrl = "~/images/red-heartbeat-16.png"
-            ScriptManager.RegisterStartupScript(Me, Me.GetType, "MyPopup1", validationErrors.ToString, True)
+            ScriptManager.RegisterStartupScript(Me, Me.GetType, "MyPopup1", popupScript.ToString, True)
 
         End If
 
@@ -341,7 +341,7 @@ Partial Class passwords_Shared_editpassword
     Public Function ProcessActiveDirectoryActions(ByVal UserID As String, ByVal FQDN As String, ByVal PrivilegedAccountUserName As String, ByVal PrivilegedAccountPasswword As String, ByVal LDAP As Boolean) As Boolean
 
         Dim skipProcessing As Boolean = False
-        Dim selectValue As String
+        Dim script As String
         Dim succesful As Boolean = False
         Dim ActionsPerformed As String = ""
         Dim AuthenticationType As Integer = 1
@@ -432,8 +432,8 @@ Partial Class passwords_Shared_editpassword
         End Try
 
         If Not succesful Then
-            selectValue = "ShowVerifyStatus('Error Occurred - Please check Auditing data for more information.');"
-            ScriptManager.RegisterStartupScript(Me, Me.GetType, "ShowVerifyStatus", selectValue.ToString, True)
+            script = "ShowVerifyStatus('Error Occurred - Please check Auditing data for more information.');"
+            ScriptManager.RegisterStartupScript(Me, Me.GetType, "ShowVerifyStatus", script.ToString, True)
         End If
 
         Return succesful
@@ -479,15 +479,15 @@ Partial Class passwords_Shared_editpassword
     End Sub
 
     Protected Sub GenericField1GeneratePasswordButton_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles GenericField1GeneratePasswordButton.Click
-        Dim publicKey As String = GeneratePassword(GenericField1PasswordGeneratorID.Text)
+        Dim newPassword As String = GeneratePassword(GenericField1PasswordGeneratorID.Text)
         ' The generated value is also placed on the copy button so that a clipboard copy picks up
         ' the new password.
         If GenericField1Password.TextMode = TextBoxMode.SingleLine Then
-            GenericField1Password.Text = publicKey
-            CopyClipboard.Attributes("PasswordValue") = publicKey
+            GenericField1Password.Text = newPassword
+            CopyClipboard.Attributes("PasswordValue") = newPassword
         Else
-            GenericField1Password.Attributes.Add("value", publicKey)
-            CopyClipboard.Attributes("PasswordValue") = publicKey
+            GenericField1Password.Attributes.Add("value", newPassword)
+            CopyClipboard.Attributes("PasswordValue") = newPassword
         End If
     End Sub
 

@@ -10,9 +10,9 @@ Partial Class passwords_Shared_editpassword
     Protected Sub GenericField9VisibilityButton_Click(sender As Object, e As ImageClickEventArgs) Handles GenericField9VisibilityButton.Click
         Dim AuditDescription As String = ""
         Dim Title As String = Title_Field.Text
-        Dim Descrption As String = Description.Text
-        Dim UserNamee As String = UserName.Text
-        Dim GenericFieldEvent As String = ""
+        Dim DescriptionValue As String = Description.Text
+        Dim UserNameValue As String = UserName.Text
+        Dim RecordDetails As String = ""
         ' SingleLine means the field is currently shown in clear text, so this branch masks it
         ' again. Only the opposite branch, which reveals the value, writes an audit entry.
         If GenericField9Password.TextMode = TextBoxMode.SingleLine Then
@@ -31,10 +31,10 @@ Partial Class passwords_Shared_editpassword
             ' label>) for 'Router' (<list>). (Title = Router, UserName = admin)." The UserName and
             ' Description parts are left out when those fields are empty.
             AuditDescription = System.Web.HttpContext.Current.Session("FirstName") & " " & System.Web.HttpContext.Current.Session("Surname") & " (" & System.Web.HttpContext.Current.Session("UserID") & ") viewed the password (" & GenericField9Label.Text & ") for '" & Title_Field.Text & "' (" & Session("PasswordList") & "). "
-            GenericFieldEvent = "(Title = " & Title
-            If UserNamee <> "" Then GenericFieldEvent &= ", UserName = " & UserNamee
-            If Descrption <> "" Then GenericFieldEvent &= ", Description = " & Descrption
-            AuditDescription = AuditDescription & GenericFieldEvent & ")."
+            RecordDetails = "(Title = " & Title
+            If UserNameValue <> "" Then RecordDetails &= ", UserName = " & UserNameValue
+            If DescriptionValue <> "" Then RecordDetails &= ", Description = " & DescriptionValue
+            AuditDescription = AuditDescription & RecordDetails & ")."
             ' An absent reason compares equal to an empty string in VB, so it is skipped just like
             ' an empty one.
             If Session("AccessReason") <> "" Then
@@ -72,9 +72,9 @@ Partial Class passwords_Shared_editpassword
     Protected Sub GenericField10VisibilityButton_Click(sender As Object, e As ImageClickEventArgs) Handles GenericField10VisibilityButton.Click
         Dim AuditDescription As String = ""
         Dim Title As String = Title_Field.Text
-        Dim Descrption As String = Description.Text
-        Dim UserNamee As String = UserName.Text
-        Dim GenericFieldEvent As String = ""
+        Dim DescriptionValue As String = Description.Text
+        Dim UserNameValue As String = UserName.Text
+        Dim RecordDetails As String = ""
         If GenericField10Password.TextMode = TextBoxMode.SingleLine Then
             GenericField10Password.TextMode = TextBoxMode.Password
             GenericField10VisibilityButton.ImageUrl = "~/images/zoomin.png"
@@ -85,10 +85,10 @@ Partial Class passwords_Shared_editpassword
             GenericField10Password.Attributes.Add("value", GenericField10Password.Text)
 
             AuditDescription = System.Web.HttpContext.Current.Session("FirstName") & " " & System.Web.HttpContext.Current.Session("Surname") & " (" & System.Web.HttpContext.Current.Session("UserID") & ") viewed the password (" & GenericField10Label.Text & ") for '" & Title_Field.Text & "' (" & Session("PasswordList") & "). "
-            GenericFieldEvent = "(Title = " & Title
-            If UserNamee <> "" Then GenericFieldEvent &= ", UserName = " & UserNamee
-            If Descrption <> "" Then GenericFieldEvent &= ", Description = " & Descrption
-            AuditDescription = AuditDescription & GenericFieldEvent & ")."
+            RecordDetails = "(Title = " & Title
+            If UserNameValue <> "" Then RecordDetails &= ", UserName = " & UserNameValue
+            If DescriptionValue <> "" Then RecordDetails &= ", Description = " & DescriptionValue
+            AuditDescription = AuditDescription & RecordDetails & ")."
             If Session("AccessReason") <> "" Then
                 AuditDescription += " Reason: " & Session("AccessReason")
                 If Right(Session("AccessReason"), 1) <> "." Then AuditDescription += "."
@@ -371,15 +371,15 @@ Partial Class passwords_Shared_editpassword
             Dim AuditDescription As String = ""
             Dim SpeltOutDescription As String = ""
             Dim Title As String = Title_Field.Text
-            Dim Descrption As String = Description.Text
-            Dim UserNamee As String = UserName.Text
-            Dim SpeltOutEvent As String = ""
+            Dim DescriptionValue As String = Description.Text
+            Dim UserNameValue As String = UserName.Text
+            Dim RecordDetails As String = ""
 
             AuditDescription = System.Web.HttpContext.Current.Session("FirstName") & " " & System.Web.HttpContext.Current.Session("Surname") & " (" & System.Web.HttpContext.Current.Session("UserID") & ") viewed the password for '" & Title_Field.Text & "' (" & Session("PasswordList") & "). "
-            SpeltOutEvent = "(Title = " & Title
-            If UserNamee <> "" Then SpeltOutEvent &= ", UserName = " & UserNamee
-            If Descrption <> "" Then SpeltOutEvent &= ", Description = " & Descrption
-            AuditDescription = AuditDescription & SpeltOutEvent & ")."
+            RecordDetails = "(Title = " & Title
+            If UserNameValue <> "" Then RecordDetails &= ", UserName = " & UserNameValue
+            If DescriptionValue <> "" Then RecordDetails &= ", Description = " & DescriptionValue
+            AuditDescription = AuditDescription & RecordDetails & ")."
             If Session("AccessReason") <> "" Then
                 AuditDescription += " Reason: " & Session("AccessReason")
                 If Right(Session("AccessReason"), 1) <> "." Then AuditDescription += "."
