@@ -13,8 +13,7 @@ Friend Class FastObjectFactory_app_web_editpassword_aspx_408d15b8
     ''' Each call returns a new page instance.
     ''' </summary>
     Public Shared Function Create_ASP_passwords_shared_editpassword_aspx() As Object
-        Dim page As Object = New ASP.passwords_shared_editpassword_aspx
-        Return page
+        Return New ASP.passwords_shared_editpassword_aspx
     End Function
 End Class
 End Namespace
