@@ -230,15 +230,16 @@ Partial Class passwords_Shared_editpassword
         Using conn As New SqlConnection(ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             conn.Open()
 
-            ' Entries come back longest first. Each one is also written to BadPasswords followed
-            ' by "¿", so the text ends with a separator, e.g. "qwerty¿abc¿".
+            ' Entries come back longest first and are kept lowercased, as CheckForBadPasswords
+            ' compares them with the lowercased password. Each one is also written to BadPasswords
+            ' as stored, followed by "¿", so the text ends with a separator, e.g. "qwerty¿abc¿".
             Dim sql As String = "SELECT BadPassword FROM [BadPasswords] ORDER BY LEN(BadPassword) DESC"
 
             Dim objSQLCommand As New SqlCommand(sql, conn)
             Dim reader As SqlDataReader = objSQLCommand.ExecuteReader()
             If reader.HasRows Then
                 Do While reader.Read()
-                    badPasswordsArray.Add(reader("BadPassword").ToString)
+                    badPasswordsArray.Add(LCase(reader("BadPassword").ToString))
                     BadPasswords.Text += reader("BadPassword").ToString & "¿"
                 Loop
             End If

@@ -117,8 +117,11 @@ Public Class SaveTests
     <Fact>
     Public Sub Save_BadPassword_Alerts()
         Dim id As Integer = Site.AddPassword("Bad password test", "bad", "Bad#Pass2024")
-        Dim page As Browser = Save(id, New Dictionary(Of String, String) From {{"Password", "LetMeIn"}, {"ConfirmPassword", "LetMeIn"}})
-        Assert.True(Alerted(page, "A 'Bad Password' has been detected, and settings for this Password List are preventing you from saving the record. Please specify a different password."), page.Html)
+        ' "letmein" is stored lowercased and "Password1" with a capital; both match whatever the case typed.
+        For Each badPassword As String In {"LetMeIn", "Password1"}
+            Dim page As Browser = Save(id, New Dictionary(Of String, String) From {{"Password", badPassword}, {"ConfirmPassword", badPassword}})
+            Assert.True(Alerted(page, "A 'Bad Password' has been detected, and settings for this Password List are preventing you from saving the record. Please specify a different password."), page.Html)
+        Next
         Assert.Equal("Bad#Pass2024", Site.Scalar("SELECT [Password] FROM [Passwords] WHERE [PasswordID] = @p0", id))
     End Sub
 
