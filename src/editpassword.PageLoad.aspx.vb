@@ -483,7 +483,8 @@ Partial Class passwords_Shared_editpassword
             If AccountTypeDiv.Visible = True Then
 
                 hiddenFromRSL = False
-                accountType = ImageComboBox.SelectedItem.Text
+                ' A password with no account type selects no item and keeps accountType empty.
+                If ImageComboBox.SelectedValue <> "" Then accountType = ImageComboBox.SelectedItem.Text
 
                 If accountType = "Active Directory" Then
 

@@ -13,8 +13,8 @@ Partial Class passwords_Shared_editpassword
     ''' <summary>
     ''' Fills the edit form for the password named by session PasswordListID and PasswordID. Each
     ''' Original control keeps the loaded value so a save can tell which fields changed. Failures
-    ''' are recorded in session and the debug log rather than rethrown, and the table is always
-    ''' disposed.
+    ''' are recorded in session and the debug log and then rethrown, so a partly filled form
+    ''' that skipped the checkout routing is never shown. The table is always disposed.
     ''' </summary>
     Private Sub PopulateFields()
         Dim dt As DataTable = New DataTable
@@ -234,18 +234,17 @@ Partial Class passwords_Shared_editpassword
                     End If
 
                     ' QueryAccountTypes runs before the ImageComboBox check below because that
-                    ' check reads ImageComboBox.SelectedItem.Text. With no selected item, that
-                    ' read fails and the Catch block stops the rest of the form from loading.
+                    ' check reads ImageComboBox.SelectedItem.Text. A password with no account type
+                    ' (or one no longer listed) selects no item and takes the Else branch.
                     QueryAccountTypes(dr("AccountTypeID").ToString()) ' Had to load this value so it uploads correct fields
                     OriginalAccountTypeID.Text = dr("AccountTypeID").ToString()
 
                     ' Validating with a privileged account stays enabled only for these image
                     ' names, and each comparison is an exact, case-sensitive text match. Any other
-                    ' image forces the box unchecked and disabled.
-                    If ImageComboBox.SelectedItem.Text = "Linux" Or ImageComboBox.SelectedItem.Text = "Mac OS X" Or ImageComboBox.SelectedItem.Text = "Ubuntu" Or ImageComboBox.SelectedItem.Text = "SUSE Enterprise Desktop" Or ImageComboBox.SelectedItem.Text = "SUSE Enterprise Server" Or ImageComboBox.SelectedItem.Text = "CentOS" Or ImageComboBox.SelectedItem.Text = "Fedora" Or ImageComboBox.SelectedItem.Text = "Mint" Or ImageComboBox.SelectedItem.Text = "Debian" Or ImageComboBox.SelectedItem.Text = "Oracle Linux" Or ImageComboBox.SelectedItem.Text = "Oracle Solaris" Or ImageComboBox.SelectedItem.Text = "RedHat Linux" Or ImageComboBox.SelectedItem.Text = "Scientific Linux" Or ImageComboBox.SelectedItem.Text = "Solaris" Or ImageComboBox.SelectedItem.Text = "Open SUSE" Or ImageComboBox.SelectedItem.Text = "FreeBSD" Then
+                    ' image, or none, forces the box unchecked and disabled.
+                    If ImageComboBox.SelectedValue <> "" AndAlso (ImageComboBox.SelectedItem.Text = "Linux" Or ImageComboBox.SelectedItem.Text = "Mac OS X" Or ImageComboBox.SelectedItem.Text = "Ubuntu" Or ImageComboBox.SelectedItem.Text = "SUSE Enterprise Desktop" Or ImageComboBox.SelectedItem.Text = "SUSE Enterprise Server" Or ImageComboBox.SelectedItem.Text = "CentOS" Or ImageComboBox.SelectedItem.Text = "Fedora" Or ImageComboBox.SelectedItem.Text = "Mint" Or ImageComboBox.SelectedItem.Text = "Debian" Or ImageComboBox.SelectedItem.Text = "Oracle Linux" Or ImageComboBox.SelectedItem.Text = "Oracle Solaris" Or ImageComboBox.SelectedItem.Text = "RedHat Linux" Or ImageComboBox.SelectedItem.Text = "Scientific Linux" Or ImageComboBox.SelectedItem.Text = "Solaris" Or ImageComboBox.SelectedItem.Text = "Open SUSE" Or ImageComboBox.SelectedItem.Text = "FreeBSD") Then
                         ' The column text is converted to Boolean, so it must read True or False.
-                        ' An empty value fails the conversion and ends population in the Catch
-                        ' block.
+                        ' An empty value fails the conversion and the Catch block rethrows it.
                         ValidatewithPrivAccount.Checked = dr("ValidatewithPrivAccount").ToString()
                         ValidatewithPrivAccount.Enabled = True
                     Else
@@ -605,11 +604,12 @@ Partial Class passwords_Shared_editpassword
         Catch ex As System.Threading.ThreadAbortException
             Throw
         Catch ex As Exception
-            ' No redirect happens from here, so the page renders with whatever controls were
-            ' filled before the failure.
+            ' The failure is logged and rethrown, so a partly filled form, the password among
+            ' it, never renders without the checkout routing that follows the failing line.
             System.Web.HttpContext.Current.Session("ErrorCode") = ex.Message.ToString()
             System.Web.HttpContext.Current.Session("stacktrace") = ex.StackTrace.ToString()
             Passwordstate.Common.AddDebugInfoData("General Error", "Error Code = " & ex.Message.ToString & ", StackTrace = " & ex.StackTrace.ToString, "Error")
+            Throw
         Finally
             ' dt starts as an empty table, so Dispose is valid even when QueryPassword throws.
             dt.Dispose()
