@@ -214,7 +214,7 @@ Partial Class passwords_Shared_editpassword
             End If
         Else
             For Each badPassword As String In badPasswordsArray
-                If strPassword.Contains(LCase(badPassword)) Then
+                If strPassword.Contains(badPassword) Then
                     badPasswordsFound = "True"
                     Exit For
                 End If
